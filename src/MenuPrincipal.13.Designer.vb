@@ -1,0 +1,60 @@
+Partial Class MenuPrincipal
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents colFechaIngreso As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TableAdapterManager As BDDataSetTableAdapters.TableAdapterManager
+
+    Friend WithEvents SimpleButton71 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FotoTextEdit3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents colLugarPro As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFechaIngreso6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents CodigoBarraPro As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents IDProducto As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents colCodigoBarra5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BntReciboVentas As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FormasPagoBindingSource As BindingSource
+    Friend WithEvents FormasPagoTableAdapter As BDDataSetTableAdapters.FormasPagoTableAdapter
+    Friend WithEvents SplitContainerControl4 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents SplitContainerControl5 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents SplitContainerControl6 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents BarStaticItem7 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents TotImpuesto As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents colId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ImpuestoProductos As ComboBox
+    Friend WithEvents ImpuestosBindingSource As BindingSource
+    Friend WithEvents ImpuestosTableAdapter As BDDataSetTableAdapters.ImpuestosTableAdapter
+    Friend WithEvents BarButtonItem82 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem83 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents TipoUsuario As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarButtonItem84 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem85 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarStaticItem14 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarStaticItem15 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents DescuentoClienteTextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BarButtonItem86 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BtbActivarInfo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SimpleButton19 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents IdEmpresa As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarButtonItem88 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem87 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BtnCrearCotizacion As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BarButtonItem17 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents UnidadesMedidasBindingSource As BindingSource
+    Friend WithEvents UnidadesMedidasTableAdapter As BDDataSetTableAdapters.UnidadesMedidasTableAdapter
+    Friend WithEvents CantidadCajaSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents MedidaComboBox As ComboBox
+    Friend WithEvents ExistenciaCantidadProductoCotiza As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BarButtonItem89 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem90 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem91 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem92 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ValorCalculadoCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ValorCalculadoCheckEdit1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents BtnComprobante As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem93 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SinVistaPrevia As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemCheckEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents PapelPOS As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemCheckEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents BarButtonItem94 As DevExpress.XtraBars.BarButtonItem
+End Class

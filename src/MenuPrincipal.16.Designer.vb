@@ -1,0 +1,55 @@
+Partial Class MenuPrincipal
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents SimpleButton60 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Fecha1 As Windows.Forms.DateTimePicker
+    Friend WithEvents Fecha2 As Windows.Forms.DateTimePicker
+    Friend WithEvents Label46 As Windows.Forms.Label
+    Friend WithEvents Label47 As Windows.Forms.Label
+    Friend WithEvents ActivoCreditos As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FechaPagoCreditoDateEdit1 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents FechaPagoCreditoDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents CreditosCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CreditosHabilitadosTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton63 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ComboBox5 As Windows.Forms.ComboBox
+    Friend WithEvents CreditosHabilitadosTextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CodigoBarraComboBox As Windows.Forms.ComboBox
+    Friend WithEvents PanelAgregarQuitar As Windows.Forms.Panel
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents FotoTextEdit4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DatoFoto As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents SplitContainerControl8 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents CostoCompraTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TipoDescuentoTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TipoDescuentoComboBox As Windows.Forms.ComboBox
+    Friend WithEvents ValorD4TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValorD3TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValorD2TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValorD1TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Panel1 As Windows.Forms.Panel
+    Friend WithEvents IdClientes As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NombreLabel10 As Windows.Forms.Label
+    Friend WithEvents RutaFotoServer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton30 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colFoto As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colCodigoBarra7 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colCostoVenta As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colDescripcion As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colImagenPro1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colLugarPro4 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colNombre7 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents BarToggleSwitchItem2 As DevExpress.XtraBars.BarToggleSwitchItem
+    Friend WithEvents ComboBox6 As Windows.Forms.ComboBox
+    Friend WithEvents TextEdit3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label59 As Windows.Forms.Label
+    Friend WithEvents colId13 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Panel2 As Windows.Forms.Panel
+    Friend WithEvents BarButtonItem112 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem113 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup8 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem114 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem115 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem116 As DevExpress.XtraBars.BarButtonItem
+End Class

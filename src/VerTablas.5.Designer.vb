@@ -1,0 +1,4 @@
+Partial Class VerTablas
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class VistasReportes
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents CategoriasProBindingSource As BindingSource
+    Friend WithEvents CategoriasProTableAdapter As BDDataSetTableAdapters.CategoriasProTableAdapter
+    Friend WithEvents TableAdapterManager As BDDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents BarButtonItem23 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CategoriaProductoComboBox As ComboBox
+    Friend WithEvents BarButtonItem24 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ProveedoresBindingSource As BindingSource
+    Friend WithEvents ProveedoresTableAdapter As BDDataSetTableAdapters.ProveedoresTableAdapter
+    Friend WithEvents NombreProveedor As ComboBox
+    Friend WithEvents BarButtonItem25 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem26 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem27 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem28 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem29 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem30 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem31 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup15 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup13 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup14 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem19 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem32 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CotizacionBindingSource As BindingSource
+    Friend WithEvents CotizacionTableAdapter As BDDataSetTableAdapters.CotizacionTableAdapter
+    Friend WithEvents NombreCliente As ComboBox
+    Friend WithEvents ClientesBindingSource As BindingSource
+    Friend WithEvents ClientesTableAdapter As BDDataSetTableAdapters.ClientesTableAdapter
+    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem17 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem33 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem34 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MarcaProducto As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BarButtonItem35 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FormasPagoBindingSource As BindingSource
+    Friend WithEvents FormasPagoTableAdapter As BDDataSetTableAdapters.FormasPagoTableAdapter
+    Friend WithEvents BarButtonItem36 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem37 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem38 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem39 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem40 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage5 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup9 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup10 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ControlGastosBindingSource As BindingSource
+    Friend WithEvents ControlGastosTableAdapter As BDDataSetTableAdapters.ControlGastosTableAdapter
+    Friend WithEvents BarButtonItem41 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem42 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PalabraB As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents BarStaticItem2 As DevExpress.XtraBars.BarStaticItem
+End Class
