@@ -52,4 +52,5 @@ Partial Class MenuPrincipal
     Friend WithEvents BarButtonItem114 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarButtonItem115 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarButtonItem116 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MetodoImprimir22 As DevExpress.XtraBars.BarStaticItem
 End Class

@@ -344,7 +344,7 @@ Partial Public Class MenuPrincipal
         VerTablas.Select()
     End Sub
 
-    Private Sub MenuPrincipal_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub MenuPrincipal_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Both editors must hold a value, because ToString on a Nothing EditValue raises before
         ' Save runs.
         My.Settings.VistaPreviaDefinida = SinVistaPrevia.EditValue.ToString

@@ -18,6 +18,194 @@ Partial Public Class MenuPrincipal
     Friend WithEvents GuardaCotiza As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarActualizarDatos As DevExpress.XtraBars.BarButtonItem
 
+    Private Sub MenuPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        'Carga los datos que muestra la ventana
+        Me.DatosEmpresaTableAdapter.Fill(Me.BDDataSet.DatosEmpresa)
+        Me.ProveedoresTableAdapter.Fill(Me.BDDataSet.Proveedores)
+        Me.BDProductosTableAdapter.Fill(Me.BDDataSet.BDProductos)
+        Me.ClientesTableAdapter.Fill(Me.BDDataSet.Clientes)
+        Me.ClientesPuntosTableAdapter.Fill(Me.BDDataSet.ClientesPuntos)
+        Me.CreditosTableAdapter.Fill(Me.BDDataSet.Creditos)
+        Me.CategoriasProTableAdapter.Fill(Me.BDDataSet.CategoriasPro)
+        Me.TiposDescuentosTableAdapter.Fill(Me.BDDataSet.TiposDescuentos)
+        Me.FormasPagoTableAdapter.Fill(Me.BDDataSet.FormasPago)
+        Me.ImpuestosTableAdapter.Fill(Me.BDDataSet.Impuestos)
+        Me.UnidadesMedidasTableAdapter.Fill(Me.BDDataSet.UnidadesMedidas)
+        Me.LugaresAlmacenTableAdapter.Fill(Me.BDDataSet.LugaresAlmacen)
+        Me.UsuariosTableAdapter.Fill(Me.BDDataSet.Usuarios)
+        For Each Categoria As DataRow In Me.BDDataSet.CategoriasPro.Rows
+            ComboBoxCategorias.Properties.Items.Add(Categoria("CategoriaProducto").ToString)
+        Next
+
+        'Empresa, numeracion y ruta de las fotos
+        NomEmpresa.Caption = Me.DatosEmpresaBindingSource.Current("Nombre").ToString
+        IdSpinEdit.Caption = Me.DatosEmpresaBindingSource.Current("Id").ToString
+        UltimaFacturaTextEdit.Caption = Me.DatosEmpresaBindingSource.Current("UltimaFactura").ToString
+        UltimaCotizaTextEdit.Caption = Me.DatosEmpresaBindingSource.Current("UltimaCotiza").ToString
+        UltimoReciboTextEdit.Caption = Me.DatosEmpresaBindingSource.Current("UltimoRecibo").ToString
+        RutaSis = Me.DatosEmpresaBindingSource.Current("RutaServer").ToString
+        printDocument = New System.Drawing.Printing.PrintDocument
+
+        'Opciones de impresion guardadas al cerrar (MenuPrincipal_FormClosing)
+        SinVistaPrevia.EditValue = (My.Settings.VistaPreviaDefinida = "True")
+        PapelPOS.EditValue = (My.Settings.PapelDefinido = "True")
+        MetodoImprimir.Text = My.Settings.FormatoImprimir
+        MetodoImprimir22.Caption = My.Settings.FormatoImprimir
+        Vista.PageVisible = False
+        OpRibbonImprimir.Visible = False
+
+        llenarCreditosClientes()
+        'Abre la ultima orden
+        ClienteCotiza.Text = "Consumidor Final"
+        NCotizaCotiza.Text = UltimaCotizaTextEdit.Caption
+        CargarCotiza()
+
+        Licencia()
+    End Sub
+
+    ''' <summary>
+    ''' Loads the order NCotizaCotiza into ListadeSalidas and the sale's fields: its receipt and
+    ''' invoice numbers, and the client, payment type and notes once the order has them; then the
+    ''' totals, and the lock of an order that has a receipt or an invoice.
+    ''' </summary>
+    Public Function CargarCotiza() As Int64
+        Me.CotizacionTableAdapter.BuscarCotiza(Me.BDDataSet.Cotizacion, NCotizaCotiza.Text)
+        NReciboTextEdit.Caption = ""
+        NFacturaTextEdit.Caption = ""
+        Dim Tipo As String = ""
+        If Me.CotizacionBindingSource.Count > 0 Then
+            Dim Linea As DataRowView = Me.CotizacionBindingSource(0)
+            NReciboTextEdit.Caption = Linea("NRecibo").ToString
+            NFacturaTextEdit.Caption = Linea("NFactura").ToString
+            If Not IsDBNull(Linea("Fecha")) Then FechaCotiza.Value = Linea("Fecha")
+            ' The lines get client, payment type and notes when the order is finished.
+            If Linea("Cliente").ToString <> "" Then
+                ClienteCotiza.Text = Linea("Cliente").ToString
+                RTNTextEdit1Cliente.Text = Linea("CodigoCliente").ToString
+            End If
+            If Linea("ObservacionesCotiza").ToString <> "" Then ObservacionesCot.Text = Linea("ObservacionesCotiza").ToString
+            Tipo = Linea("TipodePago").ToString
+        End If
+        CargarTransacciones()
+        If Tipo <> "" Then TipoPagoCot.Text = Tipo
+        NoCotizaVP.Text = NCotizaCotiza.Text
+        NoReciboVP.Text = NReciboTextEdit.Caption
+        NoFacturaVP.Text = NFacturaTextEdit.Caption
+        Totales()
+        RevisarFacturaRecibo()
+    End Function
+
+    ''' <summary>
+    ''' Fills ComboBox5 with the payment types given on credit (those a client can be enabled
+    ''' for) and TipoPagoCredito with the others, with which credits are paid.
+    ''' </summary>
+    Public Function llenarCreditosClientes() As Int64
+        ComboBox5.Items.Clear()
+        TipoPagoCredito.Properties.Items.Clear()
+        For Each FormaPago As DataRow In Me.BDDataSet.FormasPago.Rows
+            If FormaPago("DeCredito").ToString = "True" Then
+                ComboBox5.Items.Add(FormaPago("TipoPago").ToString)
+            Else
+                TipoPagoCredito.Properties.Items.Add(FormaPago("TipoPago").ToString)
+            End If
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Takes the data of the client named in ClienteCotiza (RTN, discount type) and offers as
+    ''' payment types the cash ones plus the credits enabled for that client while its credit is
+    ''' active. A name that is not in Clientes, such as "Consumidor Final", gets the cash ones.
+    ''' </summary>
+    Public Function CargarTransacciones() As Int64
+        Dim Creditos As String = ""
+        DescuentoClienteTextEdit1.Text = ""
+        Dim Fila As Integer = Me.ClientesBindingSource.Find("Nombre", ClienteCotiza.Text)
+        If Fila > -1 Then
+            Me.ClientesBindingSource.Position = Fila
+            RTNTextEdit1Cliente.Text = Me.ClientesBindingSource.Current("RTN").ToString
+            DescuentoClienteTextEdit1.Text = Me.ClientesBindingSource.Current("DescuentoCliente").ToString
+            If Me.ClientesBindingSource.Current("ActivoCreditos").ToString = "True" Then Creditos = Me.ClientesBindingSource.Current("CreditosHabilitados").ToString
+        End If
+
+        TipoPagoCot.Items.Clear()
+        TPagoFinal.Items.Clear()
+        For Each FormaPago As DataRow In Me.BDDataSet.FormasPago.Rows
+            If FormaPago("DeCredito").ToString <> "True" Then
+                TipoPagoCot.Items.Add(FormaPago("TipoPago").ToString)
+                TPagoFinal.Items.Add(FormaPago("TipoPago").ToString)
+            End If
+        Next
+        For Each Credito As String In Creditos.Split(",")
+            If Credito.Trim <> "" Then
+                TipoPagoCot.Items.Add(Credito.Trim)
+                TPagoFinal.Items.Add(Credito.Trim)
+            End If
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Fills the line editor from the current product: its captions, its price, the tax of the
+    ''' quantity in CantidadCotiza (none while QuitarImpuesto is checked), the client's discount
+    ''' (the percent of its TiposDescuentos type) and the largest discount allowed, which keeps
+    ''' the price at or above the purchase cost.
+    ''' </summary>
+    Public Function BuscarPrecioDescuento() As Int64
+        Dim Producto As DataRowView = Me.BDProductosBindingSource.Current
+        If Producto Is Nothing Then Exit Function
+        IDProducto.Caption = Producto("Id").ToString
+        CodigoBarraPro.Caption = Producto("CodigoBarra").ToString
+        CategoriaPro.Caption = Producto("Categoria").ToString
+        ProveedorPro.Caption = Producto("Proveedor").ToString
+        MarcaPro.Caption = Producto("Marca").ToString
+
+        Dim Cantidad As Double = Val(CantidadCotiza.Text)
+        Dim Precio As Double = Val(Producto("CostoVenta").ToString)
+        CostoVentaCotiza.Text = Precio
+        If QuitarImpuesto.Checked = True Then
+            ValorImpuestoCotiza.Text = 0
+        Else
+            ValorImpuestoCotiza.Text = Math.Round(Cantidad * Precio * Val(Producto("Impuesto").ToString) / 100, 2)
+        End If
+
+        Dim Descuento As Double = 0
+        Dim Fila As Integer = Me.TiposDescuentosBindingSource.Find("TipoDescuento", DescuentoClienteTextEdit1.Text)
+        If Fila > -1 Then Descuento = Val(Me.TiposDescuentosBindingSource(Fila)("ValorDescuento").ToString)
+        ValorDescuentoMaximo.Caption = Math.Max(0, Math.Round(Cantidad * (Precio - Val(Producto("CostoCompra").ToString)), 2))
+        ValorDescuentoCotiza.Text = Math.Round(Cantidad * Precio * Descuento / 100, 2)
+    End Function
+
+    ''' <summary>
+    ''' Shows the current product's picture: the stored image, else the file of its Foto (as it
+    ''' is, or inside the pictures folder RutaSis). No picture leaves the box empty.
+    ''' </summary>
+    Public Function MostrarImagenProducto() As Int64
+        ImagenProPictureBox.Image = Nothing
+        Try
+            Dim Producto As DataRowView = Me.BDProductosBindingSource.Current
+            Dim Foto As String = Producto("Foto").ToString
+            If Not IsDBNull(Producto("ImagenPro")) Then
+                ImagenProPictureBox.Image = Image.FromStream(New IO.MemoryStream(CType(Producto("ImagenPro"), Byte())))
+            ElseIf Foto <> "" Then
+                If Not IO.File.Exists(Foto) Then Foto = IO.Path.Combine(RutaSis, Foto)
+                If IO.File.Exists(Foto) Then ImagenProPictureBox.Image = Image.FromFile(Foto)
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The serial that goes with a text: its MD5 hash, 16 hexadecimal digits in groups of four.
+    ''' </summary>
+    Public Function GenerarSerial(ByVal Texto As String) As String
+        Dim Hash() As Byte = System.Security.Cryptography.MD5.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(UCase(Texto)))
+        Dim Serial As String = ""
+        For i As Integer = 0 To 7
+            Serial = Serial & Hash(i).ToString("X2") & If(i Mod 2 = 1 And i < 7, "-", "")
+        Next
+        Return Serial
+    End Function
+
     ''' <summary>
     ''' Ends the program unless the stored serial matches one generated from the company name plus
     ''' the current year, so a serial is only valid for one calendar year. Option Compare Text makes
