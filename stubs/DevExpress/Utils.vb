@@ -23,6 +23,14 @@ Namespace DevExpress.Utils
         Bottom
     End Enum
 
+    Public Enum Locations
+        [Default]
+        Top
+        Bottom
+        Left
+        Right
+    End Enum
+
     Public Enum WordWrap
         [Default]
         Wrap

@@ -566,6 +566,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public ReadOnly Property Pages As RibbonPageCollection
         Public ReadOnly Property Items As New BarItems
+        Public ReadOnly Property RepositoryItems As New RepositoryItemCollection
         Public ReadOnly Property ExpandCollapseItem As BarButtonItem
         Public Property SearchEditItem As BarEditItem = New BarEditItem
         Public Property MaxItemId As Integer
