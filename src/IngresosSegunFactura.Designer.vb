@@ -1,0 +1,220 @@
+Imports DevExpress.DataAccess.Sql
+Imports DevExpress.Utils
+Imports DevExpress.XtraPrinting
+Imports DevExpress.XtraReports.Parameters
+Imports DevExpress.XtraReports.UI
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class IngresosSegunFactura
+    Inherits XtraReport
+
+    'XtraReport overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Report Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Report Designer
+    'It can be modified using the Report Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        components = New System.ComponentModel.Container()
+        Dim SelectQuery1 As SelectQuery = New SelectQuery()
+        Dim Table1 As Table = New Table()
+        Dim XrSummary1 As XRSummary = New XRSummary()
+        Dim XrSummary2 As XRSummary = New XRSummary()
+        TopMargin = New TopMarginBand()
+        BottomMargin = New BottomMarginBand()
+        ReportHeader = New ReportHeaderBand()
+        XrLabel1 = New XRLabel()
+        XrLabel2 = New XRLabel()
+        Detail = New DetailBand()
+        XrLabel3 = New XRLabel()
+        XrLabel4 = New XRLabel()
+        XrLabel5 = New XRLabel()
+        XrLabel6 = New XRLabel()
+        ReportFooter = New ReportFooterBand()
+        XrLabel7 = New XRLabel()
+        XrLabel8 = New XRLabel()
+        XrLabel9 = New XRLabel()
+        Fecha1 = New Parameter()
+        Fecha2 = New Parameter()
+        CodProducto = New Parameter()
+        SqlDataSource1 = New SqlDataSource(components)
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'TopMargin
+        '
+        TopMargin.HeightF = 50.0!
+        TopMargin.Name = "TopMargin"
+        '
+        'BottomMargin
+        '
+        BottomMargin.HeightF = 50.0!
+        BottomMargin.Name = "BottomMargin"
+        '
+        'ReportHeader
+        '
+        ReportHeader.Controls.AddRange(New XRControl() {XrLabel1, XrLabel2})
+        ReportHeader.HeightF = 55.0!
+        ReportHeader.Name = "ReportHeader"
+        '
+        'XrLabel1
+        '
+        XrLabel1.Font = New DevExpress.Drawing.DXFont("Arial", 14.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        XrLabel1.LocationFloat = New PointFloat(0.0!, 0.0!)
+        XrLabel1.Name = "XrLabel1"
+        XrLabel1.SizeF = New SizeF(750.0!, 25.0!)
+        XrLabel1.Text = "INGRESOS SEGUN FACTURA"
+        XrLabel1.TextAlignment = TextAlignment.TopCenter
+        '
+        'XrLabel2
+        '
+        XrLabel2.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "?CodProducto")})
+        XrLabel2.LocationFloat = New PointFloat(0.0!, 30.0!)
+        XrLabel2.Name = "XrLabel2"
+        XrLabel2.SizeF = New SizeF(750.0!, 20.0!)
+        XrLabel2.TextFormatString = "Producto: {0}"
+        '
+        'Detail
+        '
+        Detail.Controls.AddRange(New XRControl() {XrLabel3, XrLabel4, XrLabel5, XrLabel6})
+        Detail.HeightF = 20.0!
+        Detail.Name = "Detail"
+        '
+        'XrLabel3
+        '
+        XrLabel3.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "[FechaIngreso]")})
+        XrLabel3.LocationFloat = New PointFloat(0.0!, 0.0!)
+        XrLabel3.Name = "XrLabel3"
+        XrLabel3.SizeF = New SizeF(100.0!, 20.0!)
+        XrLabel3.TextFormatString = "{0:d}"
+        '
+        'XrLabel4
+        '
+        XrLabel4.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "[NoDocumento]")})
+        XrLabel4.LocationFloat = New PointFloat(100.0!, 0.0!)
+        XrLabel4.Name = "XrLabel4"
+        XrLabel4.SizeF = New SizeF(400.0!, 20.0!)
+        XrLabel4.TextFormatString = "Factura {0}"
+        '
+        'XrLabel5
+        '
+        XrLabel5.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "[CantidadIngreso]")})
+        XrLabel5.LocationFloat = New PointFloat(500.0!, 0.0!)
+        XrLabel5.Name = "XrLabel5"
+        XrLabel5.SizeF = New SizeF(100.0!, 20.0!)
+        XrLabel5.TextAlignment = TextAlignment.TopRight
+        XrLabel5.TextFormatString = "{0:N0}"
+        '
+        'XrLabel6
+        '
+        XrLabel6.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "[TotalPrecio]")})
+        XrLabel6.LocationFloat = New PointFloat(600.0!, 0.0!)
+        XrLabel6.Name = "XrLabel6"
+        XrLabel6.SizeF = New SizeF(150.0!, 20.0!)
+        XrLabel6.TextAlignment = TextAlignment.TopRight
+        XrLabel6.TextFormatString = "{0:N2}"
+        '
+        'ReportFooter
+        '
+        ReportFooter.Controls.AddRange(New XRControl() {XrLabel7, XrLabel8, XrLabel9})
+        ReportFooter.HeightF = 30.0!
+        ReportFooter.Name = "ReportFooter"
+        '
+        'XrLabel7
+        '
+        XrLabel7.Font = New DevExpress.Drawing.DXFont("Arial", 9.75!, DevExpress.Drawing.DXFontStyle.Bold)
+        XrLabel7.LocationFloat = New PointFloat(0.0!, 0.0!)
+        XrLabel7.Name = "XrLabel7"
+        XrLabel7.SizeF = New SizeF(200.0!, 20.0!)
+        XrLabel7.Text = "TOTAL:"
+        '
+        'XrLabel8
+        '
+        XrLabel8.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "sumSum([CantidadIngreso])")})
+        XrLabel8.LocationFloat = New PointFloat(500.0!, 0.0!)
+        XrLabel8.Name = "XrLabel8"
+        XrLabel8.SizeF = New SizeF(100.0!, 20.0!)
+        XrSummary1.Running = SummaryRunning.Report
+        XrLabel8.Summary = XrSummary1
+        XrLabel8.TextAlignment = TextAlignment.TopRight
+        XrLabel8.TextFormatString = "{0:N0}"
+        '
+        'XrLabel9
+        '
+        XrLabel9.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "sumSum([TotalPrecio])")})
+        XrLabel9.LocationFloat = New PointFloat(600.0!, 0.0!)
+        XrLabel9.Name = "XrLabel9"
+        XrLabel9.SizeF = New SizeF(150.0!, 20.0!)
+        XrSummary2.Running = SummaryRunning.Report
+        XrLabel9.Summary = XrSummary2
+        XrLabel9.TextAlignment = TextAlignment.TopRight
+        XrLabel9.TextFormatString = "{0:N2}"
+        '
+        'Fecha1
+        '
+        Fecha1.Name = "Fecha1"
+        Fecha1.Type = GetType(Date)
+        Fecha1.Visible = False
+        '
+        'Fecha2
+        '
+        Fecha2.Name = "Fecha2"
+        Fecha2.Type = GetType(Date)
+        Fecha2.Visible = False
+        '
+        'CodProducto
+        '
+        CodProducto.Name = "CodProducto"
+        CodProducto.Visible = False
+        '
+        'SqlDataSource1
+        '
+        SqlDataSource1.ConnectionName = "RaldeVan.Settings.Conexion"
+        SqlDataSource1.Name = "SqlDataSource1"
+        Table1.Name = "IngresoFacturas"
+        SelectQuery1.Name = "IngresoFacturas"
+        SelectQuery1.Tables.Add(Table1)
+        SqlDataSource1.Queries.AddRange(New SqlQuery() {SelectQuery1})
+        '
+        'IngresosSegunFactura
+        '
+        Bands.AddRange(New Band() {TopMargin, BottomMargin, ReportHeader, Detail, ReportFooter})
+        ComponentStorage.AddRange(New System.ComponentModel.IComponent() {SqlDataSource1})
+        DataMember = "IngresoFacturas"
+        DataSource = SqlDataSource1
+        Font = New DevExpress.Drawing.DXFont("Arial", 9.75!)
+        Margins = New DevExpress.Drawing.DXMargins(50.0!, 50.0!, 50.0!, 50.0!)
+        Parameters.AddRange(New Parameter() {Fecha1, Fecha2, CodProducto})
+        Version = "23.2"
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+    Friend WithEvents TopMargin As TopMarginBand
+    Friend WithEvents BottomMargin As BottomMarginBand
+    Friend WithEvents ReportHeader As ReportHeaderBand
+    Friend WithEvents XrLabel1 As XRLabel
+    Friend WithEvents XrLabel2 As XRLabel
+    Friend WithEvents Detail As DetailBand
+    Friend WithEvents XrLabel3 As XRLabel
+    Friend WithEvents XrLabel4 As XRLabel
+    Friend WithEvents XrLabel5 As XRLabel
+    Friend WithEvents XrLabel6 As XRLabel
+    Friend WithEvents ReportFooter As ReportFooterBand
+    Friend WithEvents XrLabel7 As XRLabel
+    Friend WithEvents XrLabel8 As XRLabel
+    Friend WithEvents XrLabel9 As XRLabel
+    Friend WithEvents Fecha1 As Parameter
+    Friend WithEvents Fecha2 As Parameter
+    Friend WithEvents CodProducto As Parameter
+    Friend WithEvents SqlDataSource1 As SqlDataSource
+End Class
