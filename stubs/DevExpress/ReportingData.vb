@@ -38,7 +38,7 @@ Namespace DevExpress.Drawing
             Me.Name = name : Me.Size = size : Me.Style = style
         End Sub
         Friend Function ToFont() As Font
-            Return New Font(Name, Size, CType(Style, FontStyle), GraphicsUnit.Point)
+            Return New Font(Name, Size * 100 / 72, CType(Style, FontStyle), GraphicsUnit.World)
         End Function
     End Class
 
@@ -127,7 +127,9 @@ Namespace DevExpress.DataAccess.Sql
 
         Public Function Fill() As DataSet
             Dim cs = ConfigurationManager.ConnectionStrings(ConnectionName)
-            Dim factory = DbProviderFactories.GetFactory(cs.ProviderName)
+            ' The provider row as app.config's system.data section gives it: Mono's GetFactory(name) reads only machine.config.
+            Dim providers = CType(ConfigurationManager.GetSection("system.data"), DataSet).Tables(0)
+            Dim factory = DbProviderFactories.GetFactory(providers.Rows.Cast(Of DataRow)().First(Function(r) CStr(r("InvariantName")) = cs.ProviderName))
             Dim result As New DataSet()
             Using cn = factory.CreateConnection()
                 cn.ConnectionString = cs.ConnectionString
