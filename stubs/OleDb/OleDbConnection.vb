@@ -29,7 +29,6 @@ Namespace Global.System.Data.OleDb
             End Get
             Set(value As String)
                 _connectionString = If(value, "")
-                Sqlite.ConnectionString = New SqliteConnectionStringBuilder With {.DataSource = DataSource}.ToString()
             End Set
         End Property
 
@@ -63,7 +62,9 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
+        ''' <summary>Opens the file that Data Source names now (|DataDirectory| as it stands when opened).</summary>
         Public Overrides Sub Open()
+            Sqlite.ConnectionString = New SqliteConnectionStringBuilder With {.DataSource = DataSource}.ToString()
             Sqlite.Open()
         End Sub
 
