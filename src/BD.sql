@@ -1,7 +1,8 @@
--- RaldeVan database (SQLite through the OleDb stand-in): one table per table of BDDataSet that
--- is not a query over another (ClientesPuntos, DatosFacturas, ProveedoresListaFacturas, Recibos,
--- RecibosFacturasCotizas, Salidas and SalidasVentas read the tables they are named after), and the
--- one DatosEmpresa row the program starts with: company data and the counters.
+-- RaldeVan database (SQLite through the OleDb stand-in): one table per table of BDDataSet, but for
+-- the queries over them (ClientesPuntos reads Clientes; DatosFacturas, DatosEmpresa;
+-- ProveedoresListaFacturas, IngresoFacturas; Recibos, RecibosFacturasCotizas, Salidas and
+-- SalidasVentas, Cotizacion), and the one DatosEmpresa row the program starts with: company data
+-- and the counters.
 
 CREATE TABLE BDProductos (
     Id INTEGER PRIMARY KEY AUTOINCREMENT,
