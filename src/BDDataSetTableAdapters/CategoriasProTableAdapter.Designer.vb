@@ -113,6 +113,10 @@ Namespace BDDataSetTableAdapters
             Return returnValue
         End Function
 
+        Public Overloads Overridable Function Update(ByVal dataTable As BDDataSet.CategoriasProDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+
         Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
             Return Me.Adapter.Update(dataRows)
         End Function
