@@ -3,15 +3,10 @@ Imports System.Data.Common
 
 Public Class RutaServidor
     Private Sub RutaServidor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Shows the Data Source of the connection in use, with |DataDirectory| as the folder it stands for.
-        Dim cadena As New DbConnectionStringBuilder With {.ConnectionString = My.Settings.Conexion}
-        Dim ruta As String = cadena("Data Source").ToString
-        If ruta.StartsWith("|DataDirectory|") Then
-            Dim carpeta As Object = AppDomain.CurrentDomain.GetData("DataDirectory")
-            If carpeta Is Nothing Then carpeta = Application.StartupPath
-            ruta = IO.Path.Combine(carpeta.ToString, ruta.Substring(15).TrimStart("\"c, "/"c))
-        End If
-        RutaTextEdit.Text = ruta
+        ' The file the connection in use opens, with |DataDirectory| resolved.
+        Using conexion As New OleDb.OleDbConnection(My.Settings.Conexion)
+            RutaTextEdit.Text = conexion.DataSource
+        End Using
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
