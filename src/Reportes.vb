@@ -54,7 +54,7 @@ Partial Public Class Reportes
 
     End Sub
 
-    Private Sub Reportes_Load(sender As Object, e As EventArgs)
+    Private Sub Reportes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.BDProductosTableAdapter.Fill(Me.BDDataSet.BDProductos)
 
     End Sub

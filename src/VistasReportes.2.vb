@@ -174,7 +174,7 @@ Partial Public Class VistasReportes
         DocumentViewer1.DocumentSource = XrepMenu
         XrepMenu.Parameters("RangoFecha1").Value = Fecha1.Value
         XrepMenu.Parameters("RangoFecha2").Value = Fecha2.Value
-        XrepMenu.FilterString = "InDateRange([Fecha], ?FechaSalida1, ?FechaSalida2)"
+        XrepMenu.FilterString = "InDateRange([FechaIngreso], ?RangoFecha1, ?RangoFecha2)"
         XrepMenu.CreateDocument()
     End Sub
 

@@ -68,7 +68,7 @@ Partial Public Class VistasReportes
 
     End Function
 
-	Private Sub VistasReportes_Load(sender As Object, e As EventArgs)
+	Private Sub VistasReportes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 		' The fills run in this order with no error handling, so a failing query stops the later
 		' fills and leaves the date unset.
 		Me.IngresoFacturasTableAdapter.Fill(Me.BDDataSet.IngresoFacturas)
