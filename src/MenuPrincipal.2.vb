@@ -211,7 +211,7 @@ Partial Public Class MenuPrincipal
 
     End Sub
 
-    Private Sub SimpleButton63_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton63_Click(sender As Object, e As EventArgs) Handles SimpleButton65.Click
 
         ' Validate and EndEdit push pending edits into the dataset before UpdateAll writes them.
         ' Fill then reloads the saved categories.
@@ -234,7 +234,7 @@ Partial Public Class MenuPrincipal
 
     End Sub
 
-    Private Sub PictureBox7_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles ImagenProPictureBox.Click
 
         DatoFoto.Caption = FotoTextEdit4.Text.Trim
         VerFoto.Show()
