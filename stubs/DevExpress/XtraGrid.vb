@@ -754,6 +754,35 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property OptionsEditForm As New ViewOptionsMisc
         Public Property FocusedColumn As GridColumn
         Public Property ActiveFilterEnabled As Boolean = True
+        Private _filtro As String = ""
+
+        ''' <summary>A criteria text ([Field] = 'x' And ...) that the view's rows must pass.</summary>
+        Public Property ActiveFilterString As String
+            Get
+                Return _filtro
+            End Get
+            Set(value As String)
+                _filtro = If(value, "")
+                FiltroCambiado()
+            End Set
+        End Property
+
+        ''' <summary>Reads a row's fields for the criteria of ActiveFilterString.</summary>
+        Private Class Contexto
+            Implements DevExpress.XtraReports.UI.ICriteriaContext
+            Public Props As PropertyDescriptorCollection
+            Public Item As Object
+            Public Function Field(name As String) As Object Implements DevExpress.XtraReports.UI.ICriteriaContext.Field
+                Dim p = If(Props.Find(name, True), Props.Find(name.Substring(name.LastIndexOf("."c) + 1), True))
+                Return If(p Is Nothing, Nothing, p.GetValue(Item))
+            End Function
+            Public Function Parameter(name As String) As Object Implements DevExpress.XtraReports.UI.ICriteriaContext.Parameter
+                Return Nothing
+            End Function
+            Public Function Aggregate(func As String, arg As DevExpress.XtraReports.UI.CriteriaNode) As Object Implements DevExpress.XtraReports.UI.ICriteriaContext.Aggregate
+                Return Nothing
+            End Function
+        End Class
 
         Friend Function EsSoloLectura() As Boolean
             Return OptionsBehavior.ReadOnly OrElse Not OptionsBehavior.Editable
@@ -770,10 +799,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _filas IsNot Nothing Then Return _filas
             Dim filtros = Columns.Where(Function(c) c.FiltroAutomatico <> "").ToList()
             Dim props = cm.GetItemProperties()
+            Dim criterio = If(ActiveFilterEnabled, DevExpress.XtraReports.UI.CriteriaNode.Parse(_filtro), Nothing)
+            Dim ctx As New Contexto With {.Props = props}
             Dim r As New List(Of Integer)
             For i = 0 To cm.Count - 1
                 Dim item = cm.List(i)
-                If filtros.All(Function(c) Pasa(props, item, c)) Then r.Add(i)
+                ctx.Item = item
+                If filtros.All(Function(c) Pasa(props, item, c)) AndAlso
+                    (criterio Is Nothing OrElse DevExpress.XtraReports.UI.CriteriaNode.IsTrue(criterio.Evaluate(ctx))) Then r.Add(i)
             Next
             _filas = r
             Return r
