@@ -358,7 +358,6 @@ Partial Class MenuPrincipal
         Me.VentanaDatosEmpresa = New DevExpress.XtraTab.XtraTabPage()
         Me.VentanaDatosFacturas = New DevExpress.XtraTab.XtraTabPage()
         Me.SplitContainerControl1 = New DevExpress.XtraEditors.SplitContainerControl()
-        Me.ImagenProPictureBox = New System.Windows.Forms.PictureBox()
         Me.CodigoBarraSalida = New DevExpress.XtraEditors.TextEdit()
         Me.CodigoBarraP = New DevExpress.XtraEditors.PopupContainerEdit()
         Me.ExistenciaCantidadProductoCotiza = New DevExpress.XtraEditors.TextEdit()
@@ -370,15 +369,13 @@ Partial Class MenuPrincipal
         Me.ClienteCotiza = New System.Windows.Forms.ComboBox()
         Me.RTNTextEdit1Cliente = New DevExpress.XtraEditors.TextEdit()
         Me.DescuentoClienteTextEdit1 = New DevExpress.XtraEditors.TextEdit()
-        Me.HyperlinkLabelControl1 = New DevExpress.XtraEditors.HyperlinkLabelControl()
-        Me.HyperlinkLabelControl2 = New DevExpress.XtraEditors.HyperlinkLabelControl()
         Me.NombreProductoSalida = New DevExpress.XtraEditors.TextEdit()
         Me.CantidadCotiza = New DevExpress.XtraEditors.SpinEdit()
         Me.CostoVentaCotiza = New DevExpress.XtraEditors.TextEdit()
         Me.ValorImpuestoCotiza = New DevExpress.XtraEditors.TextEdit()
-        Me.DescuentoProducto = New DevExpress.XtraEditors.TextEdit()
         Me.ValorDescuentoCotiza = New DevExpress.XtraEditors.TextEdit()
         Me.TotalValorProducto = New DevExpress.XtraEditors.TextEdit()
+        Me.DescuentoProducto = New DevExpress.XtraEditors.TextEdit()
         Me.SimpleButton69 = New DevExpress.XtraEditors.SimpleButton()
         Me.PanelSeleccionVentas = New System.Windows.Forms.Panel()
         Me.GridControl4 = New DevExpress.XtraGrid.GridControl()
@@ -419,6 +416,9 @@ Partial Class MenuPrincipal
         Me.colTelefono1 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colDireccion1 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.SimpleButton26 = New DevExpress.XtraEditors.SimpleButton()
+        Me.HyperlinkLabelControl1 = New DevExpress.XtraEditors.HyperlinkLabelControl()
+        Me.HyperlinkLabelControl2 = New DevExpress.XtraEditors.HyperlinkLabelControl()
+        Me.ImagenProPictureBox = New System.Windows.Forms.PictureBox()
         Me.DireccionTextEdit1 = New DevExpress.XtraEditors.TextEdit()
         Me.TelefonoTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.RTNTextEdit = New DevExpress.XtraEditors.TextEdit()
@@ -639,11 +639,11 @@ Partial Class MenuPrincipal
         Me.SimpleButton49 = New DevExpress.XtraEditors.SimpleButton()
         Me.SimpleButton50 = New DevExpress.XtraEditors.SimpleButton()
         Me.SimpleButton51 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton17 = New DevExpress.XtraEditors.SimpleButton()
         Me.Fecha1 = New System.Windows.Forms.DateTimePicker()
         Me.Fecha2 = New System.Windows.Forms.DateTimePicker()
         Me.SimpleButton60 = New DevExpress.XtraEditors.SimpleButton()
-        Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
-        Me.SimpleButton17 = New DevExpress.XtraEditors.SimpleButton()
         Me.NCotizaTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.CodigoClienteTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.TotalCotizaSpinEdit = New DevExpress.XtraEditors.TextEdit()
@@ -1495,7 +1495,7 @@ Partial Class MenuPrincipal
         Me.MenuVentanas.TabIndex = 0
         Me.MenuVentanas.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.SalidaProducto, Me.OpcionesProductos, Me.ListaDeProductos, Me.ConsultasProducto, Me.OpcionesClientes, Me.OpcionesProveedores, Me.OpcionesCredito, Me.ConsultasMovimientos, Me.VentanaEmpresa, Me.Vista, Me.Informacion, Me.VentanaModoMenu})
         'SalidaProducto
-        Me.SalidaProducto.Controls.AddRange(New System.Windows.Forms.Control() {Me.ContainerProductos, Me.VTerminarVenta, Me.ImagenProPictureBox, Label101, Me.CodigoBarraSalida, Label102, Me.CodigoBarraP, Label103, Me.ExistenciaCantidadProductoCotiza, Me.SimpleButton71, Label104, Me.NCotizaCotiza, Me.BtnBuscarCotiza, Me.BtnCrearCotizacion, Label105, Me.FechaCotiza, Label106, Me.ClienteCotiza, Label107, Me.RTNTextEdit1Cliente, Label108, Me.DescuentoClienteTextEdit1, Me.HyperlinkLabelControl1, Me.HyperlinkLabelControl2, Me.PanelSeleccionVentas, Me.GridControl4, Me.PanelAgregarQuitar, Label118, Me.ObservacionesCot, Me.Panel2, Me.ValorLetras, Label121, Me.CodigoBarraComboBox, Label122, Me.CategoriaProSelecc, Label123, Me.ImpuestoProducto, Me.QuitarImpuesto, Label124, Me.FotoTextEdit4, Me.GridControl6, Me.SimpleButton26, Label125, Me.DireccionTextEdit1, Label126, Me.TelefonoTextEdit, Label127, Me.RTNTextEdit, Label128, Me.CorreoTextEdit, Me.SimpleButton16})
+        Me.SalidaProducto.Controls.AddRange(New System.Windows.Forms.Control() {Me.ContainerProductos, Me.VTerminarVenta, Label101, Me.CodigoBarraSalida, Label102, Me.CodigoBarraP, Label103, Me.ExistenciaCantidadProductoCotiza, Me.SimpleButton71, Label104, Me.NCotizaCotiza, Me.BtnBuscarCotiza, Me.BtnCrearCotizacion, Label105, Me.FechaCotiza, Label106, Me.ClienteCotiza, Label107, Me.RTNTextEdit1Cliente, Label108, Me.DescuentoClienteTextEdit1, Me.PanelSeleccionVentas, Me.GridControl4, Me.PanelAgregarQuitar, Label118, Me.ObservacionesCot, Me.Panel2, Me.ValorLetras, Label121, Me.CodigoBarraComboBox, Label122, Me.CategoriaProSelecc, Label123, Me.ImpuestoProducto, Me.QuitarImpuesto, Label124, Me.FotoTextEdit4, Me.GridControl6, Me.SimpleButton26, Me.HyperlinkLabelControl1, Me.HyperlinkLabelControl2, Me.ImagenProPictureBox, Label125, Me.DireccionTextEdit1, Label126, Me.TelefonoTextEdit, Label127, Me.RTNTextEdit, Label128, Me.CorreoTextEdit, Me.SimpleButton16})
         Me.SalidaProducto.Name = "SalidaProducto"
         Me.SalidaProducto.Size = New System.Drawing.Size(1214, 650)
         Me.SalidaProducto.Text = "Ventas"
@@ -1530,7 +1530,7 @@ Partial Class MenuPrincipal
         Me.OpcionesCredito.Size = New System.Drawing.Size(1214, 650)
         Me.OpcionesCredito.Text = "Creditos"
         'ConsultasMovimientos
-        Me.ConsultasMovimientos.Controls.AddRange(New System.Windows.Forms.Control() {Me.SimpleButton31, Label208, Me.NumeroBuscar, Me.SimpleButton49, Me.SimpleButton50, Me.SimpleButton51, Label209, Me.Fecha1, Label210, Me.Fecha2, Me.SimpleButton60, Me.SimpleButton1, Me.SimpleButton17, Label211, Me.NCotizaTextEdit, Label212, Me.CodigoClienteTextEdit, Label213, Me.TotalCotizaSpinEdit, Label214, Me.TotalImpuestoSpinEdit, Me.SimpleButton67, Me.SimpleButton10, Label215, Me.ObservacionesCotizaTextEdit, Me.SimpleButton68, Me.CheckBox3, Label216, Me.NCotizaTextEdit1, Label217, Me.EditarTipoPago, Me.CambiarTipoPago, Me.CheckBox4, Label218, Me.EditarCliente, Me.CambiarCliente, Me.GridControl8})
+        Me.ConsultasMovimientos.Controls.AddRange(New System.Windows.Forms.Control() {Me.SimpleButton31, Label208, Me.NumeroBuscar, Me.SimpleButton49, Me.SimpleButton50, Me.SimpleButton51, Me.SimpleButton1, Me.SimpleButton17, Label209, Me.Fecha1, Label210, Me.Fecha2, Me.SimpleButton60, Label211, Me.NCotizaTextEdit, Label212, Me.CodigoClienteTextEdit, Label213, Me.TotalCotizaSpinEdit, Label214, Me.TotalImpuestoSpinEdit, Me.SimpleButton67, Me.SimpleButton10, Label215, Me.ObservacionesCotizaTextEdit, Me.SimpleButton68, Me.CheckBox3, Label216, Me.NCotizaTextEdit1, Label217, Me.EditarTipoPago, Me.CambiarTipoPago, Me.CheckBox4, Label218, Me.EditarCliente, Me.CambiarCliente, Me.GridControl8})
         Me.ConsultasMovimientos.Name = "ConsultasMovimientos"
         Me.ConsultasMovimientos.Size = New System.Drawing.Size(1214, 650)
         Me.ConsultasMovimientos.Text = "Consultas"
@@ -1597,230 +1597,215 @@ Partial Class MenuPrincipal
         Me.SplitContainerControl1.Size = New System.Drawing.Size(1214, 650)
         Me.SplitContainerControl1.SplitterPosition = 230
         Me.SplitContainerControl1.TabIndex = 0
-        'ImagenProPictureBox
-        Me.ImagenProPictureBox.Location = New System.Drawing.Point(8, 8)
-        Me.ImagenProPictureBox.Name = "ImagenProPictureBox"
-        Me.ImagenProPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.ImagenProPictureBox.Size = New System.Drawing.Size(130, 96)
         Label101.AutoSize = True
-        Label101.Location = New System.Drawing.Point(146, 11)
+        Label101.Location = New System.Drawing.Point(8, 11)
         Label101.Text = "Escanea Codigo Barra:"
         'CodigoBarraSalida
-        Me.CodigoBarraSalida.Location = New System.Drawing.Point(297, 8)
+        Me.CodigoBarraSalida.Location = New System.Drawing.Point(167, 8)
         Me.CodigoBarraSalida.Name = "CodigoBarraSalida"
-        Me.CodigoBarraSalida.Size = New System.Drawing.Size(220, 20)
+        Me.CodigoBarraSalida.Size = New System.Drawing.Size(200, 20)
         Label102.AutoSize = True
-        Label102.Location = New System.Drawing.Point(525, 11)
+        Label102.Location = New System.Drawing.Point(375, 11)
         Label102.Text = "Buscar Producto:"
         'CodigoBarraP
-        Me.CodigoBarraP.Location = New System.Drawing.Point(641, 8)
+        Me.CodigoBarraP.Location = New System.Drawing.Point(497, 8)
         Me.CodigoBarraP.Name = "CodigoBarraP"
         Me.CodigoBarraP.Properties.PopupControl = Me.ContainerProductos
-        Me.CodigoBarraP.Size = New System.Drawing.Size(300, 20)
+        Me.CodigoBarraP.Size = New System.Drawing.Size(240, 20)
         Label103.AutoSize = True
-        Label103.Location = New System.Drawing.Point(949, 11)
+        Label103.Location = New System.Drawing.Point(745, 11)
         Label103.Text = "Existencia:"
         'ExistenciaCantidadProductoCotiza
         Me.ExistenciaCantidadProductoCotiza.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "Cantidad", True))
-        Me.ExistenciaCantidadProductoCotiza.Location = New System.Drawing.Point(1030, 8)
+        Me.ExistenciaCantidadProductoCotiza.Location = New System.Drawing.Point(830, 8)
         Me.ExistenciaCantidadProductoCotiza.Name = "ExistenciaCantidadProductoCotiza"
         Me.ExistenciaCantidadProductoCotiza.Properties.ReadOnly = True
         Me.ExistenciaCantidadProductoCotiza.Size = New System.Drawing.Size(70, 20)
         'SimpleButton71
-        Me.SimpleButton71.Location = New System.Drawing.Point(1108, 8)
+        Me.SimpleButton71.Location = New System.Drawing.Point(908, 8)
         Me.SimpleButton71.Name = "SimpleButton71"
         Me.SimpleButton71.Text = "Copiar Imagen"
         Me.SimpleButton71.Size = New System.Drawing.Size(110, 23)
         Label104.AutoSize = True
-        Label104.Location = New System.Drawing.Point(8, 113)
+        Label104.Location = New System.Drawing.Point(8, 40)
         Label104.Text = "ORDEN:"
         'NCotizaCotiza
-        Me.NCotizaCotiza.Location = New System.Drawing.Point(54, 110)
+        Me.NCotizaCotiza.Location = New System.Drawing.Point(66, 37)
         Me.NCotizaCotiza.Name = "NCotizaCotiza"
         Me.NCotizaCotiza.Size = New System.Drawing.Size(90, 20)
         'BtnBuscarCotiza
-        Me.BtnBuscarCotiza.Location = New System.Drawing.Point(152, 110)
+        Me.BtnBuscarCotiza.Location = New System.Drawing.Point(164, 37)
         Me.BtnBuscarCotiza.Name = "BtnBuscarCotiza"
         Me.BtnBuscarCotiza.Text = "Buscar"
         Me.BtnBuscarCotiza.Size = New System.Drawing.Size(60, 23)
         'BtnCrearCotizacion
-        Me.BtnCrearCotizacion.Location = New System.Drawing.Point(220, 110)
+        Me.BtnCrearCotizacion.Location = New System.Drawing.Point(232, 37)
         Me.BtnCrearCotizacion.Name = "BtnCrearCotizacion"
         Me.BtnCrearCotizacion.Text = "CREAR"
         Me.BtnCrearCotizacion.Size = New System.Drawing.Size(100, 23)
         Label105.AutoSize = True
-        Label105.Location = New System.Drawing.Point(328, 113)
+        Label105.Location = New System.Drawing.Point(340, 40)
         Label105.Text = "Fecha:"
         'FechaCotiza
-        Me.FechaCotiza.Location = New System.Drawing.Point(374, 110)
+        Me.FechaCotiza.Location = New System.Drawing.Point(390, 37)
         Me.FechaCotiza.Name = "FechaCotiza"
         Me.FechaCotiza.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.FechaCotiza.Size = New System.Drawing.Size(100, 20)
         Label106.AutoSize = True
-        Label106.Location = New System.Drawing.Point(482, 113)
+        Label106.Location = New System.Drawing.Point(498, 40)
         Label106.Text = "CLIENTE:"
         'ClienteCotiza
         Me.ClienteCotiza.DataSource = Me.ClientesBindingSource
         Me.ClienteCotiza.DisplayMember = "Nombre"
-        Me.ClienteCotiza.Location = New System.Drawing.Point(542, 110)
+        Me.ClienteCotiza.Location = New System.Drawing.Point(574, 37)
         Me.ClienteCotiza.Name = "ClienteCotiza"
         Me.ClienteCotiza.Size = New System.Drawing.Size(220, 21)
         Label107.AutoSize = True
-        Label107.Location = New System.Drawing.Point(770, 113)
+        Label107.Location = New System.Drawing.Point(802, 40)
         Label107.Text = "RTN:"
         'RTNTextEdit1Cliente
-        Me.RTNTextEdit1Cliente.Location = New System.Drawing.Point(802, 110)
+        Me.RTNTextEdit1Cliente.Location = New System.Drawing.Point(842, 37)
         Me.RTNTextEdit1Cliente.Name = "RTNTextEdit1Cliente"
         Me.RTNTextEdit1Cliente.Properties.ReadOnly = True
         Me.RTNTextEdit1Cliente.Size = New System.Drawing.Size(120, 20)
         Label108.AutoSize = True
-        Label108.Location = New System.Drawing.Point(930, 113)
+        Label108.Location = New System.Drawing.Point(970, 40)
         Label108.Text = "Descuento:"
         'DescuentoClienteTextEdit1
-        Me.DescuentoClienteTextEdit1.Location = New System.Drawing.Point(1004, 110)
+        Me.DescuentoClienteTextEdit1.Location = New System.Drawing.Point(1048, 37)
         Me.DescuentoClienteTextEdit1.Name = "DescuentoClienteTextEdit1"
         Me.DescuentoClienteTextEdit1.Properties.ReadOnly = True
-        Me.DescuentoClienteTextEdit1.Size = New System.Drawing.Size(50, 20)
-        'HyperlinkLabelControl1
-        Me.HyperlinkLabelControl1.Location = New System.Drawing.Point(1062, 110)
-        Me.HyperlinkLabelControl1.Name = "HyperlinkLabelControl1"
-        Me.HyperlinkLabelControl1.Text = "Nuevo Cliente"
-        Me.HyperlinkLabelControl1.Size = New System.Drawing.Size(90, 16)
-        'HyperlinkLabelControl2
-        Me.HyperlinkLabelControl2.Location = New System.Drawing.Point(1160, 110)
-        Me.HyperlinkLabelControl2.Name = "HyperlinkLabelControl2"
-        Me.HyperlinkLabelControl2.Text = "Consumidor Final"
-        Me.HyperlinkLabelControl2.Size = New System.Drawing.Size(110, 16)
+        Me.DescuentoClienteTextEdit1.Size = New System.Drawing.Size(60, 20)
         Label109.AutoSize = True
         Label109.Location = New System.Drawing.Point(4, 7)
         Label109.Text = "Nombre:"
         'NombreProductoSalida
         Me.NombreProductoSalida.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "Nombre", True))
-        Me.NombreProductoSalida.Location = New System.Drawing.Point(57, 4)
+        Me.NombreProductoSalida.Location = New System.Drawing.Point(61, 4)
         Me.NombreProductoSalida.Name = "NombreProductoSalida"
         Me.NombreProductoSalida.Properties.ReadOnly = True
-        Me.NombreProductoSalida.Size = New System.Drawing.Size(280, 20)
+        Me.NombreProductoSalida.Size = New System.Drawing.Size(300, 20)
         Label110.AutoSize = True
-        Label110.Location = New System.Drawing.Point(345, 7)
+        Label110.Location = New System.Drawing.Point(369, 7)
         Label110.Text = "Cantidad:"
         'CantidadCotiza
-        Me.CantidadCotiza.Location = New System.Drawing.Point(412, 4)
+        Me.CantidadCotiza.Location = New System.Drawing.Point(440, 4)
         Me.CantidadCotiza.Name = "CantidadCotiza"
         Me.CantidadCotiza.Size = New System.Drawing.Size(60, 20)
         Label111.AutoSize = True
-        Label111.Location = New System.Drawing.Point(480, 7)
+        Label111.Location = New System.Drawing.Point(508, 7)
         Label111.Text = "Precio:"
         'CostoVentaCotiza
-        Me.CostoVentaCotiza.Location = New System.Drawing.Point(533, 4)
+        Me.CostoVentaCotiza.Location = New System.Drawing.Point(565, 4)
         Me.CostoVentaCotiza.Name = "CostoVentaCotiza"
         Me.CostoVentaCotiza.Properties.ReadOnly = True
         Me.CostoVentaCotiza.Size = New System.Drawing.Size(80, 20)
         Label112.AutoSize = True
-        Label112.Location = New System.Drawing.Point(621, 7)
+        Label112.Location = New System.Drawing.Point(653, 7)
         Label112.Text = "Impuesto:"
         'ValorImpuestoCotiza
-        Me.ValorImpuestoCotiza.Location = New System.Drawing.Point(688, 4)
+        Me.ValorImpuestoCotiza.Location = New System.Drawing.Point(724, 4)
         Me.ValorImpuestoCotiza.Name = "ValorImpuestoCotiza"
         Me.ValorImpuestoCotiza.Properties.ReadOnly = True
         Me.ValorImpuestoCotiza.Size = New System.Drawing.Size(70, 20)
         Label113.AutoSize = True
-        Label113.Location = New System.Drawing.Point(766, 7)
-        Label113.Text = "Desc. %:"
-        'DescuentoProducto
-        Me.DescuentoProducto.Location = New System.Drawing.Point(826, 4)
-        Me.DescuentoProducto.Name = "DescuentoProducto"
-        Me.DescuentoProducto.Size = New System.Drawing.Size(50, 20)
-        Label114.AutoSize = True
-        Label114.Location = New System.Drawing.Point(884, 7)
-        Label114.Text = "Descuento:"
+        Label113.Location = New System.Drawing.Point(802, 7)
+        Label113.Text = "Descuento:"
         'ValorDescuentoCotiza
-        Me.ValorDescuentoCotiza.Location = New System.Drawing.Point(958, 4)
+        Me.ValorDescuentoCotiza.Location = New System.Drawing.Point(880, 4)
         Me.ValorDescuentoCotiza.Name = "ValorDescuentoCotiza"
         Me.ValorDescuentoCotiza.Size = New System.Drawing.Size(70, 20)
-        Label115.AutoSize = True
-        Label115.Location = New System.Drawing.Point(1036, 7)
-        Label115.Text = "Total:"
+        Label114.AutoSize = True
+        Label114.Location = New System.Drawing.Point(958, 7)
+        Label114.Text = "Total:"
         'TotalValorProducto
-        Me.TotalValorProducto.Location = New System.Drawing.Point(1082, 4)
+        Me.TotalValorProducto.Location = New System.Drawing.Point(1008, 4)
         Me.TotalValorProducto.Name = "TotalValorProducto"
         Me.TotalValorProducto.Properties.ReadOnly = True
         Me.TotalValorProducto.Size = New System.Drawing.Size(90, 20)
+        Label115.AutoSize = True
+        Label115.Location = New System.Drawing.Point(4, 33)
+        Label115.Text = "Desc. %:"
+        'DescuentoProducto
+        Me.DescuentoProducto.Location = New System.Drawing.Point(68, 30)
+        Me.DescuentoProducto.Name = "DescuentoProducto"
+        Me.DescuentoProducto.Size = New System.Drawing.Size(50, 20)
         'SimpleButton69
-        Me.SimpleButton69.Location = New System.Drawing.Point(1180, 4)
+        Me.SimpleButton69.Location = New System.Drawing.Point(126, 30)
         Me.SimpleButton69.Name = "SimpleButton69"
         Me.SimpleButton69.Text = "Aplicar Descuento"
-        Me.SimpleButton69.Size = New System.Drawing.Size(120, 23)
+        Me.SimpleButton69.Size = New System.Drawing.Size(130, 23)
         'PanelSeleccionVentas
-        Me.PanelSeleccionVentas.Location = New System.Drawing.Point(8, 139)
+        Me.PanelSeleccionVentas.Location = New System.Drawing.Point(8, 66)
         Me.PanelSeleccionVentas.Name = "PanelSeleccionVentas"
-        Me.PanelSeleccionVentas.Size = New System.Drawing.Size(1308, 33)
-        Me.PanelSeleccionVentas.Controls.AddRange(New System.Windows.Forms.Control() {Label109, Me.NombreProductoSalida, Label110, Me.CantidadCotiza, Label111, Me.CostoVentaCotiza, Label112, Me.ValorImpuestoCotiza, Label113, Me.DescuentoProducto, Label114, Me.ValorDescuentoCotiza, Label115, Me.TotalValorProducto, Me.SimpleButton69})
+        Me.PanelSeleccionVentas.Size = New System.Drawing.Size(1106, 59)
+        Me.PanelSeleccionVentas.Controls.AddRange(New System.Windows.Forms.Control() {Label109, Me.NombreProductoSalida, Label110, Me.CantidadCotiza, Label111, Me.CostoVentaCotiza, Label112, Me.ValorImpuestoCotiza, Label113, Me.ValorDescuentoCotiza, Label114, Me.TotalValorProducto, Label115, Me.DescuentoProducto, Me.SimpleButton69})
         'GridControl4
         Me.GridControl4.DataSource = Me.CotizacionBindingSource
         Me.GridControl4.MainView = Me.ListadeSalidas
         Me.GridControl4.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.ListadeSalidas})
-        Me.GridControl4.Location = New System.Drawing.Point(8, 178)
+        Me.GridControl4.Location = New System.Drawing.Point(8, 131)
         Me.GridControl4.Name = "GridControl4"
-        Me.GridControl4.Size = New System.Drawing.Size(900, 300)
+        Me.GridControl4.Size = New System.Drawing.Size(880, 220)
         'BtnAgregarCotiza
         Me.BtnAgregarCotiza.Location = New System.Drawing.Point(4, 4)
         Me.BtnAgregarCotiza.Name = "BtnAgregarCotiza"
         Me.BtnAgregarCotiza.Text = "AGREGAR AL CARRO"
-        Me.BtnAgregarCotiza.Size = New System.Drawing.Size(200, 50)
+        Me.BtnAgregarCotiza.Size = New System.Drawing.Size(200, 44)
         'BtnQuitarCotiza
-        Me.BtnQuitarCotiza.Location = New System.Drawing.Point(4, 60)
+        Me.BtnQuitarCotiza.Location = New System.Drawing.Point(4, 54)
         Me.BtnQuitarCotiza.Name = "BtnQuitarCotiza"
         Me.BtnQuitarCotiza.Text = "QUITAR"
-        Me.BtnQuitarCotiza.Size = New System.Drawing.Size(200, 36)
+        Me.BtnQuitarCotiza.Size = New System.Drawing.Size(200, 30)
         'TipoPagoCot
-        Me.TipoPagoCot.Location = New System.Drawing.Point(4, 102)
+        Me.TipoPagoCot.Location = New System.Drawing.Point(4, 90)
         Me.TipoPagoCot.Name = "TipoPagoCot"
         Me.TipoPagoCot.Size = New System.Drawing.Size(200, 21)
         'EsPagoAlCredito
-        Me.EsPagoAlCredito.Location = New System.Drawing.Point(4, 129)
+        Me.EsPagoAlCredito.Location = New System.Drawing.Point(4, 117)
         Me.EsPagoAlCredito.Name = "EsPagoAlCredito"
         Me.EsPagoAlCredito.Properties.Caption = "De Credito"
         Me.EsPagoAlCredito.Properties.ReadOnly = True
         Me.EsPagoAlCredito.Size = New System.Drawing.Size(100, 20)
         Label116.AutoSize = True
-        Label116.Location = New System.Drawing.Point(112, 132)
+        Label116.Location = New System.Drawing.Point(112, 120)
         Label116.Text = "Credito:"
         'IdCredito
-        Me.IdCredito.Location = New System.Drawing.Point(172, 129)
+        Me.IdCredito.Location = New System.Drawing.Point(176, 117)
         Me.IdCredito.Name = "IdCredito"
         Me.IdCredito.Properties.ReadOnly = True
         Me.IdCredito.Size = New System.Drawing.Size(50, 20)
         'DARSALIDA
-        Me.DARSALIDA.Location = New System.Drawing.Point(4, 155)
+        Me.DARSALIDA.Location = New System.Drawing.Point(4, 143)
         Me.DARSALIDA.Name = "DARSALIDA"
         Me.DARSALIDA.Text = "TERMINAR ORDEN"
-        Me.DARSALIDA.Size = New System.Drawing.Size(200, 46)
+        Me.DARSALIDA.Size = New System.Drawing.Size(200, 40)
         Label117.AutoSize = True
-        Label117.Location = New System.Drawing.Point(4, 210)
+        Label117.Location = New System.Drawing.Point(4, 192)
         Label117.Text = "Costo:"
         'CostoCompraTextEdit
         Me.CostoCompraTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "CostoCompra", True))
-        Me.CostoCompraTextEdit.Location = New System.Drawing.Point(50, 207)
+        Me.CostoCompraTextEdit.Location = New System.Drawing.Point(54, 189)
         Me.CostoCompraTextEdit.Name = "CostoCompraTextEdit"
         Me.CostoCompraTextEdit.Properties.ReadOnly = True
         Me.CostoCompraTextEdit.Size = New System.Drawing.Size(90, 20)
         'PanelAgregarQuitar
-        Me.PanelAgregarQuitar.Location = New System.Drawing.Point(916, 178)
+        Me.PanelAgregarQuitar.Location = New System.Drawing.Point(896, 131)
         Me.PanelAgregarQuitar.Name = "PanelAgregarQuitar"
-        Me.PanelAgregarQuitar.Size = New System.Drawing.Size(230, 233)
+        Me.PanelAgregarQuitar.Size = New System.Drawing.Size(234, 215)
         Me.PanelAgregarQuitar.Controls.AddRange(New System.Windows.Forms.Control() {Me.BtnAgregarCotiza, Me.BtnQuitarCotiza, Me.TipoPagoCot, Me.EsPagoAlCredito, Label116, Me.IdCredito, Me.DARSALIDA, Label117, Me.CostoCompraTextEdit})
         Label118.AutoSize = True
-        Label118.Location = New System.Drawing.Point(8, 487)
+        Label118.Location = New System.Drawing.Point(8, 360)
         Label118.Text = "Observaciones:"
         'ObservacionesCot
-        Me.ObservacionesCot.Location = New System.Drawing.Point(110, 484)
+        Me.ObservacionesCot.Location = New System.Drawing.Point(114, 357)
         Me.ObservacionesCot.Name = "ObservacionesCot"
         Me.ObservacionesCot.Size = New System.Drawing.Size(560, 40)
         Label119.AutoSize = True
         Label119.Location = New System.Drawing.Point(4, 7)
         Label119.Text = "TOTAL:"
         'TotalCotizacion
-        Me.TotalCotizacion.Location = New System.Drawing.Point(50, 4)
+        Me.TotalCotizacion.Location = New System.Drawing.Point(62, 4)
         Me.TotalCotizacion.Name = "TotalCotizacion"
         Me.TotalCotizacion.Properties.ReadOnly = True
         Me.TotalCotizacion.Size = New System.Drawing.Size(140, 20)
@@ -1828,110 +1813,125 @@ Partial Class MenuPrincipal
         Label120.Location = New System.Drawing.Point(4, 33)
         Label120.Text = "Impuesto:"
         'TotImpuesto
-        Me.TotImpuesto.Location = New System.Drawing.Point(71, 30)
+        Me.TotImpuesto.Location = New System.Drawing.Point(75, 30)
         Me.TotImpuesto.Name = "TotImpuesto"
         Me.TotImpuesto.Properties.ReadOnly = True
         Me.TotImpuesto.Size = New System.Drawing.Size(140, 20)
         'Panel2
-        Me.Panel2.Location = New System.Drawing.Point(678, 484)
+        Me.Panel2.Location = New System.Drawing.Point(682, 357)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(219, 56)
+        Me.Panel2.Size = New System.Drawing.Size(223, 56)
         Me.Panel2.Controls.AddRange(New System.Windows.Forms.Control() {Label119, Me.TotalCotizacion, Label120, Me.TotImpuesto})
         'ValorLetras
-        Me.ValorLetras.Location = New System.Drawing.Point(8, 546)
+        Me.ValorLetras.Location = New System.Drawing.Point(8, 419)
         Me.ValorLetras.Name = "ValorLetras"
         Me.ValorLetras.ReadOnly = True
-        Me.ValorLetras.Size = New System.Drawing.Size(900, 20)
+        Me.ValorLetras.Size = New System.Drawing.Size(880, 20)
         Label121.AutoSize = True
-        Label121.Location = New System.Drawing.Point(8, 575)
+        Label121.Location = New System.Drawing.Point(8, 448)
         Label121.Text = "Codigo:"
         'CodigoBarraComboBox
         Me.CodigoBarraComboBox.DataSource = Me.BDProductosBindingSource
         Me.CodigoBarraComboBox.DisplayMember = "CodigoBarra"
-        Me.CodigoBarraComboBox.Location = New System.Drawing.Point(61, 572)
+        Me.CodigoBarraComboBox.Location = New System.Drawing.Point(65, 445)
         Me.CodigoBarraComboBox.Name = "CodigoBarraComboBox"
         Me.CodigoBarraComboBox.Enabled = False
         Me.CodigoBarraComboBox.Size = New System.Drawing.Size(150, 21)
         Label122.AutoSize = True
-        Label122.Location = New System.Drawing.Point(219, 575)
+        Label122.Location = New System.Drawing.Point(223, 448)
         Label122.Text = "Categoria:"
         'CategoriaProSelecc
         Me.CategoriaProSelecc.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BDProductosBindingSource, "Categoria", True))
         Me.CategoriaProSelecc.DataSource = Me.CategoriasProBindingSource
         Me.CategoriaProSelecc.DisplayMember = "CategoriaProducto"
-        Me.CategoriaProSelecc.Location = New System.Drawing.Point(293, 572)
+        Me.CategoriaProSelecc.Location = New System.Drawing.Point(301, 445)
         Me.CategoriaProSelecc.Name = "CategoriaProSelecc"
         Me.CategoriaProSelecc.Enabled = False
         Me.CategoriaProSelecc.Size = New System.Drawing.Size(150, 21)
         Label123.AutoSize = True
-        Label123.Location = New System.Drawing.Point(451, 575)
+        Label123.Location = New System.Drawing.Point(459, 448)
         Label123.Text = "Impuesto:"
         'ImpuestoProducto
         Me.ImpuestoProducto.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "Impuesto", True))
-        Me.ImpuestoProducto.Location = New System.Drawing.Point(518, 572)
+        Me.ImpuestoProducto.Location = New System.Drawing.Point(530, 445)
         Me.ImpuestoProducto.Name = "ImpuestoProducto"
         Me.ImpuestoProducto.Properties.ReadOnly = True
         Me.ImpuestoProducto.Size = New System.Drawing.Size(50, 20)
         'QuitarImpuesto
-        Me.QuitarImpuesto.Location = New System.Drawing.Point(576, 572)
+        Me.QuitarImpuesto.Location = New System.Drawing.Point(588, 445)
         Me.QuitarImpuesto.Name = "QuitarImpuesto"
         Me.QuitarImpuesto.Text = "Quitar Impuesto"
-        Me.QuitarImpuesto.Size = New System.Drawing.Size(110, 20)
+        Me.QuitarImpuesto.Size = New System.Drawing.Size(130, 20)
         Label124.AutoSize = True
-        Label124.Location = New System.Drawing.Point(694, 575)
+        Label124.Location = New System.Drawing.Point(726, 448)
         Label124.Text = "Foto:"
         'FotoTextEdit4
         Me.FotoTextEdit4.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "Foto", True))
-        Me.FotoTextEdit4.Location = New System.Drawing.Point(733, 572)
+        Me.FotoTextEdit4.Location = New System.Drawing.Point(769, 445)
         Me.FotoTextEdit4.Name = "FotoTextEdit4"
         Me.FotoTextEdit4.Properties.ReadOnly = True
-        Me.FotoTextEdit4.Size = New System.Drawing.Size(160, 20)
+        Me.FotoTextEdit4.Size = New System.Drawing.Size(200, 20)
         'GridControl6
         Me.GridControl6.DataSource = Me.ClientesBindingSource
         Me.GridControl6.MainView = Me.GridView9
         Me.GridControl6.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView9})
-        Me.GridControl6.Location = New System.Drawing.Point(8, 599)
+        Me.GridControl6.Location = New System.Drawing.Point(8, 472)
         Me.GridControl6.Name = "GridControl6"
-        Me.GridControl6.Size = New System.Drawing.Size(420, 140)
+        Me.GridControl6.Size = New System.Drawing.Size(420, 96)
         'SimpleButton26
-        Me.SimpleButton26.Location = New System.Drawing.Point(436, 599)
+        Me.SimpleButton26.Location = New System.Drawing.Point(436, 472)
         Me.SimpleButton26.Name = "SimpleButton26"
         Me.SimpleButton26.Text = "Asignar Cliente"
         Me.SimpleButton26.Size = New System.Drawing.Size(120, 23)
+        'HyperlinkLabelControl1
+        Me.HyperlinkLabelControl1.Location = New System.Drawing.Point(564, 472)
+        Me.HyperlinkLabelControl1.Name = "HyperlinkLabelControl1"
+        Me.HyperlinkLabelControl1.Text = "Nuevo Cliente"
+        Me.HyperlinkLabelControl1.Size = New System.Drawing.Size(90, 16)
+        'HyperlinkLabelControl2
+        Me.HyperlinkLabelControl2.Location = New System.Drawing.Point(662, 472)
+        Me.HyperlinkLabelControl2.Name = "HyperlinkLabelControl2"
+        Me.HyperlinkLabelControl2.Text = "Consumidor Final"
+        Me.HyperlinkLabelControl2.Size = New System.Drawing.Size(110, 16)
+        'ImagenProPictureBox
+        Me.ImagenProPictureBox.Location = New System.Drawing.Point(780, 472)
+        Me.ImagenProPictureBox.Name = "ImagenProPictureBox"
+        Me.ImagenProPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.ImagenProPictureBox.Size = New System.Drawing.Size(130, 96)
         Label125.AutoSize = True
-        Label125.Location = New System.Drawing.Point(564, 602)
+        Label125.Location = New System.Drawing.Point(8, 577)
         Label125.Text = "Direccion:"
         'DireccionTextEdit1
         Me.DireccionTextEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Direccion", True))
-        Me.DireccionTextEdit1.Location = New System.Drawing.Point(638, 599)
+        Me.DireccionTextEdit1.Location = New System.Drawing.Point(86, 574)
         Me.DireccionTextEdit1.Name = "DireccionTextEdit1"
-        Me.DireccionTextEdit1.Size = New System.Drawing.Size(160, 20)
+        Me.DireccionTextEdit1.Size = New System.Drawing.Size(220, 20)
         Label126.AutoSize = True
-        Label126.Location = New System.Drawing.Point(806, 602)
+        Label126.Location = New System.Drawing.Point(314, 577)
         Label126.Text = "Telefono:"
         'TelefonoTextEdit
         Me.TelefonoTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Telefono", True))
-        Me.TelefonoTextEdit.Location = New System.Drawing.Point(873, 599)
+        Me.TelefonoTextEdit.Location = New System.Drawing.Point(385, 574)
         Me.TelefonoTextEdit.Name = "TelefonoTextEdit"
         Me.TelefonoTextEdit.Size = New System.Drawing.Size(100, 20)
         Label127.AutoSize = True
-        Label127.Location = New System.Drawing.Point(981, 602)
+        Label127.Location = New System.Drawing.Point(493, 577)
         Label127.Text = "RTN:"
         'RTNTextEdit
         Me.RTNTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "RTN", True))
-        Me.RTNTextEdit.Location = New System.Drawing.Point(1013, 599)
+        Me.RTNTextEdit.Location = New System.Drawing.Point(533, 574)
         Me.RTNTextEdit.Name = "RTNTextEdit"
         Me.RTNTextEdit.Size = New System.Drawing.Size(110, 20)
         Label128.AutoSize = True
-        Label128.Location = New System.Drawing.Point(1131, 602)
+        Label128.Location = New System.Drawing.Point(651, 577)
         Label128.Text = "Correo:"
         'CorreoTextEdit
         Me.CorreoTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Correo", True))
-        Me.CorreoTextEdit.Location = New System.Drawing.Point(1184, 599)
+        Me.CorreoTextEdit.Location = New System.Drawing.Point(708, 574)
         Me.CorreoTextEdit.Name = "CorreoTextEdit"
-        Me.CorreoTextEdit.Size = New System.Drawing.Size(150, 20)
+        Me.CorreoTextEdit.Size = New System.Drawing.Size(160, 20)
         'SimpleButton16
-        Me.SimpleButton16.Location = New System.Drawing.Point(1342, 599)
+        Me.SimpleButton16.Location = New System.Drawing.Point(876, 574)
         Me.SimpleButton16.Name = "SimpleButton16"
         Me.SimpleButton16.Text = "Guardar Contacto"
         Me.SimpleButton16.Size = New System.Drawing.Size(120, 23)
@@ -1939,14 +1939,14 @@ Partial Class MenuPrincipal
         Label129.Location = New System.Drawing.Point(4, 27)
         Label129.Text = "Tipo de Pago:"
         'TPagoFinal
-        Me.TPagoFinal.Location = New System.Drawing.Point(99, 24)
+        Me.TPagoFinal.Location = New System.Drawing.Point(105, 24)
         Me.TPagoFinal.Name = "TPagoFinal"
         Me.TPagoFinal.Size = New System.Drawing.Size(200, 21)
         Label130.AutoSize = True
         Label130.Location = New System.Drawing.Point(4, 54)
         Label130.Text = "Total:"
         'GranTotal
-        Me.GranTotal.Location = New System.Drawing.Point(50, 51)
+        Me.GranTotal.Location = New System.Drawing.Point(54, 51)
         Me.GranTotal.Name = "GranTotal"
         Me.GranTotal.Properties.ReadOnly = True
         Me.GranTotal.Size = New System.Drawing.Size(150, 20)
@@ -1954,7 +1954,7 @@ Partial Class MenuPrincipal
         Label131.Location = New System.Drawing.Point(4, 80)
         Label131.Text = "Efectivo:"
         'EfectivoPaga
-        Me.EfectivoPaga.Location = New System.Drawing.Point(71, 77)
+        Me.EfectivoPaga.Location = New System.Drawing.Point(75, 77)
         Me.EfectivoPaga.Name = "EfectivoPaga"
         Me.EfectivoPaga.Enabled = False
         Me.EfectivoPaga.Size = New System.Drawing.Size(150, 20)
@@ -1962,7 +1962,7 @@ Partial Class MenuPrincipal
         Label132.Location = New System.Drawing.Point(4, 106)
         Label132.Text = "Cambio:"
         'Cambio
-        Me.Cambio.Location = New System.Drawing.Point(57, 103)
+        Me.Cambio.Location = New System.Drawing.Point(61, 103)
         Me.Cambio.Name = "Cambio"
         Me.Cambio.Properties.ReadOnly = True
         Me.Cambio.Size = New System.Drawing.Size(150, 20)
@@ -1987,17 +1987,17 @@ Partial Class MenuPrincipal
         Me.CheckBox1.Location = New System.Drawing.Point(4, 175)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Text = "Otro Cliente"
-        Me.CheckBox1.Size = New System.Drawing.Size(110, 20)
+        Me.CheckBox1.Size = New System.Drawing.Size(114, 20)
         Label133.AutoSize = True
-        Label133.Location = New System.Drawing.Point(122, 178)
+        Label133.Location = New System.Drawing.Point(126, 178)
         Label133.Text = "Cliente:"
         'ClienteSeleccionado
-        Me.ClienteSeleccionado.Location = New System.Drawing.Point(182, 175)
+        Me.ClienteSeleccionado.Location = New System.Drawing.Point(190, 175)
         Me.ClienteSeleccionado.Name = "ClienteSeleccionado"
         Me.ClienteSeleccionado.Enabled = False
         Me.ClienteSeleccionado.Size = New System.Drawing.Size(160, 20)
         'SimpleButton34
-        Me.SimpleButton34.Location = New System.Drawing.Point(350, 175)
+        Me.SimpleButton34.Location = New System.Drawing.Point(358, 175)
         Me.SimpleButton34.Name = "SimpleButton34"
         Me.SimpleButton34.Text = "Cambiar Cliente"
         Me.SimpleButton34.Enabled = False
@@ -2007,38 +2007,38 @@ Partial Class MenuPrincipal
         Me.VTerminarVenta.Name = "VTerminarVenta"
         Me.VTerminarVenta.Text = "TERMINAR VENTA"
         Me.VTerminarVenta.Visible = False
-        Me.VTerminarVenta.Size = New System.Drawing.Size(468, 204)
+        Me.VTerminarVenta.Size = New System.Drawing.Size(476, 204)
         Me.VTerminarVenta.Controls.AddRange(New System.Windows.Forms.Control() {Label129, Me.TPagoFinal, Label130, Me.GranTotal, Label131, Me.EfectivoPaga, Label132, Me.Cambio, Me.TerminarVenta, Me.BntReciboVentas, Me.BntCancelarVentas, Me.CheckBox1, Label133, Me.ClienteSeleccionado, Me.SimpleButton34})
         Label134.AutoSize = True
         Label134.Location = New System.Drawing.Point(4, 7)
         Label134.Text = "Categoria:"
         'ComboBoxCategorias
         Me.ComboBoxCategorias.Properties.Items.AddRange(New Object() {"Ver Todos"})
-        Me.ComboBoxCategorias.Location = New System.Drawing.Point(78, 4)
+        Me.ComboBoxCategorias.Location = New System.Drawing.Point(82, 4)
         Me.ComboBoxCategorias.Name = "ComboBoxCategorias"
         Me.ComboBoxCategorias.Size = New System.Drawing.Size(160, 20)
         'SimpleButton56
-        Me.SimpleButton56.Location = New System.Drawing.Point(246, 4)
+        Me.SimpleButton56.Location = New System.Drawing.Point(250, 4)
         Me.SimpleButton56.Name = "SimpleButton56"
         Me.SimpleButton56.Text = "Filtrar Categoria"
         Me.SimpleButton56.Size = New System.Drawing.Size(100, 23)
         'SimpleButton76
-        Me.SimpleButton76.Location = New System.Drawing.Point(354, 4)
+        Me.SimpleButton76.Location = New System.Drawing.Point(358, 4)
         Me.SimpleButton76.Name = "SimpleButton76"
         Me.SimpleButton76.Text = "Ver Todos"
         Me.SimpleButton76.Size = New System.Drawing.Size(100, 23)
         'EditableEnVentaCheckEdit
         Me.EditableEnVentaCheckEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CategoriasProBindingSource, "EditableEnVenta", True))
-        Me.EditableEnVentaCheckEdit.Location = New System.Drawing.Point(462, 4)
+        Me.EditableEnVentaCheckEdit.Location = New System.Drawing.Point(466, 4)
         Me.EditableEnVentaCheckEdit.Name = "EditableEnVentaCheckEdit"
         Me.EditableEnVentaCheckEdit.Properties.Caption = "Editable en Venta"
         Me.EditableEnVentaCheckEdit.Size = New System.Drawing.Size(130, 20)
         Label135.AutoSize = True
-        Label135.Location = New System.Drawing.Point(600, 7)
+        Label135.Location = New System.Drawing.Point(604, 7)
         Label135.Text = "Costo Venta:"
         'CostoVentaTextEdit1
         Me.CostoVentaTextEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "CostoVenta", True))
-        Me.CostoVentaTextEdit1.Location = New System.Drawing.Point(688, 4)
+        Me.CostoVentaTextEdit1.Location = New System.Drawing.Point(698, 4)
         Me.CostoVentaTextEdit1.Name = "CostoVentaTextEdit1"
         Me.CostoVentaTextEdit1.Size = New System.Drawing.Size(90, 20)
         'ProductosBuscar
@@ -2052,50 +2052,51 @@ Partial Class MenuPrincipal
         Label136.Location = New System.Drawing.Point(4, 282)
         Label136.Text = "Cantidad:"
         'CantidadSpinEdit
-        Me.CantidadSpinEdit.Location = New System.Drawing.Point(71, 279)
+        Me.CantidadSpinEdit.Location = New System.Drawing.Point(75, 279)
         Me.CantidadSpinEdit.Name = "CantidadSpinEdit"
         Me.CantidadSpinEdit.Size = New System.Drawing.Size(70, 20)
         'SimpleButton8
-        Me.SimpleButton8.Location = New System.Drawing.Point(149, 279)
+        Me.SimpleButton8.Location = New System.Drawing.Point(153, 279)
         Me.SimpleButton8.Name = "SimpleButton8"
         Me.SimpleButton8.Text = "Agregar a la Orden"
         Me.SimpleButton8.Size = New System.Drawing.Size(140, 23)
         'ContainerProductos
         Me.ContainerProductos.Location = New System.Drawing.Point(150, 50)
         Me.ContainerProductos.Name = "ContainerProductos"
-        Me.ContainerProductos.Size = New System.Drawing.Size(786, 308)
+        Me.ContainerProductos.Visible = False
+        Me.ContainerProductos.Size = New System.Drawing.Size(796, 308)
         Me.ContainerProductos.Controls.AddRange(New System.Windows.Forms.Control() {Label134, Me.ComboBoxCategorias, Me.SimpleButton56, Me.SimpleButton76, Me.EditableEnVentaCheckEdit, Label135, Me.CostoVentaTextEdit1, Me.ProductosBuscar, Label136, Me.CantidadSpinEdit, Me.SimpleButton8})
         Label137.AutoSize = True
         Label137.Location = New System.Drawing.Point(8, 11)
         Label137.Text = "Id:"
         'IdProductos
         Me.IdProductos.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "Id", True))
-        Me.IdProductos.Location = New System.Drawing.Point(33, 8)
+        Me.IdProductos.Location = New System.Drawing.Point(37, 8)
         Me.IdProductos.Name = "IdProductos"
         Me.IdProductos.Properties.ReadOnly = True
         Me.IdProductos.Size = New System.Drawing.Size(60, 20)
         Label138.AutoSize = True
-        Label138.Location = New System.Drawing.Point(101, 11)
+        Label138.Location = New System.Drawing.Point(105, 11)
         Label138.Text = "Codigo Barra:"
         'CodigoBarraProductos
         Me.CodigoBarraProductos.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "CodigoBarra", True))
-        Me.CodigoBarraProductos.Location = New System.Drawing.Point(196, 8)
+        Me.CodigoBarraProductos.Location = New System.Drawing.Point(206, 8)
         Me.CodigoBarraProductos.Name = "CodigoBarraProductos"
         Me.CodigoBarraProductos.Size = New System.Drawing.Size(150, 20)
         Label139.AutoSize = True
-        Label139.Location = New System.Drawing.Point(354, 11)
+        Label139.Location = New System.Drawing.Point(364, 11)
         Label139.Text = "Nombre:"
         'NombreProductos
         Me.NombreProductos.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "Nombre", True))
-        Me.NombreProductos.Location = New System.Drawing.Point(407, 8)
+        Me.NombreProductos.Location = New System.Drawing.Point(421, 8)
         Me.NombreProductos.Name = "NombreProductos"
         Me.NombreProductos.Size = New System.Drawing.Size(260, 20)
         Label140.AutoSize = True
-        Label140.Location = New System.Drawing.Point(675, 11)
+        Label140.Location = New System.Drawing.Point(689, 11)
         Label140.Text = "Descripcion:"
         'DescripcionProductos
         Me.DescripcionProductos.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "Descripcion", True))
-        Me.DescripcionProductos.Location = New System.Drawing.Point(763, 8)
+        Me.DescripcionProductos.Location = New System.Drawing.Point(781, 8)
         Me.DescripcionProductos.Name = "DescripcionProductos"
         Me.DescripcionProductos.Size = New System.Drawing.Size(260, 20)
         Label141.AutoSize = True
@@ -2103,45 +2104,45 @@ Partial Class MenuPrincipal
         Label141.Text = "Marca:"
         'MarcaProductos
         Me.MarcaProductos.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "Marca", True))
-        Me.MarcaProductos.Location = New System.Drawing.Point(54, 34)
+        Me.MarcaProductos.Location = New System.Drawing.Point(58, 34)
         Me.MarcaProductos.Name = "MarcaProductos"
         Me.MarcaProductos.Size = New System.Drawing.Size(140, 20)
         Label142.AutoSize = True
-        Label142.Location = New System.Drawing.Point(202, 37)
+        Label142.Location = New System.Drawing.Point(206, 37)
         Label142.Text = "Proveedor:"
         'ProveedorProductos
         Me.ProveedorProductos.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BDProductosBindingSource, "Proveedor", True))
         Me.ProveedorProductos.DataSource = Me.ProveedoresBindingSource
         Me.ProveedorProductos.DisplayMember = "Nombre"
-        Me.ProveedorProductos.Location = New System.Drawing.Point(276, 34)
+        Me.ProveedorProductos.Location = New System.Drawing.Point(284, 34)
         Me.ProveedorProductos.Name = "ProveedorProductos"
         Me.ProveedorProductos.Size = New System.Drawing.Size(180, 21)
         Label143.AutoSize = True
-        Label143.Location = New System.Drawing.Point(464, 37)
+        Label143.Location = New System.Drawing.Point(472, 37)
         Label143.Text = "Categoria:"
         'CategoriaTextEdit1
         Me.CategoriaTextEdit1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BDProductosBindingSource, "Categoria", True))
         Me.CategoriaTextEdit1.DataSource = Me.CategoriasProBindingSource
         Me.CategoriaTextEdit1.DisplayMember = "CategoriaProducto"
-        Me.CategoriaTextEdit1.Location = New System.Drawing.Point(538, 34)
+        Me.CategoriaTextEdit1.Location = New System.Drawing.Point(550, 34)
         Me.CategoriaTextEdit1.Name = "CategoriaTextEdit1"
         Me.CategoriaTextEdit1.Size = New System.Drawing.Size(160, 21)
         Label144.AutoSize = True
-        Label144.Location = New System.Drawing.Point(706, 37)
+        Label144.Location = New System.Drawing.Point(718, 37)
         Label144.Text = "Medida:"
         'MedidaComboBox
         Me.MedidaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BDProductosBindingSource, "Medida", True))
         Me.MedidaComboBox.DataSource = Me.UnidadesMedidasBindingSource
         Me.MedidaComboBox.DisplayMember = "UnidadMedida"
-        Me.MedidaComboBox.Location = New System.Drawing.Point(759, 34)
+        Me.MedidaComboBox.Location = New System.Drawing.Point(775, 34)
         Me.MedidaComboBox.Name = "MedidaComboBox"
         Me.MedidaComboBox.Size = New System.Drawing.Size(100, 21)
         Label145.AutoSize = True
-        Label145.Location = New System.Drawing.Point(867, 37)
+        Label145.Location = New System.Drawing.Point(883, 37)
         Label145.Text = "Cantidad Caja:"
         'CantidadCajaSpinEdit
         Me.CantidadCajaSpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "CantidadCaja", True))
-        Me.CantidadCajaSpinEdit.Location = New System.Drawing.Point(969, 34)
+        Me.CantidadCajaSpinEdit.Location = New System.Drawing.Point(991, 34)
         Me.CantidadCajaSpinEdit.Name = "CantidadCajaSpinEdit"
         Me.CantidadCajaSpinEdit.Size = New System.Drawing.Size(60, 20)
         Label146.AutoSize = True
@@ -2149,46 +2150,46 @@ Partial Class MenuPrincipal
         Label146.Text = "Costo Compra:"
         'CostoCompraProductos
         Me.CostoCompraProductos.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "CostoCompra", True))
-        Me.CostoCompraProductos.Location = New System.Drawing.Point(103, 61)
+        Me.CostoCompraProductos.Location = New System.Drawing.Point(109, 61)
         Me.CostoCompraProductos.Name = "CostoCompraProductos"
         Me.CostoCompraProductos.Size = New System.Drawing.Size(90, 20)
         Label147.AutoSize = True
-        Label147.Location = New System.Drawing.Point(201, 64)
+        Label147.Location = New System.Drawing.Point(207, 64)
         Label147.Text = "Porcentaje Gana:"
         'PorcentajeGanaTextEdit
         Me.PorcentajeGanaTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "PorcentajeGana", True))
-        Me.PorcentajeGanaTextEdit.Location = New System.Drawing.Point(317, 61)
+        Me.PorcentajeGanaTextEdit.Location = New System.Drawing.Point(329, 61)
         Me.PorcentajeGanaTextEdit.Name = "PorcentajeGanaTextEdit"
         Me.PorcentajeGanaTextEdit.Size = New System.Drawing.Size(60, 20)
         'SimpleButton29
-        Me.SimpleButton29.Location = New System.Drawing.Point(385, 61)
+        Me.SimpleButton29.Location = New System.Drawing.Point(397, 61)
         Me.SimpleButton29.Name = "SimpleButton29"
         Me.SimpleButton29.Text = "Calcular Precio Venta"
         Me.SimpleButton29.Size = New System.Drawing.Size(140, 23)
         Label148.AutoSize = True
-        Label148.Location = New System.Drawing.Point(533, 64)
+        Label148.Location = New System.Drawing.Point(545, 64)
         Label148.Text = "Costo Venta:"
         'CostoVentaProductos
         Me.CostoVentaProductos.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "CostoVenta", True))
-        Me.CostoVentaProductos.Location = New System.Drawing.Point(621, 61)
+        Me.CostoVentaProductos.Location = New System.Drawing.Point(639, 61)
         Me.CostoVentaProductos.Name = "CostoVentaProductos"
         Me.CostoVentaProductos.Size = New System.Drawing.Size(90, 20)
         Label149.AutoSize = True
-        Label149.Location = New System.Drawing.Point(719, 64)
+        Label149.Location = New System.Drawing.Point(737, 64)
         Label149.Text = "Valor Ganancia:"
         'ValorGananciaTextEdit
         Me.ValorGananciaTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "ValorGanancia", True))
-        Me.ValorGananciaTextEdit.Location = New System.Drawing.Point(828, 61)
+        Me.ValorGananciaTextEdit.Location = New System.Drawing.Point(852, 61)
         Me.ValorGananciaTextEdit.Name = "ValorGananciaTextEdit"
         Me.ValorGananciaTextEdit.Size = New System.Drawing.Size(80, 20)
         Label150.AutoSize = True
-        Label150.Location = New System.Drawing.Point(916, 64)
+        Label150.Location = New System.Drawing.Point(940, 64)
         Label150.Text = "Impuesto:"
         'ImpuestoProductos
         Me.ImpuestoProductos.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BDProductosBindingSource, "Impuesto", True))
         Me.ImpuestoProductos.DataSource = Me.ImpuestosBindingSource
         Me.ImpuestoProductos.DisplayMember = "ValorImpuesto"
-        Me.ImpuestoProductos.Location = New System.Drawing.Point(983, 61)
+        Me.ImpuestoProductos.Location = New System.Drawing.Point(1011, 61)
         Me.ImpuestoProductos.Name = "ImpuestoProductos"
         Me.ImpuestoProductos.Size = New System.Drawing.Size(70, 21)
         Label151.AutoSize = True
@@ -2196,41 +2197,41 @@ Partial Class MenuPrincipal
         Label151.Text = "Cantidad:"
         'CantidadProductos
         Me.CantidadProductos.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "Cantidad", True))
-        Me.CantidadProductos.Location = New System.Drawing.Point(75, 90)
+        Me.CantidadProductos.Location = New System.Drawing.Point(79, 90)
         Me.CantidadProductos.Name = "CantidadProductos"
         Me.CantidadProductos.Size = New System.Drawing.Size(70, 20)
         Label152.AutoSize = True
-        Label152.Location = New System.Drawing.Point(153, 93)
+        Label152.Location = New System.Drawing.Point(157, 93)
         Label152.Text = "Lugar Pro:"
         'LugarProTextEdit
         Me.LugarProTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BDProductosBindingSource, "LugarPro", True))
         Me.LugarProTextEdit.DataSource = Me.LugaresAlmacenBindingSource
         Me.LugarProTextEdit.DisplayMember = "LugarPosicion"
-        Me.LugarProTextEdit.Location = New System.Drawing.Point(227, 90)
+        Me.LugarProTextEdit.Location = New System.Drawing.Point(237, 90)
         Me.LugarProTextEdit.Name = "LugarProTextEdit"
         Me.LugarProTextEdit.Size = New System.Drawing.Size(120, 21)
         Label153.AutoSize = True
-        Label153.Location = New System.Drawing.Point(355, 93)
+        Label153.Location = New System.Drawing.Point(365, 93)
         Label153.Text = "Fecha Ingreso:"
         'FechaIngresoDateEdit
         Me.FechaIngresoDateEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "FechaIngreso", True))
-        Me.FechaIngresoDateEdit.Location = New System.Drawing.Point(457, 90)
+        Me.FechaIngresoDateEdit.Location = New System.Drawing.Point(473, 90)
         Me.FechaIngresoDateEdit.Name = "FechaIngresoDateEdit"
         Me.FechaIngresoDateEdit.Size = New System.Drawing.Size(100, 20)
         Label154.AutoSize = True
-        Label154.Location = New System.Drawing.Point(565, 93)
+        Label154.Location = New System.Drawing.Point(581, 93)
         Label154.Text = "Fecha Vence:"
         'FechaVenceDateEdit
         Me.FechaVenceDateEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "FechaVence", True))
-        Me.FechaVenceDateEdit.Location = New System.Drawing.Point(653, 90)
+        Me.FechaVenceDateEdit.Location = New System.Drawing.Point(675, 90)
         Me.FechaVenceDateEdit.Name = "FechaVenceDateEdit"
         Me.FechaVenceDateEdit.Size = New System.Drawing.Size(100, 20)
         Label155.AutoSize = True
-        Label155.Location = New System.Drawing.Point(761, 93)
+        Label155.Location = New System.Drawing.Point(783, 93)
         Label155.Text = "Foto:"
         'FotoProductos
         Me.FotoProductos.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "Foto", True))
-        Me.FotoProductos.Location = New System.Drawing.Point(800, 90)
+        Me.FotoProductos.Location = New System.Drawing.Point(826, 90)
         Me.FotoProductos.Name = "FotoProductos"
         Me.FotoProductos.Size = New System.Drawing.Size(200, 20)
         'ValorCalculadoCheckEdit1
@@ -2262,28 +2263,28 @@ Partial Class MenuPrincipal
         Label156.Text = "Costo Compra:"
         'CostoCompraSpinEdit
         Me.CostoCompraSpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "CostoCompra", True))
-        Me.CostoCompraSpinEdit.Location = New System.Drawing.Point(103, 8)
+        Me.CostoCompraSpinEdit.Location = New System.Drawing.Point(109, 8)
         Me.CostoCompraSpinEdit.Name = "CostoCompraSpinEdit"
         Me.CostoCompraSpinEdit.Size = New System.Drawing.Size(90, 20)
         Label157.AutoSize = True
-        Label157.Location = New System.Drawing.Point(201, 11)
+        Label157.Location = New System.Drawing.Point(207, 11)
         Label157.Text = "Porcentaje Gana:"
         'PorcentajeGanaTextEdit1
         Me.PorcentajeGanaTextEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "PorcentajeGana", True))
-        Me.PorcentajeGanaTextEdit1.Location = New System.Drawing.Point(317, 8)
+        Me.PorcentajeGanaTextEdit1.Location = New System.Drawing.Point(329, 8)
         Me.PorcentajeGanaTextEdit1.Name = "PorcentajeGanaTextEdit1"
         Me.PorcentajeGanaTextEdit1.Size = New System.Drawing.Size(60, 20)
         'SimpleButton42
-        Me.SimpleButton42.Location = New System.Drawing.Point(385, 8)
+        Me.SimpleButton42.Location = New System.Drawing.Point(397, 8)
         Me.SimpleButton42.Name = "SimpleButton42"
         Me.SimpleButton42.Text = "Calcular Precio Venta"
         Me.SimpleButton42.Size = New System.Drawing.Size(140, 23)
         Label158.AutoSize = True
-        Label158.Location = New System.Drawing.Point(533, 11)
+        Label158.Location = New System.Drawing.Point(545, 11)
         Label158.Text = "Costo Venta:"
         'CostoVentaSpinEdit
         Me.CostoVentaSpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BDProductosBindingSource, "CostoVenta", True))
-        Me.CostoVentaSpinEdit.Location = New System.Drawing.Point(621, 8)
+        Me.CostoVentaSpinEdit.Location = New System.Drawing.Point(639, 8)
         Me.CostoVentaSpinEdit.Name = "CostoVentaSpinEdit"
         Me.CostoVentaSpinEdit.Size = New System.Drawing.Size(90, 20)
         'SimpleButton41
@@ -2300,11 +2301,11 @@ Partial Class MenuPrincipal
         Label159.Location = New System.Drawing.Point(284, 40)
         Label159.Text = "Minimo:"
         'MinimoSpinEdit
-        Me.MinimoSpinEdit.Location = New System.Drawing.Point(337, 37)
+        Me.MinimoSpinEdit.Location = New System.Drawing.Point(341, 37)
         Me.MinimoSpinEdit.Name = "MinimoSpinEdit"
         Me.MinimoSpinEdit.Size = New System.Drawing.Size(60, 20)
         'SimpleButton5
-        Me.SimpleButton5.Location = New System.Drawing.Point(405, 37)
+        Me.SimpleButton5.Location = New System.Drawing.Point(409, 37)
         Me.SimpleButton5.Name = "SimpleButton5"
         Me.SimpleButton5.Text = "Ver Productos Bajo el Minimo"
         Me.SimpleButton5.Size = New System.Drawing.Size(190, 23)
@@ -2325,25 +2326,25 @@ Partial Class MenuPrincipal
         'CategoriaComboBox
         Me.CategoriaComboBox.DataSource = Me.CategoriasProBindingSource
         Me.CategoriaComboBox.DisplayMember = "CategoriaProducto"
-        Me.CategoriaComboBox.Location = New System.Drawing.Point(82, 8)
+        Me.CategoriaComboBox.Location = New System.Drawing.Point(86, 8)
         Me.CategoriaComboBox.Name = "CategoriaComboBox"
         Me.CategoriaComboBox.Size = New System.Drawing.Size(160, 21)
         Label161.AutoSize = True
-        Label161.Location = New System.Drawing.Point(250, 11)
+        Label161.Location = New System.Drawing.Point(254, 11)
         Label161.Text = "Proveedor:"
         'ProveedorComboBox
         Me.ProveedorComboBox.DataSource = Me.ProveedoresBindingSource
         Me.ProveedorComboBox.DisplayMember = "Nombre"
-        Me.ProveedorComboBox.Location = New System.Drawing.Point(324, 8)
+        Me.ProveedorComboBox.Location = New System.Drawing.Point(332, 8)
         Me.ProveedorComboBox.Name = "ProveedorComboBox"
         Me.ProveedorComboBox.Size = New System.Drawing.Size(160, 21)
         'SimpleButton58
-        Me.SimpleButton58.Location = New System.Drawing.Point(492, 8)
+        Me.SimpleButton58.Location = New System.Drawing.Point(500, 8)
         Me.SimpleButton58.Name = "SimpleButton58"
         Me.SimpleButton58.Text = "Filtrar"
         Me.SimpleButton58.Size = New System.Drawing.Size(100, 23)
         'CheckBox2
-        Me.CheckBox2.Location = New System.Drawing.Point(600, 8)
+        Me.CheckBox2.Location = New System.Drawing.Point(608, 8)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Text = "Ver como Tarjetas"
         Me.CheckBox2.Size = New System.Drawing.Size(130, 20)
@@ -2353,28 +2354,28 @@ Partial Class MenuPrincipal
         Me.BDProductosGridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1, Me.CardView1})
         Me.BDProductosGridControl1.Location = New System.Drawing.Point(8, 37)
         Me.BDProductosGridControl1.Name = "BDProductosGridControl1"
-        Me.BDProductosGridControl1.Size = New System.Drawing.Size(1060, 300)
+        Me.BDProductosGridControl1.Size = New System.Drawing.Size(1040, 260)
         Label162.AutoSize = True
-        Label162.Location = New System.Drawing.Point(8, 346)
+        Label162.Location = New System.Drawing.Point(8, 306)
         Label162.Text = "Categoria:"
         'ComboBox4
         Me.ComboBox4.DataSource = Me.CategoriasProBindingSource
         Me.ComboBox4.DisplayMember = "CategoriaProducto"
-        Me.ComboBox4.Location = New System.Drawing.Point(82, 343)
+        Me.ComboBox4.Location = New System.Drawing.Point(86, 303)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(160, 21)
         'SimpleButton54
-        Me.SimpleButton54.Location = New System.Drawing.Point(250, 343)
+        Me.SimpleButton54.Location = New System.Drawing.Point(254, 303)
         Me.SimpleButton54.Name = "SimpleButton54"
         Me.SimpleButton54.Text = "Ver Categoria"
         Me.SimpleButton54.Size = New System.Drawing.Size(110, 23)
         'SimpleButton55
-        Me.SimpleButton55.Location = New System.Drawing.Point(368, 343)
+        Me.SimpleButton55.Location = New System.Drawing.Point(372, 303)
         Me.SimpleButton55.Name = "SimpleButton55"
         Me.SimpleButton55.Text = "Ver Todos"
         Me.SimpleButton55.Size = New System.Drawing.Size(90, 23)
         'SimpleButton47
-        Me.SimpleButton47.Location = New System.Drawing.Point(466, 343)
+        Me.SimpleButton47.Location = New System.Drawing.Point(470, 303)
         Me.SimpleButton47.Name = "SimpleButton47"
         Me.SimpleButton47.Text = "Exportar Etiquetas PDF"
         Me.SimpleButton47.Size = New System.Drawing.Size(160, 23)
@@ -2382,40 +2383,40 @@ Partial Class MenuPrincipal
         Me.BDProductosGridControl2.DataSource = Me.BDProductosBindingSource
         Me.BDProductosGridControl2.MainView = Me.TileView1
         Me.BDProductosGridControl2.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.TileView1})
-        Me.BDProductosGridControl2.Location = New System.Drawing.Point(8, 372)
+        Me.BDProductosGridControl2.Location = New System.Drawing.Point(8, 332)
         Me.BDProductosGridControl2.Name = "BDProductosGridControl2"
-        Me.BDProductosGridControl2.Size = New System.Drawing.Size(1060, 300)
+        Me.BDProductosGridControl2.Size = New System.Drawing.Size(1040, 260)
         Label163.AutoSize = True
         Label163.Location = New System.Drawing.Point(8, 11)
         Label163.Text = "Id:"
         'IdClientes
         Me.IdClientes.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Id", True))
-        Me.IdClientes.Location = New System.Drawing.Point(33, 8)
+        Me.IdClientes.Location = New System.Drawing.Point(37, 8)
         Me.IdClientes.Name = "IdClientes"
         Me.IdClientes.Properties.ReadOnly = True
         Me.IdClientes.Size = New System.Drawing.Size(60, 20)
         Label164.AutoSize = True
-        Label164.Location = New System.Drawing.Point(101, 11)
+        Label164.Location = New System.Drawing.Point(105, 11)
         Label164.Text = "Nombre:"
         'NombreClientes
         Me.NombreClientes.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Nombre", True))
-        Me.NombreClientes.Location = New System.Drawing.Point(154, 8)
+        Me.NombreClientes.Location = New System.Drawing.Point(162, 8)
         Me.NombreClientes.Name = "NombreClientes"
         Me.NombreClientes.Size = New System.Drawing.Size(240, 20)
         Label165.AutoSize = True
-        Label165.Location = New System.Drawing.Point(402, 11)
+        Label165.Location = New System.Drawing.Point(410, 11)
         Label165.Text = "RTN:"
         'RTNClientes
         Me.RTNClientes.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "RTN", True))
-        Me.RTNClientes.Location = New System.Drawing.Point(434, 8)
+        Me.RTNClientes.Location = New System.Drawing.Point(450, 8)
         Me.RTNClientes.Name = "RTNClientes"
         Me.RTNClientes.Size = New System.Drawing.Size(140, 20)
         Label166.AutoSize = True
-        Label166.Location = New System.Drawing.Point(582, 11)
+        Label166.Location = New System.Drawing.Point(598, 11)
         Label166.Text = "Telefono:"
         'TelefonoClientes
         Me.TelefonoClientes.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Telefono", True))
-        Me.TelefonoClientes.Location = New System.Drawing.Point(649, 8)
+        Me.TelefonoClientes.Location = New System.Drawing.Point(669, 8)
         Me.TelefonoClientes.Name = "TelefonoClientes"
         Me.TelefonoClientes.Size = New System.Drawing.Size(110, 20)
         Label167.AutoSize = True
@@ -2423,31 +2424,31 @@ Partial Class MenuPrincipal
         Label167.Text = "Direccion:"
         'DireccionClientes
         Me.DireccionClientes.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Direccion", True))
-        Me.DireccionClientes.Location = New System.Drawing.Point(82, 34)
+        Me.DireccionClientes.Location = New System.Drawing.Point(86, 34)
         Me.DireccionClientes.Name = "DireccionClientes"
         Me.DireccionClientes.Size = New System.Drawing.Size(300, 20)
         Label168.AutoSize = True
-        Label168.Location = New System.Drawing.Point(390, 37)
+        Label168.Location = New System.Drawing.Point(394, 37)
         Label168.Text = "Correo:"
         'CorreoClientes
         Me.CorreoClientes.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Correo", True))
-        Me.CorreoClientes.Location = New System.Drawing.Point(443, 34)
+        Me.CorreoClientes.Location = New System.Drawing.Point(451, 34)
         Me.CorreoClientes.Name = "CorreoClientes"
         Me.CorreoClientes.Size = New System.Drawing.Size(200, 20)
         Label169.AutoSize = True
-        Label169.Location = New System.Drawing.Point(651, 37)
+        Label169.Location = New System.Drawing.Point(659, 37)
         Label169.Text = "Sexo:"
         'SexoClientes
         Me.SexoClientes.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Sexo", True))
-        Me.SexoClientes.Location = New System.Drawing.Point(690, 34)
+        Me.SexoClientes.Location = New System.Drawing.Point(702, 34)
         Me.SexoClientes.Name = "SexoClientes"
         Me.SexoClientes.Size = New System.Drawing.Size(80, 20)
         Label170.AutoSize = True
-        Label170.Location = New System.Drawing.Point(778, 37)
+        Label170.Location = New System.Drawing.Point(790, 37)
         Label170.Text = "Edad:"
         'EdadClientes
         Me.EdadClientes.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Edad", True))
-        Me.EdadClientes.Location = New System.Drawing.Point(817, 34)
+        Me.EdadClientes.Location = New System.Drawing.Point(833, 34)
         Me.EdadClientes.Name = "EdadClientes"
         Me.EdadClientes.Size = New System.Drawing.Size(60, 20)
         Label171.AutoSize = True
@@ -2455,45 +2456,45 @@ Partial Class MenuPrincipal
         Label171.Text = "Puntos:"
         'PuntosClientes
         Me.PuntosClientes.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Puntos", True))
-        Me.PuntosClientes.Location = New System.Drawing.Point(61, 60)
+        Me.PuntosClientes.Location = New System.Drawing.Point(65, 60)
         Me.PuntosClientes.Name = "PuntosClientes"
         Me.PuntosClientes.Size = New System.Drawing.Size(70, 20)
         Label172.AutoSize = True
-        Label172.Location = New System.Drawing.Point(139, 63)
+        Label172.Location = New System.Drawing.Point(143, 63)
         Label172.Text = "Valor Puntos:"
         'ValorPuntosClientes
         Me.ValorPuntosClientes.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "ValorPuntos", True))
-        Me.ValorPuntosClientes.Location = New System.Drawing.Point(234, 60)
+        Me.ValorPuntosClientes.Location = New System.Drawing.Point(244, 60)
         Me.ValorPuntosClientes.Name = "ValorPuntosClientes"
         Me.ValorPuntosClientes.Size = New System.Drawing.Size(70, 20)
         Label173.AutoSize = True
-        Label173.Location = New System.Drawing.Point(312, 63)
+        Label173.Location = New System.Drawing.Point(322, 63)
         Label173.Text = "Fecha Ingreso:"
         'FechaIngresoClientes
         Me.FechaIngresoClientes.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "FechaIngreso", True))
-        Me.FechaIngresoClientes.Location = New System.Drawing.Point(414, 60)
+        Me.FechaIngresoClientes.Location = New System.Drawing.Point(430, 60)
         Me.FechaIngresoClientes.Name = "FechaIngresoClientes"
         Me.FechaIngresoClientes.Size = New System.Drawing.Size(100, 20)
         Label174.AutoSize = True
-        Label174.Location = New System.Drawing.Point(522, 63)
+        Label174.Location = New System.Drawing.Point(538, 63)
         Label174.Text = "Tipo Cliente:"
         'TipoClienteComboBox
         Me.TipoClienteComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ClientesBindingSource, "TipoCliente", True))
-        Me.TipoClienteComboBox.Location = New System.Drawing.Point(617, 60)
+        Me.TipoClienteComboBox.Location = New System.Drawing.Point(639, 60)
         Me.TipoClienteComboBox.Name = "TipoClienteComboBox"
         Me.TipoClienteComboBox.Size = New System.Drawing.Size(110, 21)
         Label175.AutoSize = True
-        Label175.Location = New System.Drawing.Point(735, 63)
+        Label175.Location = New System.Drawing.Point(757, 63)
         Label175.Text = "Descuento Cliente:"
         'DescuentoClienteTextEdit
         Me.DescuentoClienteTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ClientesBindingSource, "DescuentoCliente", True))
         Me.DescuentoClienteTextEdit.DataSource = Me.TiposDescuentosBindingSource
         Me.DescuentoClienteTextEdit.DisplayMember = "TipoDescuento"
-        Me.DescuentoClienteTextEdit.Location = New System.Drawing.Point(865, 60)
+        Me.DescuentoClienteTextEdit.Location = New System.Drawing.Point(893, 60)
         Me.DescuentoClienteTextEdit.Name = "DescuentoClienteTextEdit"
         Me.DescuentoClienteTextEdit.Size = New System.Drawing.Size(130, 21)
         'CreditosCheckEdit
-        Me.CreditosCheckEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "ActivoCreditos", True))
+        Me.CreditosCheckEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Creditos", True))
         Me.CreditosCheckEdit.Location = New System.Drawing.Point(8, 87)
         Me.CreditosCheckEdit.Name = "CreditosCheckEdit"
         Me.CreditosCheckEdit.Properties.Caption = "Creditos Activos"
@@ -2503,27 +2504,27 @@ Partial Class MenuPrincipal
         Label176.Text = "Fecha Pago Credito:"
         'FechaPagoCreditoDateEdit
         Me.FechaPagoCreditoDateEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "FechaPagoCredito", True))
-        Me.FechaPagoCreditoDateEdit.Location = New System.Drawing.Point(283, 87)
+        Me.FechaPagoCreditoDateEdit.Location = New System.Drawing.Point(291, 87)
         Me.FechaPagoCreditoDateEdit.Name = "FechaPagoCreditoDateEdit"
         Me.FechaPagoCreditoDateEdit.Enabled = False
         Me.FechaPagoCreditoDateEdit.Size = New System.Drawing.Size(100, 20)
         Label177.AutoSize = True
-        Label177.Location = New System.Drawing.Point(391, 90)
+        Label177.Location = New System.Drawing.Point(399, 90)
         Label177.Text = "Creditos Habilitados:"
         'CreditosHabilitadosTextEdit
         Me.CreditosHabilitadosTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "CreditosHabilitados", True))
-        Me.CreditosHabilitadosTextEdit.Location = New System.Drawing.Point(542, 87)
+        Me.CreditosHabilitadosTextEdit.Location = New System.Drawing.Point(556, 87)
         Me.CreditosHabilitadosTextEdit.Name = "CreditosHabilitadosTextEdit"
         Me.CreditosHabilitadosTextEdit.Size = New System.Drawing.Size(220, 20)
         Label178.AutoSize = True
-        Label178.Location = New System.Drawing.Point(770, 90)
+        Label178.Location = New System.Drawing.Point(8, 116)
         Label178.Text = "Formas de Credito:"
         'ComboBox5
-        Me.ComboBox5.Location = New System.Drawing.Point(900, 87)
+        Me.ComboBox5.Location = New System.Drawing.Point(144, 113)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(140, 21)
         'SimpleButton63
-        Me.SimpleButton63.Location = New System.Drawing.Point(1048, 87)
+        Me.SimpleButton63.Location = New System.Drawing.Point(292, 113)
         Me.SimpleButton63.Name = "SimpleButton63"
         Me.SimpleButton63.Text = "Agregar Credito Habilitado"
         Me.SimpleButton63.Size = New System.Drawing.Size(170, 23)
@@ -2531,16 +2532,16 @@ Partial Class MenuPrincipal
         Me.GridControl2.DataSource = Me.ClientesBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView2})
-        Me.GridControl2.Location = New System.Drawing.Point(8, 116)
+        Me.GridControl2.Location = New System.Drawing.Point(8, 142)
         Me.GridControl2.Name = "GridControl2"
-        Me.GridControl2.Size = New System.Drawing.Size(1030, 220)
+        Me.GridControl2.Size = New System.Drawing.Size(1030, 200)
         'SimpleButton66
-        Me.SimpleButton66.Location = New System.Drawing.Point(8, 342)
+        Me.SimpleButton66.Location = New System.Drawing.Point(8, 348)
         Me.SimpleButton66.Name = "SimpleButton66"
         Me.SimpleButton66.Text = "Eliminar Cliente"
         Me.SimpleButton66.Size = New System.Drawing.Size(130, 23)
         'SimpleButton20
-        Me.SimpleButton20.Location = New System.Drawing.Point(146, 342)
+        Me.SimpleButton20.Location = New System.Drawing.Point(146, 348)
         Me.SimpleButton20.Name = "SimpleButton20"
         Me.SimpleButton20.Text = "Ver Compras del Cliente"
         Me.SimpleButton20.Size = New System.Drawing.Size(170, 23)
@@ -2548,7 +2549,7 @@ Partial Class MenuPrincipal
         Me.GridControl7.DataSource = Me.SalidasVentasBindingSource
         Me.GridControl7.MainView = Me.GridView7
         Me.GridControl7.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView7})
-        Me.GridControl7.Location = New System.Drawing.Point(8, 371)
+        Me.GridControl7.Location = New System.Drawing.Point(8, 377)
         Me.GridControl7.Name = "GridControl7"
         Me.GridControl7.Size = New System.Drawing.Size(1030, 200)
         'SimpleButton18
@@ -2583,14 +2584,14 @@ Partial Class MenuPrincipal
         Me.XtraTabControl3.Name = "XtraTabControl3"
         Me.XtraTabControl3.SelectedTabPage = Me.TabClientes
         Me.XtraTabControl3.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.TabClientes, Me.XtraTabPage4})
-        Me.XtraTabControl3.Size = New System.Drawing.Size(1060, 640)
+        Me.XtraTabControl3.Size = New System.Drawing.Size(1040, 640)
         Label179.AutoSize = True
         Label179.Location = New System.Drawing.Point(8, 11)
         Label179.Text = "Proveedores:"
         'ListaProveedores
         Me.ListaProveedores.DataSource = Me.ProveedoresBindingSource
         Me.ListaProveedores.DisplayMember = "Nombre"
-        Me.ListaProveedores.Location = New System.Drawing.Point(96, 8)
+        Me.ListaProveedores.Location = New System.Drawing.Point(100, 8)
         Me.ListaProveedores.Name = "ListaProveedores"
         Me.ListaProveedores.Size = New System.Drawing.Size(220, 420)
         Label180.AutoSize = True
@@ -2598,16 +2599,16 @@ Partial Class MenuPrincipal
         Label180.Text = "Id:"
         'IdProveedor
         Me.IdProveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "Id", True))
-        Me.IdProveedor.Location = New System.Drawing.Point(29, 4)
+        Me.IdProveedor.Location = New System.Drawing.Point(33, 4)
         Me.IdProveedor.Name = "IdProveedor"
         Me.IdProveedor.Properties.ReadOnly = True
         Me.IdProveedor.Size = New System.Drawing.Size(60, 20)
         Label181.AutoSize = True
-        Label181.Location = New System.Drawing.Point(97, 7)
+        Label181.Location = New System.Drawing.Point(101, 7)
         Label181.Text = "Nombre:"
         'NombreProveedor
         Me.NombreProveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "Nombre", True))
-        Me.NombreProveedor.Location = New System.Drawing.Point(150, 4)
+        Me.NombreProveedor.Location = New System.Drawing.Point(158, 4)
         Me.NombreProveedor.Name = "NombreProveedor"
         Me.NombreProveedor.Size = New System.Drawing.Size(260, 20)
         Label182.AutoSize = True
@@ -2615,15 +2616,15 @@ Partial Class MenuPrincipal
         Label182.Text = "Encargado:"
         'EncargadoProveedor
         Me.EncargadoProveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "Encargado", True))
-        Me.EncargadoProveedor.Location = New System.Drawing.Point(78, 30)
+        Me.EncargadoProveedor.Location = New System.Drawing.Point(82, 30)
         Me.EncargadoProveedor.Name = "EncargadoProveedor"
         Me.EncargadoProveedor.Size = New System.Drawing.Size(200, 20)
         Label183.AutoSize = True
-        Label183.Location = New System.Drawing.Point(286, 33)
+        Label183.Location = New System.Drawing.Point(290, 33)
         Label183.Text = "Telefono:"
         'TelefonoProveedor
         Me.TelefonoProveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "Telefono", True))
-        Me.TelefonoProveedor.Location = New System.Drawing.Point(353, 30)
+        Me.TelefonoProveedor.Location = New System.Drawing.Point(361, 30)
         Me.TelefonoProveedor.Name = "TelefonoProveedor"
         Me.TelefonoProveedor.Size = New System.Drawing.Size(120, 20)
         Label184.AutoSize = True
@@ -2631,7 +2632,7 @@ Partial Class MenuPrincipal
         Label184.Text = "Direccion:"
         'DireccionProveedor
         Me.DireccionProveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "Direccion", True))
-        Me.DireccionProveedor.Location = New System.Drawing.Point(78, 56)
+        Me.DireccionProveedor.Location = New System.Drawing.Point(82, 56)
         Me.DireccionProveedor.Name = "DireccionProveedor"
         Me.DireccionProveedor.Size = New System.Drawing.Size(330, 20)
         Label185.AutoSize = True
@@ -2639,15 +2640,15 @@ Partial Class MenuPrincipal
         Label185.Text = "Correo:"
         'CorreoProveedor
         Me.CorreoProveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "Correo", True))
-        Me.CorreoProveedor.Location = New System.Drawing.Point(57, 82)
+        Me.CorreoProveedor.Location = New System.Drawing.Point(61, 82)
         Me.CorreoProveedor.Name = "CorreoProveedor"
         Me.CorreoProveedor.Size = New System.Drawing.Size(200, 20)
         Label186.AutoSize = True
-        Label186.Location = New System.Drawing.Point(265, 85)
+        Label186.Location = New System.Drawing.Point(269, 85)
         Label186.Text = "NCuenta:"
         'NCuentaProveedor
         Me.NCuentaProveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "NCuenta", True))
-        Me.NCuentaProveedor.Location = New System.Drawing.Point(325, 82)
+        Me.NCuentaProveedor.Location = New System.Drawing.Point(335, 82)
         Me.NCuentaProveedor.Name = "NCuentaProveedor"
         Me.NCuentaProveedor.Size = New System.Drawing.Size(120, 20)
         Label187.AutoSize = True
@@ -2655,15 +2656,15 @@ Partial Class MenuPrincipal
         Label187.Text = "Legal1:"
         'Legal1Proveedor
         Me.Legal1Proveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "Legal1", True))
-        Me.Legal1Proveedor.Location = New System.Drawing.Point(57, 108)
+        Me.Legal1Proveedor.Location = New System.Drawing.Point(61, 108)
         Me.Legal1Proveedor.Name = "Legal1Proveedor"
         Me.Legal1Proveedor.Size = New System.Drawing.Size(120, 20)
         Label188.AutoSize = True
-        Label188.Location = New System.Drawing.Point(185, 111)
+        Label188.Location = New System.Drawing.Point(189, 111)
         Label188.Text = "Dato Legal1:"
         'DatoLegal1Proveedor
         Me.DatoLegal1Proveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "DatoLegal1", True))
-        Me.DatoLegal1Proveedor.Location = New System.Drawing.Point(273, 108)
+        Me.DatoLegal1Proveedor.Location = New System.Drawing.Point(283, 108)
         Me.DatoLegal1Proveedor.Name = "DatoLegal1Proveedor"
         Me.DatoLegal1Proveedor.Size = New System.Drawing.Size(160, 20)
         Label189.AutoSize = True
@@ -2671,15 +2672,15 @@ Partial Class MenuPrincipal
         Label189.Text = "Legal2:"
         'Legal2Proveedor
         Me.Legal2Proveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "Legal2", True))
-        Me.Legal2Proveedor.Location = New System.Drawing.Point(57, 134)
+        Me.Legal2Proveedor.Location = New System.Drawing.Point(61, 134)
         Me.Legal2Proveedor.Name = "Legal2Proveedor"
         Me.Legal2Proveedor.Size = New System.Drawing.Size(120, 20)
         Label190.AutoSize = True
-        Label190.Location = New System.Drawing.Point(185, 137)
+        Label190.Location = New System.Drawing.Point(189, 137)
         Label190.Text = "Dato Legal2:"
         'DatoLegal2Proveedor
         Me.DatoLegal2Proveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "DatoLegal2", True))
-        Me.DatoLegal2Proveedor.Location = New System.Drawing.Point(273, 134)
+        Me.DatoLegal2Proveedor.Location = New System.Drawing.Point(283, 134)
         Me.DatoLegal2Proveedor.Name = "DatoLegal2Proveedor"
         Me.DatoLegal2Proveedor.Size = New System.Drawing.Size(160, 20)
         Label191.AutoSize = True
@@ -2687,21 +2688,21 @@ Partial Class MenuPrincipal
         Label191.Text = "Legal3:"
         'Legal3Proveedor
         Me.Legal3Proveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "Legal3", True))
-        Me.Legal3Proveedor.Location = New System.Drawing.Point(57, 160)
+        Me.Legal3Proveedor.Location = New System.Drawing.Point(61, 160)
         Me.Legal3Proveedor.Name = "Legal3Proveedor"
         Me.Legal3Proveedor.Size = New System.Drawing.Size(120, 20)
         Label192.AutoSize = True
-        Label192.Location = New System.Drawing.Point(185, 163)
+        Label192.Location = New System.Drawing.Point(189, 163)
         Label192.Text = "Dato Legal3:"
         'DatoLegal3Proveedor
         Me.DatoLegal3Proveedor.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ProveedoresBindingSource, "DatoLegal3", True))
-        Me.DatoLegal3Proveedor.Location = New System.Drawing.Point(273, 160)
+        Me.DatoLegal3Proveedor.Location = New System.Drawing.Point(283, 160)
         Me.DatoLegal3Proveedor.Name = "DatoLegal3Proveedor"
         Me.DatoLegal3Proveedor.Size = New System.Drawing.Size(160, 20)
         'Panel1
-        Me.Panel1.Location = New System.Drawing.Point(324, 8)
+        Me.Panel1.Location = New System.Drawing.Point(328, 8)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(481, 186)
+        Me.Panel1.Size = New System.Drawing.Size(489, 186)
         Me.Panel1.Controls.AddRange(New System.Windows.Forms.Control() {Label180, Me.IdProveedor, Label181, Me.NombreProveedor, Label182, Me.EncargadoProveedor, Label183, Me.TelefonoProveedor, Label184, Me.DireccionProveedor, Label185, Me.CorreoProveedor, Label186, Me.NCuentaProveedor, Label187, Me.Legal1Proveedor, Label188, Me.DatoLegal1Proveedor, Label189, Me.Legal2Proveedor, Label190, Me.DatoLegal2Proveedor, Label191, Me.Legal3Proveedor, Label192, Me.DatoLegal3Proveedor})
         'SimpleButton61
         Me.SimpleButton61.Location = New System.Drawing.Point(8, 8)
@@ -2728,26 +2729,26 @@ Partial Class MenuPrincipal
         Label193.Text = "Id:"
         'IdTextEdit1
         Me.IdTextEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CategoriasProBindingSource, "Id", True))
-        Me.IdTextEdit1.Location = New System.Drawing.Point(29, 4)
+        Me.IdTextEdit1.Location = New System.Drawing.Point(33, 4)
         Me.IdTextEdit1.Name = "IdTextEdit1"
         Me.IdTextEdit1.Properties.ReadOnly = True
         Me.IdTextEdit1.Size = New System.Drawing.Size(50, 20)
         Label194.AutoSize = True
-        Label194.Location = New System.Drawing.Point(87, 7)
+        Label194.Location = New System.Drawing.Point(91, 7)
         Label194.Text = "Categoria Producto:"
         'CategoriaProductoTextEdit
         Me.CategoriaProductoTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CategoriasProBindingSource, "CategoriaProducto", True))
-        Me.CategoriaProductoTextEdit.Location = New System.Drawing.Point(224, 4)
+        Me.CategoriaProductoTextEdit.Location = New System.Drawing.Point(234, 4)
         Me.CategoriaProductoTextEdit.Name = "CategoriaProductoTextEdit"
         Me.CategoriaProductoTextEdit.Size = New System.Drawing.Size(220, 20)
         'EditableEnVentaCheckEdit1
         Me.EditableEnVentaCheckEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CategoriasProBindingSource, "EditableEnVenta", True))
-        Me.EditableEnVentaCheckEdit1.Location = New System.Drawing.Point(452, 4)
+        Me.EditableEnVentaCheckEdit1.Location = New System.Drawing.Point(462, 4)
         Me.EditableEnVentaCheckEdit1.Name = "EditableEnVentaCheckEdit1"
         Me.EditableEnVentaCheckEdit1.Properties.Caption = "Editable en Venta"
         Me.EditableEnVentaCheckEdit1.Size = New System.Drawing.Size(130, 20)
         'SimpleButton65
-        Me.SimpleButton65.Location = New System.Drawing.Point(590, 4)
+        Me.SimpleButton65.Location = New System.Drawing.Point(600, 4)
         Me.SimpleButton65.Name = "SimpleButton65"
         Me.SimpleButton65.Text = "Guardar Categoria"
         Me.SimpleButton65.Size = New System.Drawing.Size(140, 23)
@@ -2755,7 +2756,7 @@ Partial Class MenuPrincipal
         Me.PanelControl2.Location = New System.Drawing.Point(8, 37)
         Me.PanelControl2.Name = "PanelControl2"
         Me.PanelControl2.Enabled = False
-        Me.PanelControl2.Size = New System.Drawing.Size(738, 33)
+        Me.PanelControl2.Size = New System.Drawing.Size(748, 33)
         Me.PanelControl2.Controls.AddRange(New System.Windows.Forms.Control() {Label193, Me.IdTextEdit1, Label194, Me.CategoriaProductoTextEdit, Me.EditableEnVentaCheckEdit1, Me.SimpleButton65})
         'CategoriasProGridControl
         Me.CategoriasProGridControl.DataSource = Me.CategoriasProBindingSource
@@ -2769,46 +2770,46 @@ Partial Class MenuPrincipal
         Me.XtraTabControl2.Name = "XtraTabControl2"
         Me.XtraTabControl2.SelectedTabPage = Me.TabProveedores
         Me.XtraTabControl2.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.TabProveedores, Me.XtraTabPage2})
-        Me.XtraTabControl2.Size = New System.Drawing.Size(1060, 640)
+        Me.XtraTabControl2.Size = New System.Drawing.Size(1040, 640)
         Label195.AutoSize = True
         Label195.Location = New System.Drawing.Point(8, 11)
         Label195.Text = "Numero:"
         'NumeroCredito
         Me.NumeroCredito.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CreditosBindingSource, "Numero", True))
-        Me.NumeroCredito.Location = New System.Drawing.Point(61, 8)
+        Me.NumeroCredito.Location = New System.Drawing.Point(65, 8)
         Me.NumeroCredito.Name = "NumeroCredito"
         Me.NumeroCredito.Size = New System.Drawing.Size(100, 20)
         Label196.AutoSize = True
-        Label196.Location = New System.Drawing.Point(169, 11)
+        Label196.Location = New System.Drawing.Point(173, 11)
         Label196.Text = "Cliente:"
         'ProveedorCredito
         Me.ProveedorCredito.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CreditosBindingSource, "Proveedor", True))
-        Me.ProveedorCredito.Location = New System.Drawing.Point(229, 8)
+        Me.ProveedorCredito.Location = New System.Drawing.Point(237, 8)
         Me.ProveedorCredito.Name = "ProveedorCredito"
         Me.ProveedorCredito.Size = New System.Drawing.Size(200, 21)
         Label197.AutoSize = True
-        Label197.Location = New System.Drawing.Point(437, 11)
+        Label197.Location = New System.Drawing.Point(445, 11)
         Label197.Text = "Valor:"
         'ValorCredito
         Me.ValorCredito.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CreditosBindingSource, "Valor", True))
-        Me.ValorCredito.Location = New System.Drawing.Point(483, 8)
+        Me.ValorCredito.Location = New System.Drawing.Point(495, 8)
         Me.ValorCredito.Name = "ValorCredito"
         Me.ValorCredito.Size = New System.Drawing.Size(90, 20)
         Label198.AutoSize = True
-        Label198.Location = New System.Drawing.Point(581, 11)
+        Label198.Location = New System.Drawing.Point(593, 11)
         Label198.Text = "Estado:"
         'EstadoCredito
         Me.EstadoCredito.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CreditosBindingSource, "Estado", True))
-        Me.EstadoCredito.Location = New System.Drawing.Point(634, 8)
+        Me.EstadoCredito.Location = New System.Drawing.Point(650, 8)
         Me.EstadoCredito.Name = "EstadoCredito"
         Me.EstadoCredito.Size = New System.Drawing.Size(90, 20)
         'SimpleButton59
-        Me.SimpleButton59.Location = New System.Drawing.Point(732, 8)
+        Me.SimpleButton59.Location = New System.Drawing.Point(748, 8)
         Me.SimpleButton59.Name = "SimpleButton59"
         Me.SimpleButton59.Text = "Buscar Creditos del Cliente"
         Me.SimpleButton59.Size = New System.Drawing.Size(170, 23)
         'SimpleButton27
-        Me.SimpleButton27.Location = New System.Drawing.Point(910, 8)
+        Me.SimpleButton27.Location = New System.Drawing.Point(926, 8)
         Me.SimpleButton27.Name = "SimpleButton27"
         Me.SimpleButton27.Text = "Reporte del Credito"
         Me.SimpleButton27.Size = New System.Drawing.Size(140, 23)
@@ -2817,53 +2818,53 @@ Partial Class MenuPrincipal
         Label199.Text = "Descripcion:"
         'DescripcionCredito
         Me.DescripcionCredito.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CreditosBindingSource, "Descripcion", True))
-        Me.DescripcionCredito.Location = New System.Drawing.Point(96, 37)
+        Me.DescripcionCredito.Location = New System.Drawing.Point(100, 37)
         Me.DescripcionCredito.Name = "DescripcionCredito"
         Me.DescripcionCredito.Size = New System.Drawing.Size(300, 20)
         Label200.AutoSize = True
-        Label200.Location = New System.Drawing.Point(404, 40)
+        Label200.Location = New System.Drawing.Point(408, 40)
         Label200.Text = "Tipo Pago:"
         'TipoPagoCredito
         Me.TipoPagoCredito.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CreditosBindingSource, "TipoPago", True))
-        Me.TipoPagoCredito.Location = New System.Drawing.Point(478, 37)
+        Me.TipoPagoCredito.Location = New System.Drawing.Point(488, 37)
         Me.TipoPagoCredito.Name = "TipoPagoCredito"
         Me.TipoPagoCredito.Size = New System.Drawing.Size(120, 20)
         Label201.AutoSize = True
-        Label201.Location = New System.Drawing.Point(606, 40)
+        Label201.Location = New System.Drawing.Point(616, 40)
         Label201.Text = "Foto:"
         'FotoCredito
         Me.FotoCredito.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CreditosBindingSource, "Foto", True))
-        Me.FotoCredito.Location = New System.Drawing.Point(645, 37)
+        Me.FotoCredito.Location = New System.Drawing.Point(659, 37)
         Me.FotoCredito.Name = "FotoCredito"
         Me.FotoCredito.Size = New System.Drawing.Size(220, 20)
         Label202.AutoSize = True
         Label202.Location = New System.Drawing.Point(4, 27)
         Label202.Text = "Credito:"
         'TextEdit2
-        Me.TextEdit2.Location = New System.Drawing.Point(64, 24)
+        Me.TextEdit2.Location = New System.Drawing.Point(68, 24)
         Me.TextEdit2.Name = "TextEdit2"
         Me.TextEdit2.Properties.ReadOnly = True
         Me.TextEdit2.Size = New System.Drawing.Size(90, 20)
         Label203.AutoSize = True
-        Label203.Location = New System.Drawing.Point(162, 27)
+        Label203.Location = New System.Drawing.Point(166, 27)
         Label203.Text = "Deuda:"
         'TotalDeuda
-        Me.TotalDeuda.Location = New System.Drawing.Point(208, 24)
+        Me.TotalDeuda.Location = New System.Drawing.Point(216, 24)
         Me.TotalDeuda.Name = "TotalDeuda"
         Me.TotalDeuda.Properties.ReadOnly = True
         Me.TotalDeuda.Size = New System.Drawing.Size(90, 20)
         Label204.AutoSize = True
-        Label204.Location = New System.Drawing.Point(306, 27)
+        Label204.Location = New System.Drawing.Point(314, 27)
         Label204.Text = "Pago:"
         'ValorPagado
-        Me.ValorPagado.Location = New System.Drawing.Point(345, 24)
+        Me.ValorPagado.Location = New System.Drawing.Point(357, 24)
         Me.ValorPagado.Name = "ValorPagado"
         Me.ValorPagado.Size = New System.Drawing.Size(90, 20)
         Label205.AutoSize = True
-        Label205.Location = New System.Drawing.Point(443, 27)
+        Label205.Location = New System.Drawing.Point(455, 27)
         Label205.Text = "Debe:"
         'TotalDebe
-        Me.TotalDebe.Location = New System.Drawing.Point(482, 24)
+        Me.TotalDebe.Location = New System.Drawing.Point(498, 24)
         Me.TotalDebe.Name = "TotalDebe"
         Me.TotalDebe.Properties.ReadOnly = True
         Me.TotalDebe.Size = New System.Drawing.Size(90, 20)
@@ -2871,25 +2872,25 @@ Partial Class MenuPrincipal
         Label206.Location = New System.Drawing.Point(4, 53)
         Label206.Text = "Recibo:"
         'NumeroPago
-        Me.NumeroPago.Location = New System.Drawing.Point(57, 50)
+        Me.NumeroPago.Location = New System.Drawing.Point(61, 50)
         Me.NumeroPago.Name = "NumeroPago"
         Me.NumeroPago.Properties.ReadOnly = True
         Me.NumeroPago.Size = New System.Drawing.Size(80, 20)
         Label207.AutoSize = True
-        Label207.Location = New System.Drawing.Point(145, 53)
+        Label207.Location = New System.Drawing.Point(149, 53)
         Label207.Text = "Fecha:"
         'FechaPago
-        Me.FechaPago.Location = New System.Drawing.Point(191, 50)
+        Me.FechaPago.Location = New System.Drawing.Point(199, 50)
         Me.FechaPago.Name = "FechaPago"
         Me.FechaPago.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.FechaPago.Size = New System.Drawing.Size(100, 20)
         'SimpleButton36
-        Me.SimpleButton36.Location = New System.Drawing.Point(299, 50)
+        Me.SimpleButton36.Location = New System.Drawing.Point(307, 50)
         Me.SimpleButton36.Name = "SimpleButton36"
         Me.SimpleButton36.Text = "Registrar Pago"
         Me.SimpleButton36.Size = New System.Drawing.Size(120, 23)
         'SimpleButton37
-        Me.SimpleButton37.Location = New System.Drawing.Point(427, 50)
+        Me.SimpleButton37.Location = New System.Drawing.Point(435, 50)
         Me.SimpleButton37.Name = "SimpleButton37"
         Me.SimpleButton37.Text = "Cancelar Pago"
         Me.SimpleButton37.Size = New System.Drawing.Size(110, 23)
@@ -2897,7 +2898,7 @@ Partial Class MenuPrincipal
         Me.GroupControl2.Location = New System.Drawing.Point(8, 63)
         Me.GroupControl2.Name = "GroupControl2"
         Me.GroupControl2.Text = "PAGO DEL CREDITO"
-        Me.GroupControl2.Size = New System.Drawing.Size(580, 79)
+        Me.GroupControl2.Size = New System.Drawing.Size(596, 79)
         Me.GroupControl2.Controls.AddRange(New System.Windows.Forms.Control() {Label202, Me.TextEdit2, Label203, Me.TotalDeuda, Label204, Me.ValorPagado, Label205, Me.TotalDebe, Label206, Me.NumeroPago, Label207, Me.FechaPago, Me.SimpleButton36, Me.SimpleButton37})
         'SimpleButton38
         Me.SimpleButton38.Location = New System.Drawing.Point(4, 24)
@@ -2910,13 +2911,13 @@ Partial Class MenuPrincipal
         Me.SimpleButton39.Text = "Ver Foto"
         Me.SimpleButton39.Size = New System.Drawing.Size(100, 23)
         'FotoComprobante
-        Me.FotoComprobante.Location = New System.Drawing.Point(596, 63)
+        Me.FotoComprobante.Location = New System.Drawing.Point(612, 63)
         Me.FotoComprobante.Name = "FotoComprobante"
         Me.FotoComprobante.Text = "FOTO DEL COMPROBANTE"
         Me.FotoComprobante.Size = New System.Drawing.Size(220, 53)
         Me.FotoComprobante.Controls.AddRange(New System.Windows.Forms.Control() {Me.SimpleButton38, Me.SimpleButton39})
         'VerComprobante
-        Me.VerComprobante.Location = New System.Drawing.Point(824, 63)
+        Me.VerComprobante.Location = New System.Drawing.Point(840, 63)
         Me.VerComprobante.Name = "VerComprobante"
         Me.VerComprobante.Text = "Ver Comprobante de Pago"
         Me.VerComprobante.Size = New System.Drawing.Size(170, 23)
@@ -2940,154 +2941,154 @@ Partial Class MenuPrincipal
         Label208.Location = New System.Drawing.Point(126, 11)
         Label208.Text = "Numero:"
         'NumeroBuscar
-        Me.NumeroBuscar.Location = New System.Drawing.Point(179, 8)
+        Me.NumeroBuscar.Location = New System.Drawing.Point(183, 8)
         Me.NumeroBuscar.Name = "NumeroBuscar"
         Me.NumeroBuscar.Size = New System.Drawing.Size(100, 20)
         'SimpleButton49
-        Me.SimpleButton49.Location = New System.Drawing.Point(287, 8)
+        Me.SimpleButton49.Location = New System.Drawing.Point(291, 8)
         Me.SimpleButton49.Name = "SimpleButton49"
         Me.SimpleButton49.Text = "Por Orden"
         Me.SimpleButton49.Size = New System.Drawing.Size(100, 23)
         'SimpleButton50
-        Me.SimpleButton50.Location = New System.Drawing.Point(395, 8)
+        Me.SimpleButton50.Location = New System.Drawing.Point(399, 8)
         Me.SimpleButton50.Name = "SimpleButton50"
         Me.SimpleButton50.Text = "Por Recibo"
         Me.SimpleButton50.Size = New System.Drawing.Size(100, 23)
         'SimpleButton51
-        Me.SimpleButton51.Location = New System.Drawing.Point(503, 8)
+        Me.SimpleButton51.Location = New System.Drawing.Point(507, 8)
         Me.SimpleButton51.Name = "SimpleButton51"
         Me.SimpleButton51.Text = "Por Factura"
         Me.SimpleButton51.Size = New System.Drawing.Size(100, 23)
-        Label209.AutoSize = True
-        Label209.Location = New System.Drawing.Point(611, 11)
-        Label209.Text = "Desde:"
-        'Fecha1
-        Me.Fecha1.Location = New System.Drawing.Point(657, 8)
-        Me.Fecha1.Name = "Fecha1"
-        Me.Fecha1.Format = System.Windows.Forms.DateTimePickerFormat.Short
-        Me.Fecha1.Size = New System.Drawing.Size(100, 20)
-        Label210.AutoSize = True
-        Label210.Location = New System.Drawing.Point(765, 11)
-        Label210.Text = "Hasta:"
-        'Fecha2
-        Me.Fecha2.Location = New System.Drawing.Point(811, 8)
-        Me.Fecha2.Name = "Fecha2"
-        Me.Fecha2.Format = System.Windows.Forms.DateTimePickerFormat.Short
-        Me.Fecha2.Size = New System.Drawing.Size(100, 20)
-        'SimpleButton60
-        Me.SimpleButton60.Location = New System.Drawing.Point(919, 8)
-        Me.SimpleButton60.Name = "SimpleButton60"
-        Me.SimpleButton60.Text = "Buscar por Fechas"
-        Me.SimpleButton60.Size = New System.Drawing.Size(130, 23)
         'SimpleButton1
-        Me.SimpleButton1.Location = New System.Drawing.Point(1057, 8)
+        Me.SimpleButton1.Location = New System.Drawing.Point(615, 8)
         Me.SimpleButton1.Name = "SimpleButton1"
         Me.SimpleButton1.Text = "Expandir"
         Me.SimpleButton1.Size = New System.Drawing.Size(100, 23)
         'SimpleButton17
-        Me.SimpleButton17.Location = New System.Drawing.Point(1165, 8)
+        Me.SimpleButton17.Location = New System.Drawing.Point(723, 8)
         Me.SimpleButton17.Name = "SimpleButton17"
         Me.SimpleButton17.Text = "Contraer"
         Me.SimpleButton17.Size = New System.Drawing.Size(100, 23)
+        Label209.AutoSize = True
+        Label209.Location = New System.Drawing.Point(8, 40)
+        Label209.Text = "Desde:"
+        'Fecha1
+        Me.Fecha1.Location = New System.Drawing.Point(58, 37)
+        Me.Fecha1.Name = "Fecha1"
+        Me.Fecha1.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.Fecha1.Size = New System.Drawing.Size(100, 20)
+        Label210.AutoSize = True
+        Label210.Location = New System.Drawing.Point(166, 40)
+        Label210.Text = "Hasta:"
+        'Fecha2
+        Me.Fecha2.Location = New System.Drawing.Point(216, 37)
+        Me.Fecha2.Name = "Fecha2"
+        Me.Fecha2.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.Fecha2.Size = New System.Drawing.Size(100, 20)
+        'SimpleButton60
+        Me.SimpleButton60.Location = New System.Drawing.Point(324, 37)
+        Me.SimpleButton60.Name = "SimpleButton60"
+        Me.SimpleButton60.Text = "Buscar por Fechas"
+        Me.SimpleButton60.Size = New System.Drawing.Size(130, 23)
         Label211.AutoSize = True
-        Label211.Location = New System.Drawing.Point(8, 40)
+        Label211.Location = New System.Drawing.Point(8, 69)
         Label211.Text = "NCotiza:"
         'NCotizaTextEdit
         Me.NCotizaTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CotizacionBindingSource, "NCotiza", True))
-        Me.NCotizaTextEdit.Location = New System.Drawing.Point(68, 37)
+        Me.NCotizaTextEdit.Location = New System.Drawing.Point(74, 66)
         Me.NCotizaTextEdit.Name = "NCotizaTextEdit"
         Me.NCotizaTextEdit.Size = New System.Drawing.Size(80, 20)
         Label212.AutoSize = True
-        Label212.Location = New System.Drawing.Point(156, 40)
+        Label212.Location = New System.Drawing.Point(162, 69)
         Label212.Text = "Codigo Cliente:"
         'CodigoClienteTextEdit
         Me.CodigoClienteTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CotizacionBindingSource, "CodigoCliente", True))
-        Me.CodigoClienteTextEdit.Location = New System.Drawing.Point(265, 37)
+        Me.CodigoClienteTextEdit.Location = New System.Drawing.Point(277, 66)
         Me.CodigoClienteTextEdit.Name = "CodigoClienteTextEdit"
         Me.CodigoClienteTextEdit.Size = New System.Drawing.Size(110, 20)
         Label213.AutoSize = True
-        Label213.Location = New System.Drawing.Point(383, 40)
+        Label213.Location = New System.Drawing.Point(395, 69)
         Label213.Text = "Total Cotiza:"
         'TotalCotizaSpinEdit
         Me.TotalCotizaSpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CotizacionBindingSource, "TotalCotiza", True))
-        Me.TotalCotizaSpinEdit.Location = New System.Drawing.Point(478, 37)
+        Me.TotalCotizaSpinEdit.Location = New System.Drawing.Point(496, 66)
         Me.TotalCotizaSpinEdit.Name = "TotalCotizaSpinEdit"
         Me.TotalCotizaSpinEdit.Size = New System.Drawing.Size(90, 20)
         Label214.AutoSize = True
-        Label214.Location = New System.Drawing.Point(576, 40)
+        Label214.Location = New System.Drawing.Point(594, 69)
         Label214.Text = "Total Impuesto:"
         'TotalImpuestoSpinEdit
         Me.TotalImpuestoSpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CotizacionBindingSource, "TotalImpuesto", True))
-        Me.TotalImpuestoSpinEdit.Location = New System.Drawing.Point(685, 37)
+        Me.TotalImpuestoSpinEdit.Location = New System.Drawing.Point(709, 66)
         Me.TotalImpuestoSpinEdit.Name = "TotalImpuestoSpinEdit"
         Me.TotalImpuestoSpinEdit.Size = New System.Drawing.Size(90, 20)
         'SimpleButton67
-        Me.SimpleButton67.Location = New System.Drawing.Point(8, 63)
+        Me.SimpleButton67.Location = New System.Drawing.Point(8, 92)
         Me.SimpleButton67.Name = "SimpleButton67"
         Me.SimpleButton67.Text = "Abrir en Ventas"
         Me.SimpleButton67.Size = New System.Drawing.Size(120, 23)
         'SimpleButton10
-        Me.SimpleButton10.Location = New System.Drawing.Point(136, 63)
+        Me.SimpleButton10.Location = New System.Drawing.Point(136, 92)
         Me.SimpleButton10.Name = "SimpleButton10"
         Me.SimpleButton10.Text = "Ver Cotizacion"
         Me.SimpleButton10.Size = New System.Drawing.Size(110, 23)
         Label215.AutoSize = True
-        Label215.Location = New System.Drawing.Point(254, 66)
+        Label215.Location = New System.Drawing.Point(254, 95)
         Label215.Text = "Observaciones Cotiza:"
         'ObservacionesCotizaTextEdit
         Me.ObservacionesCotizaTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CotizacionBindingSource, "ObservacionesCotiza", True))
-        Me.ObservacionesCotizaTextEdit.Location = New System.Drawing.Point(405, 63)
+        Me.ObservacionesCotizaTextEdit.Location = New System.Drawing.Point(411, 92)
         Me.ObservacionesCotizaTextEdit.Name = "ObservacionesCotizaTextEdit"
         Me.ObservacionesCotizaTextEdit.Size = New System.Drawing.Size(260, 20)
         'SimpleButton68
-        Me.SimpleButton68.Location = New System.Drawing.Point(673, 63)
+        Me.SimpleButton68.Location = New System.Drawing.Point(679, 92)
         Me.SimpleButton68.Name = "SimpleButton68"
         Me.SimpleButton68.Text = "Guardar Observaciones"
         Me.SimpleButton68.Size = New System.Drawing.Size(150, 23)
         'CheckBox3
-        Me.CheckBox3.Location = New System.Drawing.Point(8, 92)
+        Me.CheckBox3.Location = New System.Drawing.Point(8, 121)
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Text = "Cambiar Tipo de Pago"
-        Me.CheckBox3.Size = New System.Drawing.Size(110, 20)
+        Me.CheckBox3.Size = New System.Drawing.Size(170, 20)
         Label216.AutoSize = True
-        Label216.Location = New System.Drawing.Point(126, 95)
+        Label216.Location = New System.Drawing.Point(186, 124)
         Label216.Text = "Orden:"
         'NCotizaTextEdit1
         Me.NCotizaTextEdit1.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CotizacionBindingSource, "NCotiza", True))
-        Me.NCotizaTextEdit1.Location = New System.Drawing.Point(172, 92)
+        Me.NCotizaTextEdit1.Location = New System.Drawing.Point(236, 121)
         Me.NCotizaTextEdit1.Name = "NCotizaTextEdit1"
         Me.NCotizaTextEdit1.Size = New System.Drawing.Size(80, 20)
         Label217.AutoSize = True
-        Label217.Location = New System.Drawing.Point(260, 95)
+        Label217.Location = New System.Drawing.Point(324, 124)
         Label217.Text = "Tipo de Pago:"
         'EditarTipoPago
         Me.EditarTipoPago.DataSource = Me.FormasPagoBindingSource
         Me.EditarTipoPago.DisplayMember = "TipoPago"
-        Me.EditarTipoPago.Location = New System.Drawing.Point(355, 92)
+        Me.EditarTipoPago.Location = New System.Drawing.Point(425, 121)
         Me.EditarTipoPago.Name = "EditarTipoPago"
         Me.EditarTipoPago.Enabled = False
         Me.EditarTipoPago.Size = New System.Drawing.Size(140, 21)
         'CambiarTipoPago
-        Me.CambiarTipoPago.Location = New System.Drawing.Point(503, 92)
+        Me.CambiarTipoPago.Location = New System.Drawing.Point(573, 121)
         Me.CambiarTipoPago.Name = "CambiarTipoPago"
         Me.CambiarTipoPago.Text = "Cambiar"
         Me.CambiarTipoPago.Enabled = False
         Me.CambiarTipoPago.Size = New System.Drawing.Size(100, 23)
         'CheckBox4
-        Me.CheckBox4.Location = New System.Drawing.Point(611, 92)
+        Me.CheckBox4.Location = New System.Drawing.Point(681, 121)
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Text = "Cambiar Cliente"
-        Me.CheckBox4.Size = New System.Drawing.Size(110, 20)
+        Me.CheckBox4.Size = New System.Drawing.Size(135, 20)
         Label218.AutoSize = True
-        Label218.Location = New System.Drawing.Point(729, 95)
+        Label218.Location = New System.Drawing.Point(824, 124)
         Label218.Text = "Cliente:"
         'EditarCliente
-        Me.EditarCliente.Location = New System.Drawing.Point(789, 92)
+        Me.EditarCliente.Location = New System.Drawing.Point(888, 121)
         Me.EditarCliente.Name = "EditarCliente"
         Me.EditarCliente.Enabled = False
         Me.EditarCliente.Size = New System.Drawing.Size(200, 21)
         'CambiarCliente
-        Me.CambiarCliente.Location = New System.Drawing.Point(997, 92)
+        Me.CambiarCliente.Location = New System.Drawing.Point(1096, 121)
         Me.CambiarCliente.Name = "CambiarCliente"
         Me.CambiarCliente.Text = "Cambiar"
         Me.CambiarCliente.Enabled = False
@@ -3096,24 +3097,24 @@ Partial Class MenuPrincipal
         Me.GridControl8.DataSource = Me.CotizacionBindingSource
         Me.GridControl8.MainView = Me.GridView8
         Me.GridControl8.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView8})
-        Me.GridControl8.Location = New System.Drawing.Point(8, 121)
+        Me.GridControl8.Location = New System.Drawing.Point(8, 150)
         Me.GridControl8.Name = "GridControl8"
-        Me.GridControl8.Size = New System.Drawing.Size(1060, 480)
+        Me.GridControl8.Size = New System.Drawing.Size(1040, 480)
         Label219.AutoSize = True
         Label219.Location = New System.Drawing.Point(8, 11)
         Label219.Text = "Id:"
         'IdEmpre
         Me.IdEmpre.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Id", True))
-        Me.IdEmpre.Location = New System.Drawing.Point(33, 8)
+        Me.IdEmpre.Location = New System.Drawing.Point(37, 8)
         Me.IdEmpre.Name = "IdEmpre"
         Me.IdEmpre.Properties.ReadOnly = True
         Me.IdEmpre.Size = New System.Drawing.Size(50, 20)
         Label220.AutoSize = True
-        Label220.Location = New System.Drawing.Point(91, 11)
+        Label220.Location = New System.Drawing.Point(95, 11)
         Label220.Text = "Nombre:"
         'NombreEmpresa
         Me.NombreEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Nombre", True))
-        Me.NombreEmpresa.Location = New System.Drawing.Point(144, 8)
+        Me.NombreEmpresa.Location = New System.Drawing.Point(152, 8)
         Me.NombreEmpresa.Name = "NombreEmpresa"
         Me.NombreEmpresa.Size = New System.Drawing.Size(300, 20)
         Label221.AutoSize = True
@@ -3121,7 +3122,7 @@ Partial Class MenuPrincipal
         Label221.Text = "Eslogan:"
         'EsloganEmpresa
         Me.EsloganEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Eslogan", True))
-        Me.EsloganEmpresa.Location = New System.Drawing.Point(68, 34)
+        Me.EsloganEmpresa.Location = New System.Drawing.Point(72, 34)
         Me.EsloganEmpresa.Name = "EsloganEmpresa"
         Me.EsloganEmpresa.Size = New System.Drawing.Size(400, 20)
         Label222.AutoSize = True
@@ -3129,7 +3130,7 @@ Partial Class MenuPrincipal
         Label222.Text = "Descripcion:"
         'DescripcionEmpresa
         Me.DescripcionEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Descripcion", True))
-        Me.DescripcionEmpresa.Location = New System.Drawing.Point(96, 60)
+        Me.DescripcionEmpresa.Location = New System.Drawing.Point(100, 60)
         Me.DescripcionEmpresa.Name = "DescripcionEmpresa"
         Me.DescripcionEmpresa.Size = New System.Drawing.Size(400, 20)
         Label223.AutoSize = True
@@ -3137,7 +3138,7 @@ Partial Class MenuPrincipal
         Label223.Text = "Direccion:"
         'DireccionEmpresa
         Me.DireccionEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Direccion", True))
-        Me.DireccionEmpresa.Location = New System.Drawing.Point(82, 86)
+        Me.DireccionEmpresa.Location = New System.Drawing.Point(86, 86)
         Me.DireccionEmpresa.Name = "DireccionEmpresa"
         Me.DireccionEmpresa.Size = New System.Drawing.Size(400, 20)
         Label224.AutoSize = True
@@ -3145,15 +3146,15 @@ Partial Class MenuPrincipal
         Label224.Text = "Telefono:"
         'TelefonoEmpresa
         Me.TelefonoEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Telefono", True))
-        Me.TelefonoEmpresa.Location = New System.Drawing.Point(75, 112)
+        Me.TelefonoEmpresa.Location = New System.Drawing.Point(79, 112)
         Me.TelefonoEmpresa.Name = "TelefonoEmpresa"
         Me.TelefonoEmpresa.Size = New System.Drawing.Size(150, 20)
         Label225.AutoSize = True
-        Label225.Location = New System.Drawing.Point(233, 115)
+        Label225.Location = New System.Drawing.Point(237, 115)
         Label225.Text = "Correo:"
         'CorreoEmpresa
         Me.CorreoEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Correo", True))
-        Me.CorreoEmpresa.Location = New System.Drawing.Point(286, 112)
+        Me.CorreoEmpresa.Location = New System.Drawing.Point(294, 112)
         Me.CorreoEmpresa.Name = "CorreoEmpresa"
         Me.CorreoEmpresa.Size = New System.Drawing.Size(220, 20)
         Label226.AutoSize = True
@@ -3161,7 +3162,7 @@ Partial Class MenuPrincipal
         Label226.Text = "Web:"
         'WebEmpresa
         Me.WebEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Web", True))
-        Me.WebEmpresa.Location = New System.Drawing.Point(40, 138)
+        Me.WebEmpresa.Location = New System.Drawing.Point(44, 138)
         Me.WebEmpresa.Name = "WebEmpresa"
         Me.WebEmpresa.Size = New System.Drawing.Size(220, 20)
         Label227.AutoSize = True
@@ -3169,23 +3170,23 @@ Partial Class MenuPrincipal
         Label227.Text = "Valor Puntos:"
         'ValorPuntosEmpresa
         Me.ValorPuntosEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "ValorPuntos", True))
-        Me.ValorPuntosEmpresa.Location = New System.Drawing.Point(103, 164)
+        Me.ValorPuntosEmpresa.Location = New System.Drawing.Point(109, 164)
         Me.ValorPuntosEmpresa.Name = "ValorPuntosEmpresa"
         Me.ValorPuntosEmpresa.Size = New System.Drawing.Size(70, 20)
         Label228.AutoSize = True
-        Label228.Location = New System.Drawing.Point(181, 167)
+        Label228.Location = New System.Drawing.Point(187, 167)
         Label228.Text = "Divicion Puntos:"
         'DivicionPuntosEmpresa
         Me.DivicionPuntosEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "DivicionPuntos", True))
-        Me.DivicionPuntosEmpresa.Location = New System.Drawing.Point(297, 164)
+        Me.DivicionPuntosEmpresa.Location = New System.Drawing.Point(309, 164)
         Me.DivicionPuntosEmpresa.Name = "DivicionPuntosEmpresa"
         Me.DivicionPuntosEmpresa.Size = New System.Drawing.Size(70, 20)
         Label229.AutoSize = True
-        Label229.Location = New System.Drawing.Point(375, 167)
+        Label229.Location = New System.Drawing.Point(387, 167)
         Label229.Text = "Serial:"
         'SeriaEmpresa
         Me.SeriaEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Serial", True))
-        Me.SeriaEmpresa.Location = New System.Drawing.Point(428, 164)
+        Me.SeriaEmpresa.Location = New System.Drawing.Point(444, 164)
         Me.SeriaEmpresa.Name = "SeriaEmpresa"
         Me.SeriaEmpresa.Size = New System.Drawing.Size(200, 20)
         Label230.AutoSize = True
@@ -3193,11 +3194,11 @@ Partial Class MenuPrincipal
         Label230.Text = "Logo:"
         'LogoEmpresaTexto
         Me.LogoEmpresaTexto.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Logo", True))
-        Me.LogoEmpresaTexto.Location = New System.Drawing.Point(47, 190)
+        Me.LogoEmpresaTexto.Location = New System.Drawing.Point(51, 190)
         Me.LogoEmpresaTexto.Name = "LogoEmpresaTexto"
         Me.LogoEmpresaTexto.Size = New System.Drawing.Size(300, 20)
         'BtnLogo
-        Me.BtnLogo.Location = New System.Drawing.Point(355, 190)
+        Me.BtnLogo.Location = New System.Drawing.Point(359, 190)
         Me.BtnLogo.Name = "BtnLogo"
         Me.BtnLogo.Text = "Buscar Logo"
         Me.BtnLogo.Size = New System.Drawing.Size(100, 23)
@@ -3216,15 +3217,15 @@ Partial Class MenuPrincipal
         Label231.Text = "Legal1:"
         'Legal1Empresa
         Me.Legal1Empresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Legal1", True))
-        Me.Legal1Empresa.Location = New System.Drawing.Point(61, 8)
+        Me.Legal1Empresa.Location = New System.Drawing.Point(65, 8)
         Me.Legal1Empresa.Name = "Legal1Empresa"
         Me.Legal1Empresa.Size = New System.Drawing.Size(150, 20)
         Label232.AutoSize = True
-        Label232.Location = New System.Drawing.Point(219, 11)
+        Label232.Location = New System.Drawing.Point(223, 11)
         Label232.Text = "Datolegal1:"
         'Datolegal1Empresa
         Me.Datolegal1Empresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Datolegal1", True))
-        Me.Datolegal1Empresa.Location = New System.Drawing.Point(300, 8)
+        Me.Datolegal1Empresa.Location = New System.Drawing.Point(308, 8)
         Me.Datolegal1Empresa.Name = "Datolegal1Empresa"
         Me.Datolegal1Empresa.Size = New System.Drawing.Size(250, 20)
         Label233.AutoSize = True
@@ -3232,15 +3233,15 @@ Partial Class MenuPrincipal
         Label233.Text = "Legal2:"
         'Legal2Empresa
         Me.Legal2Empresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Legal2", True))
-        Me.Legal2Empresa.Location = New System.Drawing.Point(61, 34)
+        Me.Legal2Empresa.Location = New System.Drawing.Point(65, 34)
         Me.Legal2Empresa.Name = "Legal2Empresa"
         Me.Legal2Empresa.Size = New System.Drawing.Size(150, 20)
         Label234.AutoSize = True
-        Label234.Location = New System.Drawing.Point(219, 37)
+        Label234.Location = New System.Drawing.Point(223, 37)
         Label234.Text = "Datolegal2:"
         'Datolegal2Empresa
         Me.Datolegal2Empresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Datolegal2", True))
-        Me.Datolegal2Empresa.Location = New System.Drawing.Point(300, 34)
+        Me.Datolegal2Empresa.Location = New System.Drawing.Point(308, 34)
         Me.Datolegal2Empresa.Name = "Datolegal2Empresa"
         Me.Datolegal2Empresa.Size = New System.Drawing.Size(250, 20)
         Label235.AutoSize = True
@@ -3248,15 +3249,15 @@ Partial Class MenuPrincipal
         Label235.Text = "Legal3:"
         'Legal3Empresa
         Me.Legal3Empresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Legal3", True))
-        Me.Legal3Empresa.Location = New System.Drawing.Point(61, 60)
+        Me.Legal3Empresa.Location = New System.Drawing.Point(65, 60)
         Me.Legal3Empresa.Name = "Legal3Empresa"
         Me.Legal3Empresa.Size = New System.Drawing.Size(150, 20)
         Label236.AutoSize = True
-        Label236.Location = New System.Drawing.Point(219, 63)
+        Label236.Location = New System.Drawing.Point(223, 63)
         Label236.Text = "Datolegal3:"
         'Datolegal3Empresa
         Me.Datolegal3Empresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Datolegal3", True))
-        Me.Datolegal3Empresa.Location = New System.Drawing.Point(300, 60)
+        Me.Datolegal3Empresa.Location = New System.Drawing.Point(308, 60)
         Me.Datolegal3Empresa.Name = "Datolegal3Empresa"
         Me.Datolegal3Empresa.Size = New System.Drawing.Size(250, 20)
         Label237.AutoSize = True
@@ -3264,15 +3265,15 @@ Partial Class MenuPrincipal
         Label237.Text = "Legal4:"
         'Legal4Empresa
         Me.Legal4Empresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Legal4", True))
-        Me.Legal4Empresa.Location = New System.Drawing.Point(61, 86)
+        Me.Legal4Empresa.Location = New System.Drawing.Point(65, 86)
         Me.Legal4Empresa.Name = "Legal4Empresa"
         Me.Legal4Empresa.Size = New System.Drawing.Size(150, 20)
         Label238.AutoSize = True
-        Label238.Location = New System.Drawing.Point(219, 89)
+        Label238.Location = New System.Drawing.Point(223, 89)
         Label238.Text = "Datolegal4:"
         'Datolegal4Empresa
         Me.Datolegal4Empresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "Datolegal4", True))
-        Me.Datolegal4Empresa.Location = New System.Drawing.Point(300, 86)
+        Me.Datolegal4Empresa.Location = New System.Drawing.Point(308, 86)
         Me.Datolegal4Empresa.Name = "Datolegal4Empresa"
         Me.Datolegal4Empresa.Size = New System.Drawing.Size(250, 20)
         Label239.AutoSize = True
@@ -3280,23 +3281,23 @@ Partial Class MenuPrincipal
         Label239.Text = "Ultima Factura:"
         'UltimaFacturaEmpresa
         Me.UltimaFacturaEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "UltimaFactura", True))
-        Me.UltimaFacturaEmpresa.Location = New System.Drawing.Point(117, 112)
+        Me.UltimaFacturaEmpresa.Location = New System.Drawing.Point(123, 112)
         Me.UltimaFacturaEmpresa.Name = "UltimaFacturaEmpresa"
         Me.UltimaFacturaEmpresa.Size = New System.Drawing.Size(100, 20)
         Label240.AutoSize = True
-        Label240.Location = New System.Drawing.Point(225, 115)
+        Label240.Location = New System.Drawing.Point(231, 115)
         Label240.Text = "Ultima Cotiza:"
         'UltimaCotizaEmpresa
         Me.UltimaCotizaEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "UltimaCotiza", True))
-        Me.UltimaCotizaEmpresa.Location = New System.Drawing.Point(327, 112)
+        Me.UltimaCotizaEmpresa.Location = New System.Drawing.Point(339, 112)
         Me.UltimaCotizaEmpresa.Name = "UltimaCotizaEmpresa"
         Me.UltimaCotizaEmpresa.Size = New System.Drawing.Size(100, 20)
         Label241.AutoSize = True
-        Label241.Location = New System.Drawing.Point(435, 115)
+        Label241.Location = New System.Drawing.Point(447, 115)
         Label241.Text = "Ultimo Recibo:"
         'UltimoReciboEmpresa
         Me.UltimoReciboEmpresa.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "UltimoRecibo", True))
-        Me.UltimoReciboEmpresa.Location = New System.Drawing.Point(537, 112)
+        Me.UltimoReciboEmpresa.Location = New System.Drawing.Point(555, 112)
         Me.UltimoReciboEmpresa.Name = "UltimoReciboEmpresa"
         Me.UltimoReciboEmpresa.Size = New System.Drawing.Size(100, 20)
         Label242.AutoSize = True
@@ -3304,7 +3305,7 @@ Partial Class MenuPrincipal
         Label242.Text = "Ruta Server:"
         'RutaFotoServer
         Me.RutaFotoServer.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DatosEmpresaBindingSource, "RutaServer", True))
-        Me.RutaFotoServer.Location = New System.Drawing.Point(96, 138)
+        Me.RutaFotoServer.Location = New System.Drawing.Point(102, 138)
         Me.RutaFotoServer.Name = "RutaFotoServer"
         Me.RutaFotoServer.Size = New System.Drawing.Size(400, 20)
         'XtraTabControl1
@@ -3318,18 +3319,18 @@ Partial Class MenuPrincipal
         Label243.Text = "Formato:"
         'MetodoImprimir
         Me.MetodoImprimir.Items.AddRange(New Object() {"Papel POS", "Papel Carta"})
-        Me.MetodoImprimir.Location = New System.Drawing.Point(68, 8)
+        Me.MetodoImprimir.Location = New System.Drawing.Point(72, 8)
         Me.MetodoImprimir.Name = "MetodoImprimir"
         Me.MetodoImprimir.Size = New System.Drawing.Size(120, 21)
         Label244.AutoSize = True
         Label244.Location = New System.Drawing.Point(8, 38)
         Label244.Text = "Orden:"
         'NoCotizaVP
-        Me.NoCotizaVP.Location = New System.Drawing.Point(54, 35)
+        Me.NoCotizaVP.Location = New System.Drawing.Point(58, 35)
         Me.NoCotizaVP.Name = "NoCotizaVP"
         Me.NoCotizaVP.Size = New System.Drawing.Size(90, 20)
         'SimpleButton44
-        Me.SimpleButton44.Location = New System.Drawing.Point(152, 35)
+        Me.SimpleButton44.Location = New System.Drawing.Point(156, 35)
         Me.SimpleButton44.Name = "SimpleButton44"
         Me.SimpleButton44.Text = "Cotizacion"
         Me.SimpleButton44.Size = New System.Drawing.Size(90, 23)
@@ -3337,11 +3338,11 @@ Partial Class MenuPrincipal
         Label245.Location = New System.Drawing.Point(8, 67)
         Label245.Text = "Recibo:"
         'NoReciboVP
-        Me.NoReciboVP.Location = New System.Drawing.Point(61, 64)
+        Me.NoReciboVP.Location = New System.Drawing.Point(65, 64)
         Me.NoReciboVP.Name = "NoReciboVP"
         Me.NoReciboVP.Size = New System.Drawing.Size(90, 20)
         'SimpleButton45
-        Me.SimpleButton45.Location = New System.Drawing.Point(159, 64)
+        Me.SimpleButton45.Location = New System.Drawing.Point(163, 64)
         Me.SimpleButton45.Name = "SimpleButton45"
         Me.SimpleButton45.Text = "Recibo"
         Me.SimpleButton45.Size = New System.Drawing.Size(90, 23)
@@ -3349,11 +3350,11 @@ Partial Class MenuPrincipal
         Label246.Location = New System.Drawing.Point(8, 96)
         Label246.Text = "Factura:"
         'NoFacturaVP
-        Me.NoFacturaVP.Location = New System.Drawing.Point(68, 93)
+        Me.NoFacturaVP.Location = New System.Drawing.Point(72, 93)
         Me.NoFacturaVP.Name = "NoFacturaVP"
         Me.NoFacturaVP.Size = New System.Drawing.Size(90, 20)
         'SimpleButton46
-        Me.SimpleButton46.Location = New System.Drawing.Point(166, 93)
+        Me.SimpleButton46.Location = New System.Drawing.Point(170, 93)
         Me.SimpleButton46.Name = "SimpleButton46"
         Me.SimpleButton46.Text = "Factura"
         Me.SimpleButton46.Size = New System.Drawing.Size(90, 23)
@@ -3885,8 +3886,6 @@ Partial Class MenuPrincipal
         '
         'MenuPrincipal
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1360, 860)
         Me.Controls.Add(Me.SplitContainerControl2)
         Me.Controls.Add(Me.RibbonStatusBar1)

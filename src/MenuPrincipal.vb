@@ -124,7 +124,7 @@ Partial Public Class MenuPrincipal
             Me.ClientesBindingSource.Position = Fila
             RTNTextEdit1Cliente.Text = Me.ClientesBindingSource.Current("RTN").ToString
             DescuentoClienteTextEdit1.Text = Me.ClientesBindingSource.Current("DescuentoCliente").ToString
-            If Me.ClientesBindingSource.Current("ActivoCreditos").ToString = "True" Then Creditos = Me.ClientesBindingSource.Current("CreditosHabilitados").ToString
+            If Me.ClientesBindingSource.Current("Creditos").ToString = "True" Then Creditos = Me.ClientesBindingSource.Current("CreditosHabilitados").ToString
         End If
 
         TipoPagoCot.Items.Clear()
