@@ -149,8 +149,18 @@ Namespace DevExpress.XtraPrinting.Preview
     Public Class DocumentViewerRibbonController
         Inherits Component
         Implements ISupportInitialize
-        Public Property DocumentViewer As DocumentViewer
+        Private ReadOnly Unidos As New HashSet(Of PrintPreviewBarItem)
+        Private _viewer As DocumentViewer
         Public Property RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
+        Public Property DocumentViewer As DocumentViewer
+            Get
+                Return _viewer
+            End Get
+            Set(value As DocumentViewer)
+                _viewer = value
+                EndInit()
+            End Set
+        End Property
         Public Property RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
         Public Sub New()
         End Sub
@@ -162,8 +172,9 @@ Namespace DevExpress.XtraPrinting.Preview
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             If RibbonControl Is Nothing Then Return
             For Each item In RibbonControl.Items.OfType(Of PrintPreviewBarItem)()
-                AddHandler item.ItemClick, Sub(s, e) DocumentViewer?.ExecCommand(CType(s, PrintPreviewBarItem).Command)
+                If Unidos.Add(item) Then AddHandler item.ItemClick, Sub(s, e) DocumentViewer?.ExecCommand(CType(s, PrintPreviewBarItem).Command)
             Next
+
         End Sub
     End Class
 End Namespace

@@ -101,151 +101,37 @@ Namespace DevExpress.XtraReports.UI
         [Boolean]
     End Enum
 
-    ''' <summary>Appearance values that a control or a style sets; unset ones come from the style or the parent.</summary>
+    ''' <summary>Appearance values that a control or a style sets; those left unset (Nothing) come from the style or the parent.</summary>
     Public Class XRAppearanceObject
         Inherits Component
-        Friend ReadOnly Look As New Dictionary(Of String, Object)
         Public Property Name As String
-        Public Property Font As DXFont
-            Get
-                Return If(Look.ContainsKey("Font"), Look("Font"), Nothing)
-            End Get
-            Set(v As DXFont)
-                Look("Font") = v
-            End Set
-        End Property
-        Public Property ForeColor As Color
-            Get
-                Return If(Look.ContainsKey("ForeColor"), Look("ForeColor"), Color.Black)
-            End Get
-            Set(v As Color)
-                Look("ForeColor") = v
-            End Set
-        End Property
-        Public Property BackColor As Color
-            Get
-                Return If(Look.ContainsKey("BackColor"), Look("BackColor"), Color.Transparent)
-            End Get
-            Set(v As Color)
-                Look("BackColor") = v
-            End Set
-        End Property
-        Public Property BorderColor As Color
-            Get
-                Return If(Look.ContainsKey("BorderColor"), Look("BorderColor"), Color.Black)
-            End Get
-            Set(v As Color)
-                Look("BorderColor") = v
-            End Set
-        End Property
-        Public Property Borders As BorderSide
-            Get
-                Return If(Look.ContainsKey("Borders"), Look("Borders"), BorderSide.None)
-            End Get
-            Set(v As BorderSide)
-                Look("Borders") = v
-            End Set
-        End Property
-        Public Property BorderWidth As Single
-            Get
-                Return If(Look.ContainsKey("BorderWidth"), Look("BorderWidth"), 1.0F)
-            End Get
-            Set(v As Single)
-                Look("BorderWidth") = v
-            End Set
-        End Property
-        Public Property Padding As PaddingInfo
-            Get
-                Return If(Look.ContainsKey("Padding"), Look("Padding"), New PaddingInfo(0, 0, 0, 0, 100.0F))
-            End Get
-            Set(v As PaddingInfo)
-                Look("Padding") = v
-            End Set
-        End Property
-        Public Property TextAlignment As TextAlignment
-            Get
-                Return If(Look.ContainsKey("TextAlignment"), Look("TextAlignment"), TextAlignment.TopLeft)
-            End Get
-            Set(v As TextAlignment)
-                Look("TextAlignment") = v
-            End Set
-        End Property
+        Public Font As DXFont
+        Public ForeColor, BackColor, BorderColor As Color?
+        Public Borders As BorderSide?
+        Public BorderWidth As Single?
+        Public Padding As PaddingInfo?
+        Public TextAlignment As TextAlignment?
+
+        Friend Function Look() As Dictionary(Of String, Object)
+            Return GetType(XRAppearanceObject).GetFields().Where(Function(f) f.GetValue(Me) IsNot Nothing).ToDictionary(Function(f) f.Name, Function(f) f.GetValue(Me))
+        End Function
     End Class
 
     Public Class XRControlStyle
         Inherits XRAppearanceObject
     End Class
 
-    ''' <summary>Which of the style's values win over the control's own (all of them unless set False).</summary>
+    ''' <summary>Which of the style's values win over the control's own: all of them, but those set False.</summary>
     Public Class StylePriority
-        Friend ReadOnly Off As New HashSet(Of String)
-        Private Sub Put(key As String, v As Boolean)
-            If v Then Off.Remove(key) Else Off.Add(key)
+        Public UseFont, UseForeColor, UseBackColor, UseBorderColor, UseBorders, UseBorderWidth, UsePadding, UseTextAlignment As Boolean
+        Public Sub New()
+            For Each f In GetType(StylePriority).GetFields()
+                f.SetValue(Me, True)
+            Next
         End Sub
-        Public Property UseFont As Boolean
-            Get
-                Return Not Off.Contains("Font")
-            End Get
-            Set(v As Boolean)
-                Put("Font", v)
-            End Set
-        End Property
-        Public Property UseForeColor As Boolean
-            Get
-                Return Not Off.Contains("ForeColor")
-            End Get
-            Set(v As Boolean)
-                Put("ForeColor", v)
-            End Set
-        End Property
-        Public Property UseBackColor As Boolean
-            Get
-                Return Not Off.Contains("BackColor")
-            End Get
-            Set(v As Boolean)
-                Put("BackColor", v)
-            End Set
-        End Property
-        Public Property UseBorderColor As Boolean
-            Get
-                Return Not Off.Contains("BorderColor")
-            End Get
-            Set(v As Boolean)
-                Put("BorderColor", v)
-            End Set
-        End Property
-        Public Property UseBorders As Boolean
-            Get
-                Return Not Off.Contains("Borders")
-            End Get
-            Set(v As Boolean)
-                Put("Borders", v)
-            End Set
-        End Property
-        Public Property UseBorderWidth As Boolean
-            Get
-                Return Not Off.Contains("BorderWidth")
-            End Get
-            Set(v As Boolean)
-                Put("BorderWidth", v)
-            End Set
-        End Property
-        Public Property UsePadding As Boolean
-            Get
-                Return Not Off.Contains("Padding")
-            End Get
-            Set(v As Boolean)
-                Put("Padding", v)
-            End Set
-        End Property
-        Public Property UseTextAlignment As Boolean
-            Get
-                Return Not Off.Contains("TextAlignment")
-            End Get
-            Set(v As Boolean)
-                Put("TextAlignment", v)
-            End Set
-        End Property
+        Friend Function Uses(key As String) As Boolean
+            Return CBool(GetType(StylePriority).GetField("Use" & key).GetValue(Me))
+        End Function
     End Class
 
     ''' <summary>Binds a property (Text, Visible, ImageUrl, ImageSource...) to an expression.</summary>
