@@ -56,6 +56,8 @@ Namespace DevExpress.XtraEditors
         Inherits Control
         Private _valor As Object
         Private _mostrando As Boolean
+        Private _tecleado As Boolean
+        Private _pendiente As Boolean
         Protected ReadOnly Item As RepositoryItem
         Public Event EditValueChanged As EventHandler
         Public Event EditValueChanging As ChangingEventHandler
@@ -72,6 +74,7 @@ Namespace DevExpress.XtraEditors
             AddHandler interno.KeyPress, Sub(s, e) OnKeyPress(e)
             AddHandler interno.KeyUp, Sub(s, e) OnKeyUp(e)
             AddHandler interno.MouseDown, Sub(s, e) OnMouseDown(e)
+            AddHandler interno.Leave, Sub() If _pendiente Then Escribir()
             Size = New Size(100, 20)
         End Sub
 
@@ -102,18 +105,46 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Protected Overridable Sub OnEditValueChanged()
+            If _tecleado Then _pendiente = True Else Escribir()
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             OnTextChanged(EventArgs.Empty)
         End Sub
 
-        ''' <summary>Called by the inner control when the user changes what it shows.</summary>
-        Protected Sub ValorDelInterior(value As Object)
+        ''' <summary>
+        ''' Writes the editor's value through its bindings to the bound row where it differs from
+        ''' the row's value, as a posted edit does: at once when set, on leaving when typed.
+        ''' </summary>
+        Private Sub Escribir()
+            _pendiente = False
+            For Each b As Binding In DataBindings
+                Dim m = b.BindingManagerBase
+                If m Is Nothing OrElse m.Count = 0 OrElse m.Position < 0 OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Continue For
+                Dim p = m.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+                Dim propio = TypeDescriptor.GetProperties(Me)(b.PropertyName)
+                If p Is Nothing OrElse p.IsReadOnly OrElse propio Is Nothing Then Continue For
+                Dim actual = p.GetValue(m.Current)
+                Dim nuevo = propio.GetValue(Me)
+                If nuevo Is Nothing OrElse (TypeOf nuevo Is String AndAlso p.PropertyType IsNot GetType(String) AndAlso CStr(nuevo) = "") Then nuevo = DBNull.Value
+                If Convert.ToString(actual) = Convert.ToString(nuevo) Then Continue For
+                Try
+                    Dim tipo = If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)
+                    If Not IsDBNull(nuevo) AndAlso tipo IsNot GetType(Object) AndAlso Not tipo.IsInstanceOfType(nuevo) Then nuevo = Convert.ChangeType(nuevo, tipo)
+                    p.SetValue(m.Current, nuevo)
+                Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException OrElse TypeOf ex Is ArgumentException
+                End Try
+            Next
+        End Sub
+
+        ''' <summary>Called by the inner control when the user changes what it shows; typed text is written on leaving.</summary>
+        Protected Sub ValorDelInterior(value As Object, Optional tecleado As Boolean = False)
             If _mostrando Then Return
             _mostrando = True
+            _tecleado = tecleado
             Try
                 EditValue = value
             Finally
                 _mostrando = False
+                _tecleado = False
             End Try
         End Sub
 
@@ -204,7 +235,7 @@ Namespace DevExpress.XtraEditors
         End Sub
         Protected Sub New(item As RepositoryItemTextEdit)
             MyBase.New(item, New TextBox)
-            AddHandler Caja.TextChanged, Sub() ValorDelInterior(Leer(Caja.Text))
+            AddHandler Caja.TextChanged, Sub() ValorDelInterior(Leer(Caja.Text), True)
         End Sub
         Protected ReadOnly Property Caja As TextBox
             Get
@@ -432,7 +463,7 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             MyBase.New(New RepositoryItemComboBox, New ComboBox)
             Properties.Items.Cambio = AddressOf Llenar
-            AddHandler Lista.TextChanged, Sub() ValorDelInterior(If(Lista.SelectedIndex >= 0, Lista.SelectedItem, If(Lista.Text = "", Nothing, CObj(Lista.Text))))
+            AddHandler Lista.TextChanged, Sub() ValorDelInterior(If(Lista.SelectedIndex >= 0, Lista.SelectedItem, If(Lista.Text = "", Nothing, CObj(Lista.Text))), Lista.SelectedIndex < 0)
             AddHandler Lista.SelectedIndexChanged, Sub()
                                                        ValorDelInterior(Lista.SelectedItem)
                                                    End Sub
