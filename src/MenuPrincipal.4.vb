@@ -25,8 +25,10 @@ Partial Public Class MenuPrincipal
     '---- PRODUCTOS -----------------------------------------------------------------------------
 
     Private Sub BarButtonItem16_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem16.ItemClick
+        ' The products window opens on a new product, ready to be typed and saved there.
         VentanaProductos.Show()
         VentanaProductos.Select()
+        VentanaProductos.BDProductosBindingSource.AddNew()
     End Sub
 
     Private Sub BtnModificar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnModificar.ItemClick
@@ -288,7 +290,7 @@ Partial Public Class MenuPrincipal
             Dim Saldo As Double = Val(TotalDeuda.EditValue) - Pagado
 
             UltimoReciboTextEdit.Caption = Val(UltimoReciboTextEdit.Caption) + 1
-            Me.DatosEmpresaTableAdapter.UpdateNumeracion(UltimaFacturaTextEdit.Caption, UltimaCotizaTextEdit.Caption, UltimoReciboTextEdit.Caption, IdSpinEdit.Caption)
+            Me.DatosEmpresaTableAdapter.UpdateNumeracion(Val(UltimaFacturaTextEdit.Caption), UltimaCotizaTextEdit.Caption, UltimoReciboTextEdit.Caption, IdSpinEdit.Caption)
             NumeroPago.Text = UltimoReciboTextEdit.Caption
 
             Me.CotizacionTableAdapter.InsertPagoCredito(NumeroPago.Text, TextEdit2.Text, "05", "Pago de Credito No. " & TextEdit2.Text, 1, Pagado, FechaPago.Value.Date, GridCreditos.GetFocusedRowCellValue(colProveedor1).ToString, TipoPagoCredito.Text, UsuarioSis.Caption, "Pago Credito", "Terminada", Pagado, Nothing)
@@ -301,6 +303,9 @@ Partial Public Class MenuPrincipal
             Me.Validate()
             Me.CreditosBindingSource.EndEdit()
             Me.CreditosTableAdapter.Update(Me.BDDataSet.Creditos)
+            ' The group stays on the credit, now owing what is left.
+            TotalDeuda.EditValue = Saldo
+            ValorPagado.Text = "0"
 
             VerComprobante_Click(sender, e)
         End If
@@ -329,7 +334,7 @@ Partial Public Class MenuPrincipal
     ''' Shows in DocumentViewer2 the receipt of the focused credit's last payment.
     ''' </summary>
     Private Sub VerComprobante_Click(sender As Object, e As EventArgs) Handles VerComprobante.Click
-        Dim NoPago As String = "" & GridCreditos.GetFocusedRowCellValue(colNumeroPago).ToString
+        Dim NoPago As String = Convert.ToString(GridCreditos.GetFocusedRowCellValue(colNumeroPago))
         If NoPago = "" Then
             MsgBox("Este Credito no tiene Pagos Registrados...", MsgBoxStyle.Information, "Alerta")
             Exit Sub
