@@ -676,7 +676,6 @@ Namespace DevExpress.XtraEditors
         Public Property IndentBetweenImageAndText As Integer
         Public ReadOnly Property ImageOptions As New ButtonImageOptions
         Public Property ShowLineShadow As Boolean
-        Public Property UseMnemonic As Boolean
     End Class
 
     Public Delegate Sub HyperlinkClickEventHandler(sender As Object, e As HyperlinkClickEventArgs)

@@ -1181,6 +1181,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>Captions and rows of the visible columns, as the export writes them.</summary>
         Friend Function Contenido() As (Columnas As List(Of GridColumn), Filas As List(Of Object()))
             Dim cols = Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
+            If cols.Count = 0 Then cols = Columns.ToList()
             Dim filas As New List(Of Object())
             For r = 0 To RowCount - 1
                 Dim h = r
