@@ -487,7 +487,7 @@ Namespace BDDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
-        Public Overloads Overridable Function UpdateQuery(ByVal Cantidad As Global.System.Nullable(Of Integer), ByVal Valor As Global.System.Nullable(Of Decimal), ByVal Impuesto As Global.System.Nullable(Of Integer), ByVal Descuento As Global.System.Nullable(Of Integer), ByVal Total As Global.System.Nullable(Of Decimal), ByVal Original_NCotiza As String, ByVal Original_CodigoPro As String) As Integer
+        Public Overloads Overridable Function UpdateQuery(ByVal Cantidad As Global.System.Nullable(Of Integer), ByVal Valor As Global.System.Nullable(Of Decimal), ByVal Impuesto As Global.System.Nullable(Of Decimal), ByVal Descuento As Global.System.Nullable(Of Decimal), ByVal Total As Global.System.Nullable(Of Decimal), ByVal Original_NCotiza As String, ByVal Original_CodigoPro As String) As Integer
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(15)
             If (Cantidad.HasValue = true) Then
                 command.Parameters(0).Value = CType(Cantidad.Value,Integer)
@@ -500,12 +500,12 @@ Namespace BDDataSetTableAdapters
                 command.Parameters(1).Value = Global.System.DBNull.Value
             End If
             If (Impuesto.HasValue = true) Then
-                command.Parameters(2).Value = CType(Impuesto.Value,Integer)
+                command.Parameters(2).Value = CType(Impuesto.Value,Decimal)
             Else
                 command.Parameters(2).Value = Global.System.DBNull.Value
             End If
             If (Descuento.HasValue = true) Then
-                command.Parameters(3).Value = CType(Descuento.Value,Integer)
+                command.Parameters(3).Value = CType(Descuento.Value,Decimal)
             Else
                 command.Parameters(3).Value = Global.System.DBNull.Value
             End If
