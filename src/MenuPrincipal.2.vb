@@ -211,7 +211,7 @@ Partial Public Class MenuPrincipal
 
     End Sub
 
-    Private Sub SimpleButton63_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton63_Click(sender As Object, e As EventArgs) Handles SimpleButton65.Click
 
         ' Validate and EndEdit push pending edits into the dataset before UpdateAll writes them.
         ' Fill then reloads the saved categories.
@@ -234,7 +234,7 @@ Partial Public Class MenuPrincipal
 
     End Sub
 
-    Private Sub PictureBox7_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles ImagenProPictureBox.Click
 
         DatoFoto.Caption = FotoTextEdit4.Text.Trim
         VerFoto.Show()
@@ -344,7 +344,7 @@ Partial Public Class MenuPrincipal
         VerTablas.Select()
     End Sub
 
-    Private Sub MenuPrincipal_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub MenuPrincipal_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Both editors must hold a value, because ToString on a Nothing EditValue raises before
         ' Save runs.
         My.Settings.VistaPreviaDefinida = SinVistaPrevia.EditValue.ToString
