@@ -20,10 +20,6 @@ Public Class CatalogosTests
 
     ' The window is never shown, so its buttons cannot be pressed with PerformClick (which needs a
     ' visible button); their Click is raised as a press would.
-    Private Shared Sub Pulsar(boton As Button)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(boton, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Valor(sql As String, ParamArray valores() As Object) As Object
         Dim filas = BaseDeDatos.Consulta(sql, valores).Rows
         Return If(filas.Count = 0, Nothing, filas(0)(0))
