@@ -72,7 +72,7 @@ Partial Public Class MenuPrincipal
         Me.CotizacionTableAdapter.BuscarCotiza(Me.BDDataSet.Cotizacion, NCotizaCotiza.Text)
         NReciboTextEdit.Caption = ""
         NFacturaTextEdit.Caption = ""
-        Dim Tipo As String = ""
+        Dim TipoPago As String = ""
         If Me.CotizacionBindingSource.Count > 0 Then
             Dim Linea As DataRowView = Me.CotizacionBindingSource(0)
             NReciboTextEdit.Caption = Linea("NRecibo").ToString
@@ -84,10 +84,10 @@ Partial Public Class MenuPrincipal
                 RTNTextEdit1Cliente.Text = Linea("CodigoCliente").ToString
             End If
             If Linea("ObservacionesCotiza").ToString <> "" Then ObservacionesCot.Text = Linea("ObservacionesCotiza").ToString
-            Tipo = Linea("TipodePago").ToString
+            TipoPago = Linea("TipodePago").ToString
         End If
         CargarTransacciones()
-        If Tipo <> "" Then TipoPagoCot.Text = Tipo
+        If TipoPago <> "" Then TipoPagoCot.Text = TipoPago
         NoCotizaVP.Text = NCotizaCotiza.Text
         NoReciboVP.Text = NReciboTextEdit.Caption
         NoFacturaVP.Text = NFacturaTextEdit.Caption
@@ -199,11 +199,11 @@ Partial Public Class MenuPrincipal
     ''' </summary>
     Public Function GenerarSerial(ByVal Texto As String) As String
         Dim Hash() As Byte = System.Security.Cryptography.MD5.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(UCase(Texto)))
-        Dim Serial As String = ""
+        Dim Clave As String = ""
         For i As Integer = 0 To 7
-            Serial = Serial & Hash(i).ToString("X2") & If(i Mod 2 = 1 And i < 7, "-", "")
+            Clave = Clave & Hash(i).ToString("X2") & If(i Mod 2 = 1 And i < 7, "-", "")
         Next
-        Return Serial
+        Return Clave
     End Function
 
     ''' <summary>
