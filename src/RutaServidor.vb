@@ -24,10 +24,9 @@ Public Class RutaServidor
         Dim anterior As New DbConnectionStringBuilder With {.ConnectionString = My.Settings.Conexion}
         Dim cadena As String = "Provider=" & anterior("Provider").ToString & ";Data Source=" & RutaTextEdit.Text.Trim
 
-        ' The adapters read My.Settings.Conexion, the reports the connection string
-        ' RaldeVan.Settings.Conexion: both are written into the program's config file and reloaded,
-        ' so every adapter and report opened from now on uses the new file. Under Mono the setting
-        ' is read from applicationSettings, under .NET from connectionStrings, so both are written.
+        ' The adapters read My.Settings.Conexion (from connectionStrings under .NET, from
+        ' applicationSettings under Mono) and the reports the connection string
+        ' RaldeVan.Settings.Conexion: all three are written into the program's config file.
         Dim config As Configuration = ConfigurationManager.OpenMappedExeConfiguration(New ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}, ConfigurationUserLevel.None)
         config.ConnectionStrings.ConnectionStrings("RaldeVan.My.MySettings.Conexion").ConnectionString = cadena
         config.ConnectionStrings.ConnectionStrings("RaldeVan.Settings.Conexion").ConnectionString = cadena
@@ -35,11 +34,13 @@ Public Class RutaServidor
         seccion.Settings.Get("Conexion").Value.ValueXml.InnerText = cadena
         seccion.SectionInformation.ForceSave = True
         config.Save(ConfigurationSaveMode.Modified)
-        ConfigurationManager.RefreshSection("connectionStrings")
-        ConfigurationManager.RefreshSection("applicationSettings/RaldeVan.My.MySettings")
-        My.Settings.Reload()
 
-        MsgBox("Ruta del Servidor guardada...", MsgBoxStyle.Information, "RUTA DEL SERVIDOR")
-        Me.Close()
+        ' The open windows keep their connections and Mono keeps the connection strings it has
+        ' read, so the new file is opened from the next start on.
+        If MsgBox("Ruta del Servidor guardada... El Sistema debe reiniciarse para abrir la nueva Base de Datos. Desea reiniciarlo ahora?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "RUTA DEL SERVIDOR") = MsgBoxResult.Yes Then
+            Application.Restart()
+        Else
+            Me.Close()
+        End If
     End Sub
 End Class

@@ -1,25 +1,18 @@
 Imports System.Configuration
-Imports System.Reflection
 Imports RaldeVan
-Imports RaldeVan.BDDataSetTableAdapters
 
 ' The windows Acceso, VerFoto, RutaServidor, PagoMultipleCredito, ControlGastosTienda and
 ' VentanaProductos, each driven through its own editors and buttons.
 Public Class VentanasTests
     Implements IDisposable
 
-    ' The program's own default instance of the main window (My.Forms.MenuPrincipal), which the
-    ' windows reach as MenuPrincipal.
-    Private Shared ReadOnly Formas As Object = GetType(MenuPrincipal).Assembly.GetType("RaldeVan.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-    Private Shared ReadOnly Instancia As PropertyInfo = Formas.GetType().GetProperty("MenuPrincipal", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
-
     Private Shared Function Principal() As MenuPrincipal
-        Return CType(Instancia.GetValue(Formas), MenuPrincipal)
+        Return Global.RaldeVan.My.MyProject.Forms.MenuPrincipal
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Principal().Dispose()
-        Instancia.SetValue(Formas, Nothing)
+        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal.Dispose()
+        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal = Nothing
     End Sub
 
     Private Shared Function Usuario(nombre As String, clave As String) As Acceso
@@ -74,30 +67,30 @@ Public Class VentanasTests
         End Using
     End Sub
 
-    ' The new Data Source goes into the test's own config file, so the test puts the first one back.
+    ' The new Data Source goes into the program's config file, which the next start reads; the
+    ' restart is declined, and the test puts the file back.
     <Fact>
     Public Sub RutaServidor_GuardaOtraBaseDeDatos()
-        Dim otra = Path.Combine(BaseDeDatos.Nueva(), "BD.db")
-        BaseDeDatos.Consulta("INSERT INTO UnidadesMedidas (UnidadMedida) VALUES (?)", "Caja")
         Dim carpeta = BaseDeDatos.Nueva()
-        Mensajes.Activar()
         Dim ventana As New RutaServidor
         ventana.Show()
         Assert.Equal(Path.Combine(carpeta, "BD.db"), ventana.RutaTextEdit.Text)
-        ventana.RutaTextEdit.Text = otra
-        ventana.SimpleButton2.PerformClick()
+
+        Dim archivo = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
+        Dim original = File.ReadAllText(archivo)
         Try
-            Dim tabla As New BDDataSet.UnidadesMedidasDataTable
-            Call New UnidadesMedidasTableAdapter().Fill(tabla)
-            Assert.Equal("Caja", tabla.Rows(0)("UnidadMedida"))
-            Assert.EndsWith(otra, ConfigurationManager.ConnectionStrings("RaldeVan.Settings.Conexion").ConnectionString)
-        Finally
-            ventana = New RutaServidor
-            ventana.Show()
-            ventana.RutaTextEdit.Text = "|DataDirectory|\BD.db"
+            Mensajes.Activar(DialogResult.No)
+            ventana.RutaTextEdit.Text = "/srv/tienda/BD.db"
             ventana.SimpleButton2.PerformClick()
+            Dim config = ConfigurationManager.OpenMappedExeConfiguration(New ExeConfigurationFileMap With {.ExeConfigFilename = archivo}, ConfigurationUserLevel.None)
+            Dim esperada = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=/srv/tienda/BD.db"
+            Assert.Equal(esperada, config.ConnectionStrings.ConnectionStrings("RaldeVan.Settings.Conexion").ConnectionString)
+            Assert.Equal(esperada, config.ConnectionStrings.ConnectionStrings("RaldeVan.My.MySettings.Conexion").ConnectionString)
+            Assert.Equal(esperada, CType(config.GetSection("applicationSettings/RaldeVan.My.MySettings"), ClientSettingsSection).Settings.Get("Conexion").Value.ValueXml.InnerText)
+            Assert.True(ventana.IsDisposed)
+        Finally
+            File.WriteAllText(archivo, original)
         End Try
-        Assert.EndsWith("|DataDirectory|\BD.db", ConfigurationManager.ConnectionStrings("RaldeVan.Settings.Conexion").ConnectionString)
     End Sub
 
     <Fact>
@@ -153,9 +146,12 @@ Public Class VentanasTests
             ventana.Show()
             Assert.Equal(2, ventana.MedidaComboBox.Items.Count)
             ventana.BindingNavigatorAddNewItem.PerformClick()
+            ' The unit is picked first; leaving the list for the next field writes it to the product.
+            ventana.MedidaComboBox.Select()
+            ventana.MedidaComboBox.SelectedIndex = 1
+            ventana.CodigoBarraTextEdit.Select()
             ventana.CodigoBarraTextEdit.EditValue = "750100"
             ventana.NombreTextEdit.EditValue = "Arroz"
-            ventana.MedidaComboBox.SelectedIndex = 1
             ventana.BDProductosBindingNavigatorSaveItem.PerformClick()
         End Using
         Dim producto = BaseDeDatos.Consulta("SELECT CodigoBarra, Nombre, Medida FROM BDProductos").Rows
