@@ -32,11 +32,17 @@ Public Class Acceso
         With My.Forms.MenuPrincipal
             .UsuarioSis.Caption = usuario("Nombre").ToString
             .OpMenuPrincipal.Visible = Op(1)                 ' Menu Principales
+            ' Each area's menu: its ribbon page and its window in MenuVentanas.
             .OpVentas.Visible = Op(2)                        ' Menu Ventas/Salidas
+            .SalidaProducto.PageVisible = Op(2)
             .OpProductos.Visible = Op(3)                     ' Menu Productos
+            .OpcionesProductos.PageVisible = Op(3)
             .OpClientes.Visible = Op(4)                      ' Menu Clientes
+            .OpcionesClientes.PageVisible = Op(4)
             .OpProveedor.Visible = Op(5)                     ' Menu Proveedores
+            .OpcionesProveedores.PageVisible = Op(5)
             .OpCreditos.Visible = Op(6)                      ' Menu Creditos
+            .OpcionesCredito.PageVisible = Op(6)
             ' Menu Imprimir: the print page is shown with each preview, so its groups carry the permission.
             For Each grupo As DevExpress.XtraBars.Ribbon.RibbonPageGroup In .OpRibbonImprimir.Groups
                 grupo.Visible = Op(7)
