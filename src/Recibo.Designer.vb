@@ -208,7 +208,6 @@ Partial Class Recibo
         XrLabel14.Name = "XrLabel14"
         XrLabel14.SizeF = New SizeF(750.0!, 20.0!)
         XrLabel14.TextAlignment = TextAlignment.TopRight
-        XrLabel14.TextFormatString = " {0}"
         '
         'XrLabel15
         '
@@ -217,7 +216,6 @@ Partial Class Recibo
         XrLabel15.Name = "XrLabel15"
         XrLabel15.SizeF = New SizeF(750.0!, 20.0!)
         XrLabel15.TextAlignment = TextAlignment.TopRight
-        XrLabel15.TextFormatString = " {0}"
         '
         'XrLabel16
         '

@@ -198,7 +198,6 @@ Partial Class ReciboPOS
         XrLabel13.Name = "XrLabel13"
         XrLabel13.SizeF = New SizeF(280.0!, 20.0!)
         XrLabel13.TextAlignment = TextAlignment.TopRight
-        XrLabel13.TextFormatString = " {0}"
         '
         'XrLabel14
         '
@@ -207,7 +206,6 @@ Partial Class ReciboPOS
         XrLabel14.Name = "XrLabel14"
         XrLabel14.SizeF = New SizeF(280.0!, 20.0!)
         XrLabel14.TextAlignment = TextAlignment.TopRight
-        XrLabel14.TextFormatString = " {0}"
         '
         'XrLabel15
         '
