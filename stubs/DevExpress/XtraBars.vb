@@ -631,12 +631,19 @@ Namespace DevExpress.XtraBars.Ribbon
                 Dim fila As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
                 For Each g In p.Groups
                     If Not g.Visible Then Continue For
-                    Dim caja As New GroupBox With {.Text = g.Text, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
-                    Dim items As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoSize = True, .FlowDirection = FlowDirection.TopDown, .Height = 80, .WrapContents = True}
+                    ' Items go down in columns of up to three, the box as wide as its columns.
+                    Dim caja As New GroupBox With {.Text = g.Text}
+                    Dim x = 6, y = 18, ancho = 0
                     For Each l In g.ItemLinks
-                        items.Controls.Add(l.Item.Vista())
+                        Dim c = l.Item.Vista()
+                        Dim medida = c.GetPreferredSize(Size.Empty)
+                        If y > 18 AndAlso y + medida.Height > 100 Then x += ancho + 6 : y = 18 : ancho = 0
+                        c.Bounds = New Rectangle(x, y, medida.Width, medida.Height)
+                        y += medida.Height + 3
+                        ancho = Math.Max(ancho, medida.Width)
+                        caja.Controls.Add(c)
                     Next
-                    caja.Controls.Add(items)
+                    caja.Size = New Size(Math.Max(x + ancho + 6, TextRenderer.MeasureText(If(g.Text, ""), caja.Font).Width + 12), 104)
                     fila.Controls.Add(caja)
                 Next
                 tab.Controls.Add(fila)

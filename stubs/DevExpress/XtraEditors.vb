@@ -362,8 +362,12 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ''' <summary>Hidden on its form; shown only inside the popup of its PopupContainerEdit.</summary>
     Public Class PopupContainerControl
         Inherits PanelControl
+        Public Sub New()
+            Visible = False
+        End Sub
         Public Property OwnerEdit As PopupContainerEdit
     End Class
 
