@@ -44,9 +44,8 @@ Partial Public Class MenuPrincipal
 
     Private Sub SimpleButton8_Click(sender As Object, e As EventArgs) Handles SimpleButton8.Click
         ' Takes the product focused in the search popup with the quantity chosen there.
-        CodigoBarraComboBox.Text = BDProductosBindingSource.Current("CodigoBarra")
         CantidadCotiza.Value = CantidadSpinEdit.Value
-        BuscarPrecioDescuento()
+        CantidadCotiza_EditValueChanged(sender, e)
         CodigoBarraP.ClosePopup()
         BtnAgregarCotiza_Click(sender, e)
     End Sub
@@ -85,26 +84,17 @@ Partial Public Class MenuPrincipal
     '---- LINEAS DE LA ORDEN ------------------------------------------------------------------
 
     Private Sub BtnAgregarCotiza_Click(sender As Object, e As EventArgs) Handles BtnAgregarCotiza.Click
-        If CodigoBarraComboBox.Text = Nothing Then
-            MsgBox("Debe Seleccionar un Producto...", MsgBoxStyle.Information, "FALTAN DATOS")
-            Exit Sub
-        End If
-
-        Me.CotizacionTableAdapter.BuscarCotiza(Me.BDDataSet.Cotizacion, NCotizaCotiza.Text)
-        Dim fila As Integer = CotizacionBindingSource.Find("CodigoBarra", CodigoBarraComboBox.Text)
+        ' The product is the one in the line editor (BuscarPrecioDescuento); the lines are those
+        ' of the order, as Totales left them.
+        Dim fila As Integer = CotizacionBindingSource.Find("CodigoBarra", CodigoBarraPro.Caption)
         If fila > -1 Then
             ' The product is already in the order, so its line grows by the quantity added.
-            Dim Linea As Object = CotizacionBindingSource(fila)
+            Dim Linea As DataRowView = CotizacionBindingSource(fila)
             Me.CotizacionTableAdapter.UpdateQuery(Val(Linea("Cantidad")) + CantidadCotiza.Value, CostoVentaCotiza.Text, Val(Linea("Impuesto")) + CDbl(ValorImpuestoCotiza.Text), Val(Linea("Descuento")) + CDbl(ValorDescuentoCotiza.Text), Val(Linea("Total")) + CDbl(TotalValorProducto.Text), NCotizaCotiza.Text, IDProducto.Caption)
         Else
             Me.CotizacionTableAdapter.InsertProductoCotiza(IDProducto.Caption, NombreProductoSalida.Text, CantidadCotiza.Value, CostoVentaCotiza.Text, ValorImpuestoCotiza.Text, TotalValorProducto.Text, ValorDescuentoCotiza.Text, CostoCompraTextEdit.Text, CategoriaPro.Caption, ProveedorPro.Caption, NCotizaCotiza.Text, MarcaPro.Caption, CodigoBarraPro.Caption, FechaCotiza.Value, ImpuestoProducto.Text)
         End If
         Totales()
-
-        CodigoBarraComboBox.Text = Nothing
-        NombreProductoSalida.Text = Nothing
-        DescuentoProducto.Text = "0"
-        TotalValorProducto.Text = "0"
         CodigoBarraSalida.Focus()
     End Sub
 
@@ -278,7 +268,6 @@ Partial Public Class MenuPrincipal
         Dim Reporte As New VerFacturas
         DocumentViewer1.DocumentSource = Reporte
         Reporte.Parameters("BPorFactura").Value = NoFacturaVP.Text
-        Reporte.FilterString = "[NFactura] = ?BPorFactura"
         Reporte.CreateDocument()
         Vista.PageVisible = True
         MenuVentanas.SelectedTabPage = Vista
@@ -424,6 +413,11 @@ Partial Public Class MenuPrincipal
         Me.LugaresAlmacenTableAdapter.Fill(Me.BDDataSet.LugaresAlmacen)
         Me.TiposDescuentosTableAdapter.Fill(Me.BDDataSet.TiposDescuentos)
         Me.UsuariosTableAdapter.Fill(Me.BDDataSet.Usuarios)
+        NomEmpresa.Caption = Me.DatosEmpresaBindingSource.Current("Nombre").ToString
+        IdSpinEdit.Caption = Me.DatosEmpresaBindingSource.Current("Id").ToString
+        UltimaFacturaTextEdit.Caption = Me.DatosEmpresaBindingSource.Current("UltimaFactura").ToString
+        UltimaCotizaTextEdit.Caption = Me.DatosEmpresaBindingSource.Current("UltimaCotiza").ToString
+        UltimoReciboTextEdit.Caption = Me.DatosEmpresaBindingSource.Current("UltimoRecibo").ToString
         llenarCreditosClientes()
         CargarCotiza()
     End Sub

@@ -1,0 +1,188 @@
+Imports System.Reflection
+Imports DevExpress.XtraReports.UI
+Imports RaldeVan
+
+''' <summary>The main window as the program reaches it (My.Forms.MenuPrincipal), never shown.</summary>
+Friend Module Principal
+    Private ReadOnly Formas As Object = GetType(MenuPrincipal).Assembly.GetType("RaldeVan.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+    Private ReadOnly Instancia As PropertyInfo = Formas.GetType().GetProperty("MenuPrincipal")
+
+    Function Ventana() As MenuPrincipal
+        Return CType(Instancia.GetValue(Formas), MenuPrincipal)
+    End Function
+
+    ''' <summary>Closes the windows the test opened and drops the main window.</summary>
+    Sub Cerrar()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+        Ventana().Dispose()
+        Instancia.SetValue(Formas, Nothing)
+        Global.RaldeVan.My.MySettings.Default.FormatoImprimir = "Papel Carta"
+    End Sub
+
+    ''' <summary>Raises an event of a control of the hidden window, e.g. Click or Leave.</summary>
+    Sub Lanzar(c As Control, Optional evento As String = "Click")
+        GetType(Control).GetMethod("On" & evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Function Textos(r As XtraReport) As List(Of String)
+        Return r.Pages.SelectMany(Function(p) p.Bricks).Select(Function(b) b.Text).ToList()
+    End Function
+
+    Function Valor(sql As String) As Object
+        Return BaseDeDatos.Consulta(sql).Rows(0)(0)
+    End Function
+End Module
+
+''' <summary>
+''' The sale through MenuPrincipal's handlers: order, lines, payment, documents, cash windows.
+''' Two products: Cafe (111, 100 + 15% tax, cost 60, stock 10) and Azucar (222, 20, no tax,
+''' stock 5); one payment type, EFECTIVO. With no cash printer (ImpresoraCaja "Ninguna") the
+''' receipt is rendered in the viewer and to an image file, here in the test's folder.
+''' </summary>
+Public Class VentaTests
+    Implements IDisposable
+
+    Private ReadOnly mp As MenuPrincipal
+    Private ReadOnly Carpeta As String = Environment.CurrentDirectory
+
+    Public Sub New()
+        Environment.CurrentDirectory = BaseDeDatos.Nueva()
+        BaseDeDatos.Consulta("INSERT INTO BDProductos (CodigoBarra, Nombre, CostoCompra, CostoVenta, Cantidad, Impuesto) VALUES ('111', 'Cafe', 60, 100, 10, 15), ('222', 'Azucar', 10, 20, 5, 0)")
+        BaseDeDatos.Consulta("INSERT INTO FormasPago (TipoPago, DeCredito) VALUES ('EFECTIVO', 0)")
+        Mensajes.Activar()
+        mp = Ventana()
+        ' The data and counters that Load shows, through the window's reload item.
+        mp.UsuarioSis.Caption = "Ana"
+        mp.BarButtonItem86.PerformClick()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Cerrar()
+        Environment.CurrentDirectory = Carpeta
+    End Sub
+
+    Private Sub Escanear(codigo As String)
+        mp.CodigoBarraSalida.Text = codigo
+        Lanzar(mp.CodigoBarraSalida, "Leave")
+    End Sub
+
+    Private Sub Agregar(ParamArray codigos() As String)
+        For Each codigo In codigos
+            Escanear(codigo)
+            Lanzar(mp.BtnAgregarCotiza)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Venta_PorRecibo()
+        mp.NuevaOrden1.PerformClick()
+        Assert.Equal("1", mp.NCotizaCotiza.Text)
+        Assert.Equal(1L, Valor("SELECT UltimaCotiza FROM DatosEmpresa"))
+
+        Agregar("111", "111", "222")
+        Assert.Equal({2.0, 230.0, 30.0}, {mp.ListadeSalidas.GetRowCellValue(0, mp.colCantidad1), mp.ListadeSalidas.GetRowCellValue(0, mp.colTotal), mp.ListadeSalidas.GetRowCellValue(0, mp.colImpuesto)})
+        ' 10% off the Cafe line, then Azucar out
+        mp.ListadeSalidas.FocusedRowHandle = 0
+        mp.DescuentoProducto.Text = "10"
+        Lanzar(mp.SimpleButton69)
+        mp.ListadeSalidas.FocusedRowHandle = 1
+        Lanzar(mp.BtnQuitarCotiza)
+        Assert.Equal(1, mp.ListadeSalidas.RowCount)
+        Assert.Equal({"210", "30", "DOSCIENTOS DIEZ CON 00/100"}, {mp.TotalCotizacion.Text, mp.TotImpuesto.Text, mp.ValorLetras.Text})
+
+        Lanzar(mp.DARSALIDA)
+        Assert.Equal("210", mp.GranTotal.Text)
+        mp.TPagoFinal.SelectedItem = "EFECTIVO"
+        mp.EfectivoPaga.Text = "250"
+        Assert.Equal("-40", mp.Cambio.Text)
+        Lanzar(mp.BntReciboVentas)
+
+        Dim fila = BaseDeDatos.Consulta("SELECT NRecibo, TipoEstado, TipodePago, TotalCotiza, Responsable FROM Cotizacion WHERE NCotiza = '1'").Rows(0)
+        Assert.Equal(New Object() {"1", "Terminada", "EFECTIVO", 210.0, "Ana"}, fila.ItemArray)
+        Assert.Equal(1L, Valor("SELECT UltimoRecibo FROM DatosEmpresa"))
+        Assert.Equal({8.0, 5.0}, BaseDeDatos.Consulta("SELECT Cantidad FROM BDProductos ORDER BY Id").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Contains("Cafe", Textos(CType(mp.DocumentViewer1.DocumentSource, Recibo)))
+    End Sub
+
+    <Fact>
+    Public Sub Venta_PorFactura()
+        mp.NuevaOrden1.PerformClick()
+        Agregar("111", "111", "222")
+        Lanzar(mp.DARSALIDA)
+        mp.TPagoFinal.SelectedItem = "EFECTIVO"
+        Lanzar(mp.TerminarVenta)
+
+        Dim fila = BaseDeDatos.Consulta("SELECT NFactura, TipoEstado, TotalCotiza FROM Cotizacion WHERE NCotiza = '1' AND CodigoBarra = '222'").Rows(0)
+        Assert.Equal(New Object() {"00000001", "Terminada", 250.0}, fila.ItemArray)
+        Assert.Equal(1L, Valor("SELECT UltimaFactura FROM DatosEmpresa"))
+        Assert.Equal(8.0, Valor("SELECT Cantidad FROM BDProductos WHERE CodigoBarra = '111'"))
+        Assert.Same(mp.Vista, mp.MenuVentanas.SelectedTabPage)
+        Assert.Contains("Azucar", Textos(CType(mp.DocumentViewer1.DocumentSource, VerFacturas)))
+    End Sub
+
+    <Fact>
+    Public Sub Venta_ErroresQueAvisa()
+        mp.NuevaOrden1.PerformClick()
+        Lanzar(mp.DARSALIDA)
+        Escanear("999")
+        Assert.Equal({"FALTAN DATOS: La Orden no tiene Productos...", ": No Existe este codigo o Producto en la Base de Datos..."}, Mensajes.Vistos)
+
+        ' no payment type chosen
+        Mensajes.Activar()
+        Agregar("222")
+        Lanzar(mp.DARSALIDA)
+        Lanzar(mp.BntReciboVentas)
+        Lanzar(mp.TerminarVenta)
+        Assert.Equal({"FALTAN DATOS: Debe Seleccionar un Tipo de Pago...", "FALTAN DATOS: Debe Seleccionar un Tipo de Pago..."}, Mensajes.Vistos)
+        Assert.Equal(DBNull.Value, Valor("SELECT TipoEstado FROM Cotizacion"))
+    End Sub
+
+    ''' <summary>Every print and preview button, on an order with a receipt (5) and one with an invoice (6).</summary>
+    <Fact>
+    Public Sub Imprimir_MuestraCadaDocumento()
+        BaseDeDatos.Consulta("INSERT INTO Cotizacion (NCotiza, NRecibo, NFactura, CodigoPro, Producto, Cantidad, Valor, Total, TotalCotiza, Fecha, TipoEstado) VALUES ('5', '3', '', '1', 'Cafe', 1, 100, 115, 115, ?, 'Terminada'), ('6', '', '00000007', '2', 'Azucar', 1, 20, 20, 20, ?, 'Terminada')", Date.Today, Date.Today)
+        For Each paso In {("5", CObj(mp.ImprimirCot), GetType(VerCotizacion)), ("5", mp.BarButtonItem93, GetType(Proforma)),
+                          ("5", mp.ImprimirReci, GetType(Recibo)), ("5", mp.SimpleButton44, GetType(VerCotizacion)), ("5", mp.SimpleButton45, GetType(Recibo)),
+                          ("6", mp.ImprimirFac, GetType(VerFacturas)), ("6", mp.SimpleButton46, GetType(VerFacturas))}
+            mp.NCotizaCotiza.Text = paso.Item1
+            Lanzar(mp.BtnBuscarCotiza)
+            mp.DocumentViewer1.DocumentSource = Nothing
+            mp.MenuVentanas.SelectedTabPage = mp.SalidaProducto
+            If TypeOf paso.Item2 Is Control Then Lanzar(paso.Item2) Else CType(paso.Item2, DevExpress.XtraBars.BarItem).PerformClick()
+            Assert.IsType(paso.Item3, mp.DocumentViewer1.DocumentSource)
+            Assert.Contains(If(paso.Item1 = "5", "Cafe", "Azucar"), Textos(mp.DocumentViewer1.DocumentSource))
+            ' the receipt, with no cash printer, goes to an image instead of the preview
+            If paso.Item3 IsNot GetType(Recibo) Then Assert.Same(mp.Vista, mp.MenuVentanas.SelectedTabPage)
+        Next
+
+        ' the format chosen in Vista is the one the quote is printed in
+        mp.MetodoImprimir.SelectedItem = "Papel POS"
+        mp.ImprimirCot.PerformClick()
+        Assert.IsType(Of VerCotizacionPOS)(mp.DocumentViewer1.DocumentSource)
+        mp.BarButtonItem13.PerformClick()
+        Assert.Same(mp.SalidaProducto, mp.MenuVentanas.SelectedTabPage)
+        Assert.False(mp.Vista.PageVisible)
+    End Sub
+
+    <Fact>
+    Public Sub Caja_AbreSusVentanas()
+        mp.NuevaOrden1.PerformClick()
+        Agregar("111", "111", "222")
+        mp.BarButtonItem90.PerformClick()
+        mp.BarButtonItem91.PerformClick()
+        mp.BarButtonItem92.PerformClick()
+        mp.BarButtonItem17.PerformClick()
+        mp.BarButtonItem87.PerformClick()
+        Dim abiertas = Application.OpenForms.Cast(Of Form).ToList()
+        Assert.Equal("1", abiertas.OfType(Of AperturaCaja).Single().UltimaCotizaTextEdit.Text)
+        Assert.Equal("1", abiertas.OfType(Of CierreCaja).Single().UltimaCotizaTextEdit.Text)
+        Assert.Equal("1", abiertas.OfType(Of GastosDiarios).Single().UltimaCotizaTextEdit.Text)
+        Assert.Equal("250", abiertas.OfType(Of Pagar).Single().GranTotal.Text)
+        Assert.Equal(2, abiertas.OfType(Of Exoneradas).Single().BDDataSet.Cotizacion.Rows.Count)
+
+        mp.BarButtonItem94.PerformClick()
+        Assert.Equal({"RaldeVan: No hay Ninguna Impresora de Caja Configurada..."}, Mensajes.Vistos)
+    End Sub
+End Class
