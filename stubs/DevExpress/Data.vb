@@ -17,16 +17,6 @@ Namespace DevExpress.Data
         Descending
     End Enum
 
-    Public Enum UnboundColumnType
-        Bound
-        [Integer]
-        [Decimal]
-        [DateTime]
-        [String]
-        [Boolean]
-        [Object]
-    End Enum
-
 End Namespace
 
 Namespace DevExpress.Data.Mask

@@ -16,21 +16,6 @@ Namespace DevExpress.Utils
         Far
     End Enum
 
-    Public Enum VertAlignment
-        [Default]
-        Top
-        Center
-        Bottom
-    End Enum
-
-    Public Enum Locations
-        [Default]
-        Top
-        Bottom
-        Left
-        Right
-    End Enum
-
     Public Enum WordWrap
         [Default]
         Wrap
@@ -60,12 +45,10 @@ Namespace DevExpress.Utils
         Public Property UseForeColor As Boolean
         Public Property UseBorderColor As Boolean
         Public Property UseTextOptions As Boolean
-        Public Property UseImage As Boolean
     End Class
 
     Public Class TextOptions
         Public Property HAlignment As HorzAlignment
-        Public Property VAlignment As VertAlignment
         Public Property WordWrap As WordWrap
         Public Property Trimming As Trimming
     End Class
@@ -73,16 +56,11 @@ Namespace DevExpress.Utils
     Public Class AppearanceObject
         Public Property Font As Font
         Public Property BackColor As Color
-        Public Property BackColor2 As Color
         Public Property ForeColor As Color
         Public Property BorderColor As Color
         Public Property Image As Image
         Public Property Options As New AppearanceOptions
         Public Property TextOptions As New TextOptions
-    End Class
-
-    Public Class AppearanceDefault
-        Inherits AppearanceObject
     End Class
 
     ''' <summary>Display format of a value: FormatString applied as String.Format does.</summary>
@@ -96,19 +74,6 @@ Namespace DevExpress.Utils
             If TypeOf value Is IFormattable Then Return DirectCast(value, IFormattable).ToString(FormatString, Nothing)
             Return value.ToString()
         End Function
-    End Class
-
-    Public Class ImageCollection
-        Inherits Component
-        Public ReadOnly Property Images As New List(Of Image)
-    End Class
-
-    Public Class SuperToolTip
-        Public ReadOnly Property Items As New List(Of Object)
-    End Class
-
-    Public Class ToolTipController
-        Inherits Component
     End Class
 
 End Namespace
@@ -131,8 +96,6 @@ Namespace DevExpress.Utils.Behaviors
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
-        Public Sub Attach(Of T)(target As Object, settings As Action(Of Object))
-        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -152,13 +115,7 @@ Namespace DevExpress.LookAndFeel
 
     Public Class UserLookAndFeel
         Public Shared ReadOnly Property [Default] As New UserLookAndFeel
-        Public Property SkinName As String
         Public Property Style As LookAndFeelStyle
-        Public Property UseDefaultLookAndFeel As Boolean = True
-        Public Property UseWindowsXPTheme As Boolean
-        Public Sub SetSkinStyle(skinName As String)
-            Me.SkinName = skinName
-        End Sub
     End Class
 
     Public Class DefaultLookAndFeel

@@ -54,13 +54,6 @@ Namespace DevExpress.XtraBars
         Public Property AllowGlyphSkinning As DevExpress.Utils.DefaultBoolean
     End Class
 
-    Public Class BarItemAppearances
-        Public Property Normal As New DevExpress.Utils.AppearanceObject
-        Public Property Hovered As New DevExpress.Utils.AppearanceObject
-        Public Property Pressed As New DevExpress.Utils.AppearanceObject
-        Public Property Disabled As New DevExpress.Utils.AppearanceObject
-    End Class
-
     ''' <summary>One place a bar item is shown (a ribbon group or a status bar).</summary>
     Public Class BarItemLink
         Public Sub New(item As BarItem)
@@ -143,25 +136,16 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         Public Property Name As String
         Public Property Description As String
-        Public Property Hint As String
         Public Property Tag As Object
         Public Property ImageOptions As New BarItemImageOptions
         Public Property ImageIndex As Integer = -1
         Public Property LargeImageIndex As Integer = -1
         Public Property Glyph As Image
-        Public Property LargeGlyph As Image
-        Public Property ItemAppearance As New BarItemAppearances
         Public Property Appearance As New DevExpress.Utils.AppearanceObject
         Public Property RibbonStyle As RibbonItemStyles
         Public Property PaintStyle As BarItemPaintStyle
-        Public Property ItemShortcut As BarShortcut
-        Public Property Border As DevExpress.XtraEditors.Controls.BorderStyles
-        Public Property AllowHtmlText As DevExpress.Utils.DefaultBoolean
         Public Property Width As Integer
         Public Property Size As Size
-        Public Property SuperTip As Object
-        Public Property ShowItemShortcut As DevExpress.Utils.DefaultBoolean
-        Public Property CategoryGuid As Guid
         Public Property Manager As BarManager
 
         ''' <summary>Raises ItemClick as a click on the item does.</summary>
@@ -203,18 +187,6 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    Public Class BarShortcut
-        Public Sub New()
-        End Sub
-        Public Sub New(key As Keys)
-            Me.Key = key
-        End Sub
-        Public Sub New(key1 As Keys, key2 As Keys)
-            Me.Key = key1 Or key2
-        End Sub
-        Public Property Key As Keys
-    End Class
-
     Public Enum ButtonStyles
         [Default]
         Check
@@ -231,25 +203,16 @@ Namespace DevExpress.XtraBars
             Me.Caption = caption
         End Sub
         Public Property ButtonStyle As ButtonStyles
-        Public Property ActAsDropDown As Boolean
-        Public Property DropDownControl As Object
         Public Property Down As Boolean
-        Public Property AllowAllUp As Boolean
     End Class
 
     Public Class BarStaticItem
         Inherits BarItem
         Public Property AutoSize As BarStaticItemSize
         Public Property TextAlignment As StringAlignment
-        Public Property LeftIndent As Integer
-        Public Property RightIndent As Integer
         Protected Friend Overrides Function CrearVista() As Control
             Return New Label With {.AutoSize = True, .Padding = New Padding(3)}
         End Function
-    End Class
-
-    Public Class BarHeaderItem
-        Inherits BarStaticItem
     End Class
 
     Public Class BarEditItem
@@ -264,8 +227,6 @@ Namespace DevExpress.XtraBars
         End Sub
         Public Property Edit As RepositoryItem
         Public Property EditWidth As Integer
-        Public Property EditHeight As Integer
-        Public Property CaptionAlignment As DevExpress.Utils.HorzAlignment
         Public Property EditValue As Object
             Get
                 Return _valor
@@ -317,20 +278,6 @@ Namespace DevExpress.XtraBars
         Inherits BarCheckItem
     End Class
 
-    Public Class BarSubItem
-        Inherits BarItem
-        Public Sub New()
-            ItemLinks = New BarItemLinkCollection
-        End Sub
-        Public ReadOnly Property ItemLinks As BarItemLinkCollection
-        Public Sub AddItem(item As BarItem)
-            ItemLinks.Add(item)
-        End Sub
-        Public Sub AddItems(items As BarItem())
-            ItemLinks.AddRange(items)
-        End Sub
-    End Class
-
     Public Class SkinRibbonGalleryBarItem
         Inherits BarItem
     End Class
@@ -341,10 +288,6 @@ Namespace DevExpress.XtraBars
 
     Public Class SkinPaletteDropDownButtonItem
         Inherits BarItem
-    End Class
-
-    Public Class SkinBarSubItem
-        Inherits BarSubItem
     End Class
 
     ''' <summary>Holds the bar items of a form that has no ribbon.</summary>
@@ -358,17 +301,11 @@ Namespace DevExpress.XtraBars
         End Sub
         Public ReadOnly Property Items As New BarItems
         Public ReadOnly Property Bars As New List(Of Bar)
-        Public ReadOnly Property DockControls As New List(Of BarDockControl)
         Public Property Form As Control
         Public Property MaxItemId As Integer
-        Public Property MainMenu As Bar
         Public Property StatusBar As Bar
-        Public Property AllowCustomization As Boolean
-        Public Property AllowQuickCustomization As Boolean
-        Public Property AllowShowToolbarsPopup As Boolean
         Public Property Images As Object
         Public Property LargeImages As Object
-        Public Property MdiMenuMergeStyle As Object
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -394,26 +331,9 @@ Namespace DevExpress.XtraBars
         End Sub
         Public ReadOnly Property ItemLinks As BarItemLinkCollection
         Public Property Manager As BarManager
-        Public Property BarName As String
         Public Property Text As String
-        Public Property DockCol As Integer
-        Public Property DockRow As Integer
         Public Property DockStyle As BarDockStyle
         Public Property Visible As Boolean = True
-        Public Property OptionsBar As New BarOptions
-        Public Sub AddItem(item As BarItem)
-            ItemLinks.Add(item)
-        End Sub
-        Public Sub LinksPersistInfo()
-        End Sub
-    End Class
-
-    Public Class BarOptions
-        Public Property AllowQuickCustomization As Boolean
-        Public Property DrawDragBorder As Boolean
-        Public Property UseWholeRow As Boolean
-        Public Property MultiLine As Boolean
-        Public Property DrawSizeGrip As Boolean
     End Class
 
     Public Class BarDockControl
@@ -422,10 +342,6 @@ Namespace DevExpress.XtraBars
             Size = New Size(0, 0)
         End Sub
         Public Property Manager As BarManager
-    End Class
-
-    Public Class BarAndDockingController
-        Inherits Component
     End Class
 
 End Namespace
@@ -442,25 +358,11 @@ Namespace DevExpress.XtraBars.Ribbon
         OfficeUniversal
     End Enum
 
-    Public Enum RibbonPageGroupItemsLayout
-        [Default]
-        OneRow
-        TwoRows
-        ThreeRows
-    End Enum
-
     Public Enum ShowPageHeadersMode
         [Default]
         Show
         Hide
         ShowOnMultiplePages
-    End Enum
-
-    Public Enum RibbonQuickAccessToolbarLocation
-        [Default]
-        Above
-        Below
-        Hidden
     End Enum
 
     Public Class RibbonPageCollection
@@ -538,10 +440,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Text As String
         Public Property Name As String
         Public Property Visible As Boolean = True
-        Public Property AllowTextClipping As Boolean
-        Public Property ShowCaptionButton As Boolean
         Public Property State As Integer
-        Public Property ItemsLayout As RibbonPageGroupItemsLayout
         Public Property ImageOptions As New DevExpress.XtraBars.BarItemImageOptions
         Public Property Alignment As Integer
     End Class
@@ -568,33 +467,12 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property Items As New BarItems
         Public ReadOnly Property RepositoryItems As New RepositoryItemCollection
         Public ReadOnly Property ExpandCollapseItem As BarButtonItem
-        Public Property SearchEditItem As BarEditItem = New BarEditItem
         Public Property MaxItemId As Integer
         Public Property StatusBar As RibbonStatusBar
         Public Property RibbonStyle As RibbonControlStyle
-        Public Property ShowApplicationButton As DevExpress.Utils.DefaultBoolean
         Public Property ShowPageHeadersMode As ShowPageHeadersMode
-        Public Property ShowToolbarCustomizeItem As Boolean
-        Public Property ShowExpandCollapseButton As DevExpress.Utils.DefaultBoolean
-        Public Property ShowQatLocationSelector As Boolean
-        Public Property ShowDisplayOptionsMenuButton As DevExpress.Utils.DefaultBoolean
-        Public Property ShowItemCaptionsInQAT As Boolean
-        Public Property ShowSearchItem As Boolean
-        Public Property ShowCategoryInCaption As Boolean
-        Public Property ShowMoreCommandsButton As DevExpress.Utils.DefaultBoolean
-        Public Property ToolbarLocation As RibbonQuickAccessToolbarLocation
-        Public Property Minimized As Boolean
-        Public Property AllowMinimizeRibbon As Boolean
-        Public Property AllowKeyTips As Boolean
-        Public Property ApplicationButtonText As String
-        Public Property ApplicationButtonDropDownControl As Object
-        Public Property ColorScheme As Integer
-        Public Property OptionsPageCategories As Object
-        Public Property SearchItemShortcut As BarShortcut
-        Public Property OptionsMenuMinWidth As Integer
         Public Property Images As Object
         Public Property LargeImages As Object
-        Public Property Toolbar As New RibbonQuickAccessToolbar
 
         Public Property SelectedPage As RibbonPage
             Get
@@ -662,10 +540,6 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
     End Class
 
-    Public Class RibbonQuickAccessToolbar
-        Public ReadOnly Property ItemLinks As New BarItemLinkCollection
-    End Class
-
     ''' <summary>A strip at the foot of the form showing its items.</summary>
     Public Class RibbonStatusBar
         Inherits FlowLayoutPanel
@@ -711,14 +585,11 @@ Namespace DevExpress.XtraBars.Navigation
     Public Class NavigationPageBase
         Inherits Panel
         Public Property Caption As String
-        Public Property PageText As String
         Public Property ImageOptions As New DevExpress.XtraBars.BarItemImageOptions
         Public Property Properties As New NavigationPageProperties
     End Class
 
     Public Class NavigationPageProperties
-        Public Property ShowCollapseButton As DevExpress.Utils.DefaultBoolean
-        Public Property ShowExpandButton As DevExpress.Utils.DefaultBoolean
         Public Property ShowMode As Integer
     End Class
 
@@ -746,7 +617,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public ReadOnly Property Pages As List(Of NavigationPageBase)
         Public Property RegularSize As Size
         Public Property State As Integer
-        Public Property PageProperties As New NavigationPageProperties
         Public Property SelectedPage As NavigationPageBase
             Get
                 Return _selected
@@ -760,14 +630,6 @@ Namespace DevExpress.XtraBars.Navigation
                 If i >= 0 AndAlso _lista.SelectedIndex <> i AndAlso _lista.Items.Count > i Then _lista.SelectedIndex = i
                 If value IsNot Nothing Then value.BringToFront()
                 RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
-            End Set
-        End Property
-        Public Property SelectedPageIndex As Integer
-            Get
-                Return Pages.IndexOf(_selected)
-            End Get
-            Set(value As Integer)
-                SelectedPage = Pages(value)
             End Set
         End Property
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -9,19 +9,6 @@ Namespace DevExpress.XtraEditors
     Public Class XtraForm
         Inherits Form
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public ReadOnly Property IconOptions As New FormIconOptions
-        Public Property FormBorderEffect As Integer
-    End Class
-
-    Public Class FormIconOptions
-        Public Property Icon As Icon
-        Public Property Image As Image
-        Public Property SvgImage As DevExpress.Utils.Svg.SvgImage
-        Public Property ShowIcon As Boolean = True
-    End Class
-
-    Public Class XtraUserControl
-        Inherits UserControl
     End Class
 
     Public Enum ImageAlignToText
@@ -38,13 +25,6 @@ Namespace DevExpress.XtraEditors
         BottomLeft
         BottomCenter
         BottomRight
-    End Enum
-
-    Public Enum LabelAutoSizeMode
-        [Default]
-        None
-        Horizontal
-        Vertical
     End Enum
 
     ''' <summary>
@@ -181,9 +161,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property MenuManager As Object
-        Public Property EnterMoveNextControl As Boolean
         Public Property ToolTip As String
-        Public Property ToolTipTitle As String
         Public Property BorderStyle As BorderStyles
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Property StyleController As Object
@@ -210,9 +188,6 @@ Namespace DevExpress.XtraEditors
         Public Sub Reset()
             EditValue = Nothing
         End Sub
-        Public Function DoValidate() As Boolean
-            Return True
-        End Function
     End Class
 
     Public Delegate Sub ChangingEventHandler(sender As Object, e As ChangingEventArgs)
@@ -272,22 +247,6 @@ Namespace DevExpress.XtraEditors
         Public Overrides Sub SelectAll()
             Caja.SelectAll()
         End Sub
-        Public Property SelectionStart As Integer
-            Get
-                Return Caja.SelectionStart
-            End Get
-            Set(value As Integer)
-                Caja.SelectionStart = value
-            End Set
-        End Property
-        Public Property SelectionLength As Integer
-            Get
-                Return Caja.SelectionLength
-            End Get
-            Set(value As Integer)
-                Caja.SelectionLength = value
-            End Set
-        End Property
     End Class
 
     Public Class MemoEdit
@@ -333,7 +292,6 @@ Namespace DevExpress.XtraEditors
     Public Class PopupContainerEdit
         Inherits ButtonEdit
         Private _menu As ToolStripDropDown
-        Public Event QueryResultValue As EventHandler
         Public Event Closed As EventHandler
         Public Sub New()
             MyBase.New(New RepositoryItemPopupContainerEdit)
@@ -368,7 +326,6 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             Visible = False
         End Sub
-        Public Property OwnerEdit As PopupContainerEdit
     End Class
 
     ''' <summary>A number box: EditValue and Value hold a Decimal.</summary>
@@ -443,18 +400,6 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Date)
                 EditValue = value
-            End Set
-        End Property
-    End Class
-
-    Public Class TimeEdit
-        Inherits DateEdit
-        Public Property Time As Date
-            Get
-                Return DateTime
-            End Get
-            Set(value As Date)
-                DateTime = value
             End Set
         End Property
     End Class
@@ -566,14 +511,6 @@ Namespace DevExpress.XtraEditors
                 EditValue = If(value, Properties.ValueChecked, Properties.ValueUnchecked)
             End Set
         End Property
-        Public Property CheckState As CheckState
-            Get
-                Return If(Checked, CheckState.Checked, CheckState.Unchecked)
-            End Get
-            Set(value As CheckState)
-                Checked = value = CheckState.Checked
-            End Set
-        End Property
         Protected Overrides Sub Mostrar(value As Object)
             Casilla.Checked = Checked
         End Sub
@@ -632,8 +569,6 @@ Namespace DevExpress.XtraEditors
                 Case Else : Caja.SizeMode = PictureBoxSizeMode.Normal
             End Select
         End Sub
-        Public Sub LoadImage()
-        End Sub
     End Class
 
     Public Class MarqueeProgressBarControl
@@ -650,36 +585,14 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    Public Class ProgressBarControl
-        Inherits BaseEdit
-        Public Sub New()
-            MyBase.New(New RepositoryItemProgressBar, New ProgressBar)
-        End Sub
-        Public ReadOnly Property Properties As RepositoryItemProgressBar
-            Get
-                Return DirectCast(Item, RepositoryItemProgressBar)
-            End Get
-        End Property
-        Protected Overrides Sub Mostrar(value As Object)
-            Dim b = DirectCast(Interior, ProgressBar)
-            If IsNumeric(value) Then b.Value = Math.Max(b.Minimum, Math.Min(b.Maximum, CInt(value)))
-        End Sub
-    End Class
-
     Public Class LabelControl
         Inherits Label
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property AppearanceHovered As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property AppearancePressed As New DevExpress.Utils.AppearanceObject
         Public Shadows Property BorderStyle As BorderStyles
-        Public Property AutoSizeMode As LabelAutoSizeMode
-        Public Property AllowHtmlString As Boolean
-        Public Property LineVisible As Boolean
-        Public Property LineOrientation As Integer
         Public Property ImageAlignToText As ImageAlignToText
-        Public Property IndentBetweenImageAndText As Integer
         Public ReadOnly Property ImageOptions As New ButtonImageOptions
-        Public Property ShowLineShadow As Boolean
     End Class
 
     Public Delegate Sub HyperlinkClickEventHandler(sender As Object, e As HyperlinkClickEventArgs)
@@ -688,7 +601,6 @@ Namespace DevExpress.XtraEditors
         Inherits EventArgs
         Public Property Link As String
         Public Property Text As String
-        Public Property MouseArgs As MouseEventArgs
     End Class
 
     Public Class HyperlinkLabelControl
@@ -709,9 +621,7 @@ Namespace DevExpress.XtraEditors
         Public Property SvgImage As DevExpress.Utils.Svg.SvgImage
         Public Property SvgImageSize As Size
         Public Property ImageToTextAlignment As ImageAlignToText
-        Public Property ImageToTextIndent As Integer
         Public Property Location As ImageLocation
-        Public Property ImageList As Object
         Public Property ImageIndex As Integer = -1
         Public Property AllowGlyphSkinning As DevExpress.Utils.DefaultBoolean
     End Class
@@ -740,9 +650,6 @@ Namespace DevExpress.XtraEditors
         Public Property ButtonStyle As BorderStyles
         Public Property PaintStyle As PaintStyles
         Public Property AllowFocus As Boolean = True
-        Public Property ShowFocusRectangle As DevExpress.Utils.DefaultBoolean
-        Public Property AutoWidthInLayoutControl As Boolean
-        Public Property AllowHtmlDraw As DevExpress.Utils.DefaultBoolean
         Public Property StyleController As Object
     End Class
 
@@ -757,8 +664,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Shadows Property BorderStyle As BorderStyles
-        Public Property ContentImage As Image
-        Public Property ContentImageAlignment As ContentAlignment
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -768,11 +673,7 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A panel with its Text drawn as a caption at the top.</summary>
     Public Class GroupControl
         Inherits PanelControl
-        Public ReadOnly Property AppearanceCaption As New DevExpress.Utils.AppearanceObject
         Public Property ShowCaption As Boolean = True
-        Public Property CaptionLocation As DevExpress.Utils.Locations
-        Public Property GroupStyle As Integer
-        Public Property CaptionImageOptions As New ButtonImageOptions
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             If ShowCaption Then
@@ -792,12 +693,6 @@ Namespace DevExpress.XtraEditors
             ShowCaption = False
         End Sub
     End Class
-
-    Public Enum SplitFixedPanel
-        None
-        Panel1
-        Panel2
-    End Enum
 
     Public Enum SplitPanelVisibility
         Both
@@ -828,10 +723,7 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public ReadOnly Property Panel1 As SplitGroupPanel
         Public ReadOnly Property Panel2 As SplitGroupPanel
-        Public Property FixedPanel As SplitFixedPanel
-        Public Property IsSplitterFixed As Boolean
         Public Property ShowCaption As Boolean
-        Public Property CollapsePanel As Integer
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Property Horizontal As Boolean
@@ -849,15 +741,6 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Integer)
                 _posicion = value
-                Colocar()
-            End Set
-        End Property
-        Public Property PanelVisibility As SplitPanelVisibility
-            Get
-                Return _visibles
-            End Get
-            Set(value As SplitPanelVisibility)
-                _visibles = value
                 Colocar()
             End Set
         End Property
@@ -880,23 +763,10 @@ Namespace DevExpress.XtraEditors
         Implements ISupportInitialize
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public Shadows Property BorderStyle As BorderStyles
-        Public Property HotTrackItems As Boolean
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
-    End Class
-
-    Public Class XtraMessageBox
-        Public Shared Function Show(text As String) As DialogResult
-            Return MessageBox.Show(text)
-        End Function
-        Public Shared Function Show(text As String, caption As String) As DialogResult
-            Return MessageBox.Show(text, caption)
-        End Function
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(text, caption, buttons, icon)
-        End Function
     End Class
 
 End Namespace
@@ -985,7 +855,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Tag As Object
         Public Property ToolTip As String
         Public Property Width As Integer = -1
-        Public Property IsLeft As Boolean
         Public ReadOnly Property ImageOptions As New DevExpress.XtraEditors.ButtonImageOptions
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
     End Class
@@ -1055,10 +924,6 @@ Namespace DevExpress.XtraEditors.Mask
         Public Property MaskType As MaskType
         Public Property UseMaskAsDisplayFormat As Boolean
         Public Property BeepOnError As Boolean
-        Public Property IgnoreMaskBlank As Boolean = True
-        Public Property SaveLiteral As Boolean = True
-        Public Property ShowPlaceHolders As Boolean = True
-        Public Property PlaceHolder As Char = "_"c
         Public Property AutoComplete As Integer
         Public Property Culture As Globalization.CultureInfo
     End Class
@@ -1089,17 +954,11 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AutoHeight As Boolean = True
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property AppearanceDisabled As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property AppearanceFocused As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property AppearanceReadOnly As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Property BorderStyle As BorderStyles
         Public ReadOnly Property DisplayFormat As New DevExpress.Utils.FormatInfo
-        Public ReadOnly Property EditFormat As New DevExpress.Utils.FormatInfo
-        Public Property NullText As String
         Public Property AllowFocused As Boolean = True
         Public Property EditValueChangedFiringMode As EditValueChangedFiringMode
-        Public Property EditValueChangedDelay As Integer
-        Public Property ExportMode As Integer
         Public Property Tag As Object
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -1131,10 +990,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property UseMaskAsDisplayFormat As Boolean
         Public Property BeepOnError As Boolean
         Public Property ValidateOnEnterKey As Boolean
-        Public Property NullValuePrompt As String
-        Public Property NullValuePromptShowForEmptyValue As Boolean
-        Public Property HideSelection As Boolean = True
-        Public Property AllowNullInput As DevExpress.Utils.DefaultBoolean
         Public Property MaxLength As Integer
             Get
                 Return _maxLength
@@ -1177,9 +1032,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemTextEdit
         Public Property ScrollBars As ScrollBars
         Public Property WordWrap As Boolean = True
-        Public Property AcceptsReturn As Boolean = True
-        Public Property AcceptsTab As Boolean
-        Public Property LinesCount As Integer
     End Class
 
     Public Class RepositoryItemButtonEdit
@@ -1196,60 +1048,38 @@ Namespace DevExpress.XtraEditors.Repository
                 Aplicar()
             End Set
         End Property
-        Public Property ButtonsStyle As BorderStyles
     End Class
 
     Public Class RepositoryItemPopupBase
         Inherits RepositoryItemButtonEdit
-        Public Property PopupSizeable As Boolean
-        Public Property ShowPopupCloseButton As Boolean = True
-        Public Property CloseOnOuterMouseClick As Boolean = True
-        Public Property PopupFormSize As Size
-        Public Property ImmediatePopup As Boolean
-        Public Property ShowDropDown As Integer
     End Class
 
     Public Class RepositoryItemPopupContainerEdit
         Inherits RepositoryItemPopupBase
         Public Property PopupControl As DevExpress.XtraEditors.PopupContainerControl
-        Public Property ShowPopupShadow As Boolean
-        Public Property CloseOnLostFocus As Boolean = True
     End Class
 
     Public Class RepositoryItemComboBox
         Inherits RepositoryItemPopupBase
         Public ReadOnly Property Items As New ComboBoxItemCollection
-        Public Property DropDownRows As Integer = 7
-        Public Property Sorted As Boolean
         Public Property AutoComplete As Boolean = True
-        Public Property CycleOnDblClick As Boolean = True
-        Public Property UseCtrlScroll As Boolean
     End Class
 
     Public Class RepositoryItemTimeEdit
         Inherits RepositoryItemButtonEdit
-        Public Property TimeEditStyle As Integer
     End Class
 
     Public Class RepositoryItemDateEdit
         Inherits RepositoryItemPopupBase
         Public ReadOnly Property CalendarTimeProperties As New RepositoryItemTimeEdit
-        Public Property VistaDisplayMode As DevExpress.Utils.DefaultBoolean
-        Public Property VistaEditTime As DevExpress.Utils.DefaultBoolean
-        Public Property CalendarView As Integer
         Public Property MinValue As Date
         Public Property MaxValue As Date
-        Public Property ShowToday As Boolean = True
-        Public Property ShowClear As Boolean = True
     End Class
 
     Public Class RepositoryItemSpinEdit
         Inherits RepositoryItemButtonEdit
         Public Property MinValue As Decimal
         Public Property MaxValue As Decimal
-        Public Property Increment As Decimal = 1D
-        Public Property IsFloatValue As Boolean = True
-        Public Property AllowMouseWheel As Boolean = True
     End Class
 
     Public Class RepositoryItemCheckEdit
@@ -1266,11 +1096,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
         Public Property ValueChecked As Object = True
         Public Property ValueUnchecked As Object = False
-        Public Property ValueGrayed As Object
-        Public Property AllowGrayed As Boolean
-        Public Property CheckStyle As Integer
-        Public Property NullStyle As Integer
-        Public Property GlyphAlignment As DevExpress.Utils.HorzAlignment
         Public Property CheckBoxOptions As New CheckBoxOptions
     End Class
 
@@ -1292,11 +1117,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
         Public Property ShowMenu As Boolean = True
         Public Property ShowCameraMenuItem As CameraMenuItemVisibility
-        Public Property ShowZoomSubMenu As DevExpress.Utils.DefaultBoolean
-        Public Property PictureAlignment As ContentAlignment
-        Public Property PictureStoreMode As Integer
-        Public Property ZoomAccelerationFactor As Double
-        Public Property ShowScrollBars As Boolean
     End Class
 
     Public Class RepositoryItemProgressBar
@@ -1305,14 +1125,11 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Maximum As Integer = 100
         Public Property [Step] As Integer = 10
         Public Property ShowTitle As Boolean
-        Public Property PercentView As Boolean = True
         Public Property ProgressViewStyle As Integer
     End Class
 
     Public Class RepositoryItemMarqueeProgressBar
         Inherits RepositoryItem
-        Public Property MarqueeAnimationSpeed As Integer = 100
-        Public Property Stopped As Boolean
         Public Property ShowTitle As Boolean
         Public Property ProgressViewStyle As Integer
     End Class
@@ -1321,11 +1138,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
         Public Property Minimum As Integer
         Public Property Maximum As Integer = 10
-        Public Property Middle As Integer
-        Public Property SmallChange As Integer = 1
-        Public Property LargeChange As Integer = 5
-        Public Property ScrollThumbStyle As Integer
-        Public Property AllowUseMiddleValue As Boolean
         Public Property Alignment As Integer
     End Class
 

@@ -48,11 +48,7 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property ViewCollection As ViewRepositoryCollection
         Public ReadOnly Property RepositoryItems As New RepositoryItemCollection
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public ReadOnly Property LevelTree As New GridLevelNode
         Public Property MenuManager As Object
-        Public Property UseEmbeddedNavigator As Boolean
-        Public Property ShowOnlyPredefinedDetails As Boolean
-        Public Property UseDisabledStatePainter As Boolean = True
 
         Public Property DataSource As Object
             Get
@@ -86,18 +82,6 @@ Namespace DevExpress.XtraGrid
                 End If
                 Conectar()
             End Set
-        End Property
-
-        Public ReadOnly Property DefaultView As BaseView
-            Get
-                Return _mainView
-            End Get
-        End Property
-
-        Public ReadOnly Property FocusedView As BaseView
-            Get
-                Return _mainView
-            End Get
         End Property
 
         ''' <summary>The CurrencyManager of DataSource/DataMember in this control's BindingContext.</summary>
@@ -202,14 +186,6 @@ Namespace DevExpress.XtraGrid
             Conectar()
         End Sub
 
-        Public Sub ForceInitialize()
-            Conectar()
-        End Sub
-
-        Public Sub RefreshDataSource()
-            If _gestor IsNot Nothing Then _gestor.Refresh()
-        End Sub
-
         Public Sub BeginUpdate()
         End Sub
 
@@ -242,12 +218,6 @@ Namespace DevExpress.XtraGrid
         End Sub
     End Class
 
-    Public Class GridLevelNode
-        Public ReadOnly Property Nodes As New List(Of GridLevelNode)
-        Public Property LevelTemplate As BaseView
-        Public Property RelationName As String
-    End Class
-
     Public Class GridSummaryItem
         Public Sub New()
         End Sub
@@ -260,7 +230,6 @@ Namespace DevExpress.XtraGrid
         Public Property FieldName As String
         Public Property DisplayFormat As String
         Public Property Tag As Object
-        Public Property Mode As Integer
         Friend Columna As GridColumn
 
         ''' <summary>The summary computed over the rows of the view.</summary>
@@ -292,20 +261,9 @@ Namespace DevExpress.XtraGrid
         End Sub
     End Class
 
-    Public Class GridGroupSummaryItem
-        Inherits GridSummaryItem
-        Public Property ShowInGroupColumnFooter As GridColumn
-    End Class
-
 End Namespace
 
 Namespace DevExpress.XtraGrid.Columns
-
-    Public Enum FixedStyle
-        None
-        Left
-        Right
-    End Enum
 
     Public Class OptionsColumn
         Public Property [ReadOnly] As Boolean
@@ -313,20 +271,12 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property AllowFocus As Boolean = True
         Public Property AllowSort As DevExpress.Utils.DefaultBoolean
         Public Property AllowGroup As DevExpress.Utils.DefaultBoolean
-        Public Property AllowMove As Boolean = True
-        Public Property AllowSize As Boolean = True
-        Public Property AllowMerge As DevExpress.Utils.DefaultBoolean
-        Public Property FixedWidth As Boolean
         Public Property ShowCaption As Boolean = True
-        Public Property ShowInCustomizationForm As Boolean = True
         Public Property TabStop As Boolean = True
     End Class
 
     Public Class OptionsColumnFilter
         Public Property AllowFilter As Boolean = True
-        Public Property AllowAutoFilter As Boolean = True
-        Public Property AutoFilterCondition As Integer
-        Public Property FilterPopupMode As Integer
     End Class
 
     Public Class GridColumnSummaryItemCollection
@@ -364,27 +314,14 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property Caption As String
         Public Property Name As String
         Public Property Width As Integer = 75
-        Public Property MinWidth As Integer
-        Public Property MaxWidth As Integer
         Public Property Tag As Object
         Public Property ToolTip As String
-        Public Property ColumnEdit As RepositoryItem
-        Public Property Fixed As FixedStyle
-        Public Property GroupIndex As Integer = -1
-        Public Property SortIndex As Integer = -1
         Public Property SortOrder As DevExpress.Data.ColumnSortOrder
-        Public Property SortMode As Integer
-        Public Property UnboundType As DevExpress.Data.UnboundColumnType
-        Public Property UnboundExpression As String
-        Public Property GroupInterval As Integer
-        Public Property ShowUnboundExpressionMenu As Boolean
         Public Property ImageOptions As New DevExpress.XtraEditors.ButtonImageOptions
         Public ReadOnly Property OptionsColumn As New OptionsColumn
         Public ReadOnly Property OptionsFilter As New OptionsColumnFilter
         Public ReadOnly Property DisplayFormat As New DevExpress.Utils.FormatInfo
         Public ReadOnly Property GroupFormat As New DevExpress.Utils.FormatInfo
-        Public ReadOnly Property AppearanceCell As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property AppearanceHeader As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property Summary As GridColumnSummaryItemCollection
 
         Public Property Visible As Boolean
@@ -406,19 +343,6 @@ Namespace DevExpress.XtraGrid.Columns
                 _visibleIndex = value
                 _visible = value >= 0
             End Set
-        End Property
-
-        Public ReadOnly Property AbsoluteIndex As Integer
-            Get
-                Return If(View Is Nothing, -1, View.Columns.IndexOf(Me))
-            End Get
-        End Property
-
-        Public ReadOnly Property SummaryItem As DevExpress.XtraGrid.GridColumnSummaryItem
-            Get
-                If Summary.Count = 0 Then Summary.Add(New DevExpress.XtraGrid.GridColumnSummaryItem)
-                Return TryCast(Summary(0), DevExpress.XtraGrid.GridColumnSummaryItem)
-            End Get
         End Property
 
         ''' <summary>The column's first summary computed over the view's rows, with its DisplayFormat.</summary>
@@ -445,13 +369,6 @@ Namespace DevExpress.XtraGrid.Columns
             Return If(String.IsNullOrEmpty(Caption), FieldName, Caption)
         End Function
 
-        Public Function GetTextCaption() As String
-            Return GetCaption()
-        End Function
-
-        Public Sub BestFit()
-        End Sub
-
         Public Overrides Function ToString() As String
             Return GetCaption()
         End Function
@@ -470,17 +387,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Sub AddRange(columns As GridColumn())
             For Each c In columns : Add(c) : Next
         End Sub
-        Public Function AddField(fieldName As String) As GridColumn
-            Dim c As New GridColumn With {.FieldName = fieldName, .Name = "col" & fieldName}
-            Add(c)
-            Return c
-        End Function
-        Public Function AddVisible(fieldName As String, Optional caption As String = Nothing) As GridColumn
-            Dim c = AddField(fieldName)
-            c.Caption = caption
-            c.Visible = True
-            Return c
-        End Function
         Default Public Overloads ReadOnly Property Item(fieldName As String) As GridColumn
             Get
                 Return ColumnByFieldName(fieldName)
@@ -488,9 +394,6 @@ Namespace DevExpress.XtraGrid.Columns
         End Property
         Public Function ColumnByFieldName(fieldName As String) As GridColumn
             Return Me.FirstOrDefault(Function(c) String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase))
-        End Function
-        Public Function ColumnByName(name As String) As GridColumn
-            Return Me.FirstOrDefault(Function(c) c.Name = name)
         End Function
         Protected Overrides Sub InsertItem(index As Integer, item As GridColumn)
             MyBase.InsertItem(index, item)
@@ -514,10 +417,6 @@ Namespace DevExpress.XtraGrid.Columns
                 Add(i)
                 i.Column.SortOrder = i.SortOrder
             Next
-        End Sub
-        Public Sub ClearAndAddRange(items As GridColumnSortInfo(), Optional groupCount As Integer = 0)
-            Clear()
-            AddRange(items)
         End Sub
     End Class
 
@@ -575,92 +474,29 @@ Namespace DevExpress.XtraGrid.Views.Base
             Me.RowHandle = rowHandle
         End Sub
         Public Property ErrorText As String
-        Public Property WindowCaption As String = ""
         Public Property ExceptionMode As DevExpress.XtraEditors.Controls.ExceptionMode
         Public ReadOnly Property Row As Object
         Public ReadOnly Property RowHandle As Integer
     End Class
 
     Public Class ViewAppearances
-        Public ReadOnly Property HeaderPanel As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property Row As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property FocusedRow As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property FocusedCell As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property SelectedRow As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property OddRow As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property EvenRow As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property FooterPanel As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property GroupRow As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property GroupPanel As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property GroupFooter As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property Empty As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property ViewCaption As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property ItemNormal As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property ItemFocused As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property ItemSelected As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property ItemHovered As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property Card As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property CardCaption As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property FieldCaption As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property FieldValue As New DevExpress.Utils.AppearanceObject
     End Class
 
     Public Class ViewOptionsBehavior
         Public Property Editable As Boolean = True
         Public Property [ReadOnly] As Boolean
-        Public Property AllowAddRows As DevExpress.Utils.DefaultBoolean
-        Public Property AllowDeleteRows As DevExpress.Utils.DefaultBoolean
         Public Property AutoExpandAllGroups As Boolean
-        Public Property AllowIncrementalSearch As Boolean
-        Public Property EditorShowMode As Integer
-        Public Property ImmediateUpdateRowPosition As Boolean = True
-        Public Property AutoPopulateColumns As Boolean = True
-        Public Property FocusLeaveOnTab As Boolean
-        Public Property AllowFixedGroups As DevExpress.Utils.DefaultBoolean
-        Public Property FieldAutoHeight As Boolean
-        Public Property AutoHorzWidth As Boolean
-        Public Property AllowSwitchViewModes As Boolean
-    End Class
-
-    Public Class ViewOptionsSelection
-        Public Property MultiSelect As Boolean
-        Public Property MultiSelectMode As Integer
-        Public Property EnableAppearanceFocusedCell As Boolean = True
-        Public Property EnableAppearanceFocusedRow As Boolean = True
-        Public Property EnableAppearanceHideSelection As Boolean = True
-        Public Property InvertSelection As Boolean
-        Public Property UseIndicatorForSelection As Boolean = True
-    End Class
-
-    Public Class ViewOptionsFind
-        Public Property AlwaysVisible As Boolean
-        Public Property ShowFindButton As Boolean = True
-        Public Property ShowClearButton As Boolean = True
-        Public Property ShowCloseButton As Boolean = True
-        Public Property FindNullPrompt As String
-        Public Property FindMode As Integer
-        Public Property FindDelay As Integer
-        Public Property HighlightFindResults As Boolean = True
     End Class
 
     Public Class ViewOptionsMisc
         Public Property AllowFilter As Boolean = True
         Public Property AllowSort As Boolean = True
         Public Property AllowGroup As Boolean = True
-        Public Property AllowColumnMoving As Boolean = True
-        Public Property AllowColumnResizing As Boolean = True
-        Public Property AllowQuickHideColumns As Boolean = True
-        Public Property ShowColumnsMenu As Boolean = True
-        Public Property EnableColumnMenu As Boolean = True
-        Public Property EnableFooterMenu As Boolean = True
-        Public Property EnableGroupPanelMenu As Boolean = True
         Public Property AutoExpandAllGroups As Boolean
-        Public Property PrintHeader As Boolean = True
-        Public Property PrintFooter As Boolean = True
-        Public Property PrintSelectedRowsOnly As Boolean
-        Public Property AutoWidth As Boolean
-        Public Property ShowDetailTabs As Boolean
-        Public Property EnableMasterViewMode As Boolean = True
         Public Property ShowDetailButtons As Boolean = True
     End Class
 
@@ -682,16 +518,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Property
         Public Property Name As String
         Public Property ViewCaption As String
-        Public Property LevelName As String
-        Public Property DetailHeight As Integer
-        Public Property PaintStyleName As String
         Public Property Tag As Object
         Public ReadOnly Property Appearance As New ViewAppearances
-        Public ReadOnly Property AppearancePrint As New ViewAppearances
-        Public ReadOnly Property OptionsPrint As New ViewOptionsMisc
-        Public ReadOnly Property OptionsMenu As New ViewOptionsMisc
-        Public ReadOnly Property OptionsLayout As New ViewOptionsMisc
-        Public ReadOnly Property OptionsClipboard As New ViewOptionsMisc
 
         Friend Overridable Sub DatosCambiados(reinicio As Boolean)
         End Sub
@@ -711,13 +539,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub BeginUpdate()
         End Sub
         Public Sub EndUpdate()
-        End Sub
-        Public Sub BeginDataUpdate()
-        End Sub
-        Public Sub EndDataUpdate()
-        End Sub
-        Public Sub LayoutChanged()
-            If _grid IsNot Nothing Then _grid.Mostrar()
         End Sub
     End Class
 
@@ -746,12 +567,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property Columns As GridColumnCollection
         Public ReadOnly Property SortInfo As New GridColumnSortInfoCollection
         Public ReadOnly Property OptionsBehavior As New ViewOptionsBehavior
-        Public ReadOnly Property OptionsSelection As New ViewOptionsSelection
-        Public ReadOnly Property OptionsFind As New ViewOptionsFind
         Public ReadOnly Property OptionsFilter As New ViewOptionsMisc
-        Public ReadOnly Property OptionsCustomization As New ViewOptionsMisc
-        Public ReadOnly Property OptionsDetail As New ViewOptionsMisc
-        Public ReadOnly Property OptionsEditForm As New ViewOptionsMisc
         Public Property FocusedColumn As GridColumn
         Public Property ActiveFilterEnabled As Boolean = True
         Private _filtro As String = ""
@@ -899,44 +715,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
-        Public ReadOnly Property DataRowCount As Integer
-            Get
-                Return RowCount
-            End Get
-        End Property
-
         Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
             Return rowHandle >= 0 AndAlso rowHandle < RowCount
-        End Function
-
-        Public Function IsDataRow(rowHandle As Integer) As Boolean
-            Return IsValidRowHandle(rowHandle)
-        End Function
-
-        Public Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
-            Return If(IsValidRowHandle(rowHandle), Filas()(rowHandle), -1)
-        End Function
-
-        Public Function GetRowHandle(dataSourceIndex As Integer) As Integer
-            Return HandleDeIndice(dataSourceIndex)
         End Function
 
         Public Function GetRow(rowHandle As Integer) As Object
             If Not IsValidRowHandle(rowHandle) Then Return Nothing
             Return Gestor().List(Filas()(rowHandle))
-        End Function
-
-        Public Function GetDataRow(rowHandle As Integer) As DataRow
-            Dim v = TryCast(GetRow(rowHandle), DataRowView)
-            Return If(v Is Nothing, Nothing, v.Row)
-        End Function
-
-        Public Function GetFocusedRow() As Object
-            Return GetRow(FocusedRowHandle)
-        End Function
-
-        Public Function GetFocusedDataRow() As DataRow
-            Return GetDataRow(FocusedRowHandle)
         End Function
 
         Private Function Propiedad(fieldName As String) As PropertyDescriptor
@@ -958,22 +743,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return p.GetValue(item)
         End Function
 
-        Public Function GetRowCellDisplayText(rowHandle As Integer, column As GridColumn) As String
-            Dim v = GetRowCellValue(rowHandle, column)
-            If v Is Nothing OrElse IsDBNull(v) Then Return ""
-            Return If(String.IsNullOrEmpty(column.DisplayFormat.FormatString), v.ToString(), column.DisplayFormat.GetDisplayText(v))
-        End Function
-
         Public Function GetFocusedRowCellValue(column As GridColumn) As Object
             Return GetRowCellValue(FocusedRowHandle, column)
         End Function
 
         Public Function GetFocusedRowCellValue(fieldName As String) As Object
             Return GetRowCellValue(FocusedRowHandle, fieldName)
-        End Function
-
-        Public Function GetFocusedRowCellDisplayText(column As GridColumn) As String
-            Return GetRowCellDisplayText(FocusedRowHandle, column)
         End Function
 
         ''' <summary>Writes the value into the bound row; an edit of the focused row is validated when the row is left.</summary>
@@ -1006,40 +781,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             SetRowCellValue(FocusedRowHandle, fieldName, value)
         End Sub
 
-        Public Sub SetFocusedValue(value As Object)
-            SetFocusedRowCellValue(FocusedColumn, value)
-        End Sub
-
-        Public Function GetFocusedValue() As Object
-            Return GetFocusedRowCellValue(FocusedColumn)
-        End Function
-
         Friend Sub CeldaEditada(rowHandle As Integer, column As GridColumn)
             If rowHandle = _foco AndAlso Not _validando Then _editada = True
             _filas = Nothing
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, GetRowCellValue(rowHandle, column)))
             Presentar()
-        End Sub
-
-        ''' <summary>Validates and ends the edit of the focused row.</summary>
-        Public Function UpdateCurrentRow() As Boolean
-            If Not Validar() Then Return False
-            Dim cm = Gestor()
-            If cm IsNot Nothing AndAlso cm.Count > 0 Then cm.EndCurrentEdit()
-            Return True
-        End Function
-
-        Public Function PostEditor() As Boolean
-            If GridControl IsNot Nothing Then GridControl.Tabla.EndEdit()
-            Return True
-        End Function
-
-        Public Sub CloseEditor()
-            PostEditor()
-        End Sub
-
-        Public Sub HideEditor()
-            If GridControl IsNot Nothing Then GridControl.Tabla.CancelEdit()
         End Sub
 
         ''' <summary>Opens the editor of the focused cell, or of the focused column in the auto-filter row.</summary>
@@ -1059,29 +805,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             If FocusedRowHandle + 1 < RowCount Then FocusedRowHandle = _foco + 1
         End Sub
 
-        Public Sub MovePrev()
-            If _foco > 0 Then FocusedRowHandle = _foco - 1
-        End Sub
-
-        Public Sub MoveFirst()
-            If RowCount > 0 Then FocusedRowHandle = 0
-        End Sub
-
-        Public Sub MoveLast()
-            If RowCount > 0 Then FocusedRowHandle = RowCount - 1
-        End Sub
-
-        Public Sub MoveBy(delta As Integer)
-            Dim h = Math.Max(0, Math.Min(RowCount - 1, _foco + delta))
-            If RowCount > 0 Then FocusedRowHandle = h
-        End Sub
-
-        Public Sub RefreshData()
-            _filas = Nothing
-            Sincronizar()
-            Presentar()
-        End Sub
-
         ''' <summary>Empties every column's auto-filter cell, so all rows are shown again.</summary>
         Public Sub ResetAutoFilterConditions()
             For Each c In Columns
@@ -1092,19 +815,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                     caja.Text = ""
                 Next
             End If
-        End Sub
-
-        Public Sub ClearColumnsFilter()
-            ResetAutoFilterConditions()
-        End Sub
-
-        Public Sub BestFitColumns()
-        End Sub
-
-        Public Sub SelectRow(rowHandle As Integer)
-        End Sub
-
-        Public Sub ClearSelection()
         End Sub
 
         ''' <summary>A summary of one field over the view's rows.</summary>
@@ -1201,60 +911,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Bottom
     End Enum
 
-    Public Enum GridGroupPanelVisibility
-        [Default]
-    End Enum
-
     Public Class GridOptionsView
         Public Property AllowCellMerge As Boolean
         Public Property ShowAutoFilterRow As Boolean
         Public Property ShowFooter As Boolean
         Public Property ShowGroupPanel As Boolean = True
-        Public Property ShowGroupedColumns As Boolean
-        Public Property ShowIndicator As Boolean = True
-        Public Property ShowColumnHeaders As Boolean = True
-        Public Property ShowHorizontalLines As DevExpress.Utils.DefaultBoolean
-        Public Property ShowVerticalLines As DevExpress.Utils.DefaultBoolean
         Public Property ShowDetailButtons As Boolean = True
-        Public Property ShowGroupExpandCollapseButtons As Boolean = True
-        Public Property ShowPreview As Boolean
         Public Property ShowViewCaption As Boolean
-        Public Property ShowButtonMode As Integer
         Public Property EnableAppearanceOddRow As Boolean
-        Public Property EnableAppearanceEvenRow As Boolean
-        Public Property ColumnAutoWidth As Boolean = True
-        Public Property RowAutoHeight As Boolean
         Public Property NewItemRowPosition As NewItemRowPosition
-        Public Property GroupDrawMode As Integer
-        Public Property GroupFooterShowMode As Integer
-        Public Property BestFitMaxRowCount As Integer = -1
-        Public Property HeaderFilterButtonShowMode As Integer
-        Public Property WaitAnimationOptions As Integer
-    End Class
-
-    Public Delegate Sub RowClickEventHandler(sender As Object, e As RowClickEventArgs)
-
-    Public Class RowClickEventArgs
-        Inherits EventArgs
-        Public Sub New(rowHandle As Integer)
-            Me.RowHandle = rowHandle
-        End Sub
-        Public ReadOnly Property RowHandle As Integer
-        Public Property Handled As Boolean
-    End Class
-
-    Public Delegate Sub RowCellClickEventHandler(sender As Object, e As RowCellClickEventArgs)
-
-    Public Class RowCellClickEventArgs
-        Inherits EventArgs
-        Public Sub New(rowHandle As Integer, column As DevExpress.XtraGrid.Columns.GridColumn, cellValue As Object)
-            Me.RowHandle = rowHandle
-            Me.Column = column
-            Me.CellValue = cellValue
-        End Sub
-        Public ReadOnly Property RowHandle As Integer
-        Public ReadOnly Property Column As DevExpress.XtraGrid.Columns.GridColumn
-        Public ReadOnly Property CellValue As Object
     End Class
 
     ''' <summary>Rows and columns as a table; grouped by the first GroupCount sort columns.</summary>
@@ -1267,25 +932,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             GridControl = grid
         End Sub
         Public ReadOnly Property OptionsView As New GridOptionsView
-        Public ReadOnly Property GroupSummary As New List(Of DevExpress.XtraGrid.GridSummaryItem)
         Public Property GroupCount As Integer
-        Public Property GroupPanelText As String
         Public Property GroupFormat As String
-        Public Property NewItemRowText As String
-        Public Property RowHeight As Integer = -1
-        Public Property IndicatorWidth As Integer = -1
-        Public Property FooterPanelHeight As Integer
-        Public Property FixedLineWidth As Integer
-        Public Property HorzScrollVisibility As Integer
         Public Property VertScrollVisibility As Integer
-        Public Property PreviewFieldName As String
-
-        ''' <summary>Columns the rows are grouped by: the first GroupCount of SortInfo.</summary>
-        Public ReadOnly Property GroupedColumns As List(Of DevExpress.XtraGrid.Columns.GridColumn)
-            Get
-                Return SortInfo.Take(GroupCount).Select(Function(s) s.Column).ToList()
-            End Get
-        End Property
 
         ''' <summary>How many group levels are open: all of them, or none up to GroupCount.</summary>
         Public Sub ExpandAllGroups()
@@ -1313,14 +962,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return GroupCount = 0 OrElse _expandidos = -1 OrElse _expandidos >= GroupCount
         End Function
 
-        Public Function GetRowLevel(rowHandle As Integer) As Integer
-            Return GroupCount
-        End Function
-
-        Public Function IsGroupRow(rowHandle As Integer) As Boolean
-            Return False
-        End Function
-
         Protected Overrides Function MostrarFiltro() As Boolean
             Return OptionsView.ShowAutoFilterRow
         End Function
@@ -1334,24 +975,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
     End Class
 
-    Public Class GridViewAppearances
-        Inherits DevExpress.XtraGrid.Views.Base.ViewAppearances
-    End Class
-
 End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Card
 
     Public Class CardOptionsView
-        Public Property ShowQuickCustomizeButton As Boolean = True
-        Public Property ShowCardCaption As Boolean = True
-        Public Property ShowCardExpandButton As Boolean = True
-        Public Property ShowEmptyFields As Boolean = True
-        Public Property ShowFieldCaptions As Boolean = True
-        Public Property ShowFieldHints As Boolean = True
-        Public Property ShowHorzScrollBar As Boolean = True
-        Public Property ShowLines As Boolean = True
-        Public Property ShowLineForEmptyField As Boolean
         Public Property ShowViewCaption As Boolean
     End Class
 
@@ -1359,80 +987,12 @@ Namespace DevExpress.XtraGrid.Views.Card
     Public Class CardView
         Inherits DevExpress.XtraGrid.Views.Base.ColumnView
         Public ReadOnly Property OptionsView As New CardOptionsView
-        Public Property CardCaptionFormat As String
-        Public Property CardWidth As Integer
-        Public Property CardInterval As Integer
-        Public Property MaximumCardColumns As Integer = -1
-        Public Property MaximumCardRows As Integer = -1
-        Public Property FocusedCardTopFieldIndex As Integer
         Public Property VertScrollVisibility As Integer
     End Class
 
 End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Tile
-
-    Public Class TileViewOptionsTiles
-        Public Property ItemSize As Size
-        Public Property RowCount As Integer
-        Public Property ColumnCount As Integer
-        Public Property Orientation As Orientation
-        Public Property LayoutMode As Integer
-        Public Property ItemPadding As Padding
-        Public Property Padding As Padding
-        Public Property IndentBetweenItems As Integer
-        Public Property IndentBetweenGroups As Integer
-        Public Property GroupTextPadding As Padding
-        Public Property ShowGroupText As Boolean = True
-        Public Property HighlightFocusedTileStyle As Integer
-        Public Property VerticalContentAlignment As Integer
-        Public Property ScrollMode As Integer
-    End Class
-
-    Public Class TileViewItemElement
-        Public Property Column As DevExpress.XtraGrid.Columns.GridColumn
-        Public Property Text As String
-        Public Property TextAlignment As Integer
-        Public Property TextLocation As Point
-        Public Property ImageAlignment As Integer
-        Public Property ImageScaleMode As Integer
-        Public Property ImageSize As Size
-        Public Property ImageLocation As Point
-        Public Property Width As Integer
-        Public Property Height As Integer
-        Public Property AnchorAlignment As Integer
-        Public Property AnchorElementIndex As Integer = -1
-        Public Property AnchorIndent As Integer
-        Public Property StretchHorizontal As Boolean
-        Public Property StretchVertical As Boolean
-        Public ReadOnly Property Appearance As New TileViewItemElementAppearances
-        Public ReadOnly Property ImageOptions As New DevExpress.XtraEditors.ButtonImageOptions
-    End Class
-
-    Public Class TileViewItemElementAppearances
-        Public ReadOnly Property Normal As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property Hovered As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property Pressed As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property Selected As New DevExpress.Utils.AppearanceObject
-    End Class
-
-    Public Class TileViewElementCollection
-        Inherits System.Collections.ObjectModel.Collection(Of TileViewItemElement)
-        Public Sub AddRange(items As TileViewItemElement())
-            For Each i In items : Add(i) : Next
-        End Sub
-    End Class
-
-    Public Class TileViewColumnSet
-        Public Property BackgroundImageColumn As DevExpress.XtraGrid.Columns.GridColumn
-        Public Property CheckedColumn As DevExpress.XtraGrid.Columns.GridColumn
-        Public Property GroupColumn As DevExpress.XtraGrid.Columns.GridColumn
-        Public Property EnabledColumn As DevExpress.XtraGrid.Columns.GridColumn
-        Public Property ExtraSmallTileColumn As DevExpress.XtraGrid.Columns.GridColumn
-        Public Property SmallTileColumn As DevExpress.XtraGrid.Columns.GridColumn
-        Public Property MediumTileColumn As DevExpress.XtraGrid.Columns.GridColumn
-        Public Property LargeTileColumn As DevExpress.XtraGrid.Columns.GridColumn
-    End Class
 
     Public Delegate Sub TileViewItemClickEventHandler(sender As Object, e As TileViewItemClickEventArgs)
 
@@ -1451,9 +1011,6 @@ Namespace DevExpress.XtraGrid.Views.Tile
         Public Sub New()
             AddHandler DoubleClick, Sub() RaiseEvent ItemClick(Me, New TileViewItemClickEventArgs(FocusedRowHandle))
         End Sub
-        Public ReadOnly Property OptionsTiles As New TileViewOptionsTiles
-        Public ReadOnly Property TileTemplate As New TileViewElementCollection
-        Public ReadOnly Property ColumnSet As New TileViewColumnSet
     End Class
 
 End Namespace

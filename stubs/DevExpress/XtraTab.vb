@@ -15,13 +15,6 @@ Namespace DevExpress.XtraTab
         Public ReadOnly Property Page As XtraTabPage
     End Class
 
-    Public Enum TabHeaderLocation
-        Top
-        Left
-        Right
-        Bottom
-    End Enum
-
     Public Class XtraTabPage
         Inherits Panel
         Private _pageVisible As Boolean = True
@@ -41,8 +34,6 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
         Public Property PageEnabled As Boolean = True
-        Public Property Tooltip As String
-        Public Property ShowCloseButton As DevExpress.Utils.DefaultBoolean
         Public ReadOnly Property Appearance As New PageAppearance
         Public ReadOnly Property ImageOptions As New DevExpress.XtraEditors.ButtonImageOptions
         Protected Overrides Sub OnTextChanged(e As EventArgs)
@@ -52,9 +43,6 @@ Namespace DevExpress.XtraTab
     End Class
 
     Public Class PageAppearance
-        Public ReadOnly Property Header As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property HeaderActive As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property PageClient As New DevExpress.Utils.AppearanceObject
     End Class
 
     Public Class XtraTabPageCollection
@@ -99,13 +87,7 @@ Namespace DevExpress.XtraTab
 
         Public ReadOnly Property TabPages As XtraTabPageCollection
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property AppearancePage As New PageAppearance
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property HeaderLocation As TabHeaderLocation
-        Public Property ShowTabHeader As DevExpress.Utils.DefaultBoolean
-        Public Property ClosePageButtonShowMode As Integer
-        Public Property HeaderAutoFill As DevExpress.Utils.DefaultBoolean
-        Public Property MultiLine As DevExpress.Utils.DefaultBoolean
 
         Public Property SelectedTabPage As XtraTabPage
             Get
@@ -122,15 +104,6 @@ Namespace DevExpress.XtraTab
                 If value IsNot Nothing Then value.BringToFront()
                 Encabezados()
                 RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(anterior, value))
-            End Set
-        End Property
-
-        Public Property SelectedTabPageIndex As Integer
-            Get
-                Return TabPages.IndexOf(_selected)
-            End Get
-            Set(value As Integer)
-                SelectedTabPage = If(value >= 0 AndAlso value < TabPages.Count, TabPages(value), Nothing)
             End Set
         End Property
 
