@@ -39,7 +39,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Tabla.DataError, Sub(s, e) e.ThrowException = False
             AddHandler Tabla.CellValueChanged, Sub(s, e)
                                                    Dim v = TryCast(_mainView, ColumnView)
-                                                   If v IsNot Nothing AndAlso e.RowIndex >= 0 Then v.CeldaEditada(e.RowIndex, TryCast(Tabla.Columns(e.ColumnIndex).Tag, GridColumn))
+                                                   If v IsNot Nothing AndAlso e.RowIndex >= 0 Then v.CeldaEditada(v.HandleDeIndice(e.RowIndex), TryCast(Tabla.Columns(e.ColumnIndex).Tag, GridColumn))
                                                End Sub
             AddHandler Tabla.CellClick, Sub() If _mainView IsNot Nothing Then _mainView.Pulsado()
             AddHandler Tabla.CellDoubleClick, Sub() If _mainView IsNot Nothing Then _mainView.DoblePulsado()
@@ -125,7 +125,7 @@ Namespace DevExpress.XtraGrid
 
         Private Sub Conectar()
             If _iniciando Then Return
-            Gestor()
+            If Gestor() IsNot Nothing AndAlso _mainView IsNot Nothing Then _mainView.DatosCambiados(True)
             Mostrar()
         End Sub
 
@@ -655,7 +655,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Sincronizar()
         End Sub
 
-        Private Function HandleDeIndice(indice As Integer) As Integer
+        Friend Function HandleDeIndice(indice As Integer) As Integer
             If indice < 0 Then Return DevExpress.XtraGrid.GridControl.InvalidRowHandle
             Dim h = Filas().IndexOf(indice)
             Return If(h < 0, DevExpress.XtraGrid.GridControl.InvalidRowHandle, h)
