@@ -451,6 +451,10 @@ Partial Public Class MenuPrincipal
         Reporte.Parameters("FechaSalida1").Value = Date.Now.Date
         Reporte.Parameters("FechaSalida2").Value = Date.Now.Date
         Reporte.Parameters("Estado").Value = "Terminada"
+        Dim Ingresos As New BDDataSetTableAdapters.IngresoFacturasTableAdapter
+        Dim Gastos As New BDDataSetTableAdapters.ControlGastosTableAdapter
+        Reporte.XrLabel6.Text = Format(Ingresos.SumFacturasRangoFechas(Date.Now.Date, Date.Now), "###,###,###.##")
+        Reporte.XrLabel5.Text = Format(Gastos.SumTotalRangoFechas(Date.Now.Date, Date.Now), "###,###,###.##")
         Reporte.FilterString = "InDateRange([Fecha], ?FechaSalida1, ?FechaSalida2) And [TipoEstado] = ?Estado And [CodigoPro] <> '01'  And [TipodePago] <> 'COTIZACION'"
         Reporte.CreateDocument()
         Vista.PageVisible = True
