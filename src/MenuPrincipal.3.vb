@@ -2,7 +2,6 @@ Option Compare Text
 
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid.Views.Base
-Imports DevExpress.XtraPrinting
 Imports DevExpress.XtraReports.UI
 
 Partial Public Class MenuPrincipal
@@ -135,7 +134,6 @@ Partial Public Class MenuPrincipal
         MenuVentanas.SelectedTabPage = OpcionesClientes
         CintadeOpciones.SelectedPage = OpClientes
         BarButtonItem66.PerformClick()
-        NombreClientes.Focus()
     End Sub
 
     Private Sub HyperlinkLabelControl2_Click(sender As Object, e As EventArgs) Handles HyperlinkLabelControl2.Click

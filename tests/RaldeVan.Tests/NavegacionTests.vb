@@ -26,6 +26,7 @@ Public Class NavegacionTests
         For Each paso In {(CObj(mp.BarButtonItem4), mp.SalidaProducto, mp.OpVentas), (mp.SimpleButton43, mp.SalidaProducto, mp.OpVentas),
                           (mp.BarButtonItem5, mp.OpcionesProductos, mp.OpProductos), (mp.SimpleButton25, mp.OpcionesProductos, mp.OpProductos),
                           (mp.BarButtonItem6, mp.OpcionesClientes, mp.OpClientes), (mp.SimpleButton24, mp.OpcionesClientes, mp.OpClientes),
+                          (mp.HyperlinkLabelControl1, mp.OpcionesClientes, mp.OpClientes),
                           (mp.BarButtonItem7, mp.OpcionesProveedores, mp.OpProveedor), (mp.SimpleButton22, mp.OpcionesProveedores, mp.OpProveedor),
                           (mp.BarButtonItem8, mp.OpcionesCredito, mp.OpCreditos), (mp.SimpleButton21, mp.OpcionesCredito, mp.OpCreditos),
                           (mp.BarButtonItem9, mp.VentanaEmpresa, mp.OpOpciones), (mp.BarButtonItem11, mp.ListaDeProductos, mp.OpProductos),
@@ -35,6 +36,7 @@ Public Class NavegacionTests
             Assert.Same(paso.Item3, Pagina())
         Next
 
+        Assert.Equal(1, mp.ClientesBindingSource.Count)
         ' a tab chosen on the tab control brings its ribbon page
         mp.MenuVentanas.SelectedTabPage = mp.OpcionesClientes
         Lanzar(mp.MenuVentanas)
