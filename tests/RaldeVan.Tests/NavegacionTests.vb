@@ -9,7 +9,7 @@ Public Class NavegacionTests
 
     Public Sub New()
         BaseDeDatos.Nueva()
-        mp = Ventana()
+        mp = Global.RaldeVan.My.MyProject.Forms.MenuPrincipal
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -31,7 +31,7 @@ Public Class NavegacionTests
                           (mp.BarButtonItem8, mp.OpcionesCredito, mp.OpCreditos), (mp.SimpleButton21, mp.OpcionesCredito, mp.OpCreditos),
                           (mp.BarButtonItem9, mp.VentanaEmpresa, mp.OpOpciones), (mp.BarButtonItem11, mp.ListaDeProductos, mp.OpProductos),
                           (mp.BarButtonItem12, mp.ConsultasProducto, mp.OpProductos), (mp.BarButtonItem10, mp.ConsultasMovimientos, mp.OpProductos)}
-            If TypeOf paso.Item1 Is Control Then Lanzar(paso.Item1) Else CType(paso.Item1, DevExpress.XtraBars.BarItem).PerformClick()
+            If TypeOf paso.Item1 Is Control Then Pulsar(paso.Item1) Else CType(paso.Item1, DevExpress.XtraBars.BarItem).PerformClick()
             Assert.Same(paso.Item2, mp.MenuVentanas.SelectedTabPage)
             Assert.Same(paso.Item3, Pagina())
         Next
@@ -39,7 +39,7 @@ Public Class NavegacionTests
         Assert.Equal(1, mp.ClientesBindingSource.Count)
         ' a tab chosen on the tab control brings its ribbon page
         mp.MenuVentanas.SelectedTabPage = mp.OpcionesClientes
-        Lanzar(mp.MenuVentanas)
+        Pulsar(mp.MenuVentanas)
         Assert.Same(mp.OpClientes, Pagina())
     End Sub
 

@@ -1,37 +1,19 @@
-Imports System.Reflection
 Imports DevExpress.XtraReports.UI
 Imports RaldeVan
 
-''' <summary>The main window as the program reaches it (My.Forms.MenuPrincipal), never shown.</summary>
-Friend Module Principal
-    Private ReadOnly Formas As Object = GetType(MenuPrincipal).Assembly.GetType("RaldeVan.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-    Private ReadOnly Instancia As PropertyInfo = Formas.GetType().GetProperty("MenuPrincipal")
-
-    Function Ventana() As MenuPrincipal
-        Return CType(Instancia.GetValue(Formas), MenuPrincipal)
-    End Function
-
-    ''' <summary>Closes the windows the test opened and drops the main window.</summary>
+''' <summary>Closes the windows a test opened and drops the main window (My.Forms.MenuPrincipal).</summary>
+Friend Module Ventanas
     Sub Cerrar()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
         Next
-        Ventana().Dispose()
-        Instancia.SetValue(Formas, Nothing)
+        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal.Dispose()
+        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal = Nothing
         Global.RaldeVan.My.MySettings.Default.FormatoImprimir = "Papel Carta"
-    End Sub
-
-    ''' <summary>Raises an event of a control of the hidden window, e.g. Click or Leave.</summary>
-    Sub Lanzar(c As Control, Optional evento As String = "Click")
-        GetType(Control).GetMethod("On" & evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
     Function Textos(r As XtraReport) As List(Of String)
         Return r.Pages.SelectMany(Function(p) p.Bricks).Select(Function(b) b.Text).ToList()
-    End Function
-
-    Function Valor(sql As String) As Object
-        Return BaseDeDatos.Consulta(sql).Rows(0)(0)
     End Function
 End Module
 
@@ -52,7 +34,7 @@ Public Class VentaTests
         BaseDeDatos.Consulta("INSERT INTO BDProductos (CodigoBarra, Nombre, CostoCompra, CostoVenta, Cantidad, Impuesto) VALUES ('111', 'Cafe', 60, 100, 10, 15), ('222', 'Azucar', 10, 20, 5, 0)")
         BaseDeDatos.Consulta("INSERT INTO FormasPago (TipoPago, DeCredito) VALUES ('EFECTIVO', 0)")
         Mensajes.Activar()
-        mp = Ventana()
+        mp = Global.RaldeVan.My.MyProject.Forms.MenuPrincipal
         ' The data and counters that Load shows, through the window's reload item.
         mp.UsuarioSis.Caption = "Ana"
         mp.BarButtonItem86.PerformClick()
@@ -63,15 +45,19 @@ Public Class VentaTests
         Environment.CurrentDirectory = Carpeta
     End Sub
 
+    Private Shared Function Valor(sql As String) As Object
+        Return BaseDeDatos.Consulta(sql).Rows(0)(0)
+    End Function
+
     Private Sub Escanear(codigo As String)
         mp.CodigoBarraSalida.Text = codigo
-        Lanzar(mp.CodigoBarraSalida, "Leave")
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(mp.CodigoBarraSalida, {EventArgs.Empty})
     End Sub
 
     Private Sub Agregar(ParamArray codigos() As String)
         For Each codigo In codigos
             Escanear(codigo)
-            Lanzar(mp.BtnAgregarCotiza)
+            Pulsar(mp.BtnAgregarCotiza)
         Next
     End Sub
 
@@ -86,18 +72,18 @@ Public Class VentaTests
         ' 10% off the Cafe line, then Azucar out
         mp.ListadeSalidas.FocusedRowHandle = 0
         mp.DescuentoProducto.Text = "10"
-        Lanzar(mp.SimpleButton69)
+        Pulsar(mp.SimpleButton69)
         mp.ListadeSalidas.FocusedRowHandle = 1
-        Lanzar(mp.BtnQuitarCotiza)
+        Pulsar(mp.BtnQuitarCotiza)
         Assert.Equal(1, mp.ListadeSalidas.RowCount)
         Assert.Equal({"210", "30", "DOSCIENTOS DIEZ CON 00/100"}, {mp.TotalCotizacion.Text, mp.TotImpuesto.Text, mp.ValorLetras.Text})
 
-        Lanzar(mp.DARSALIDA)
+        Pulsar(mp.DARSALIDA)
         Assert.Equal("210", mp.GranTotal.Text)
         mp.TPagoFinal.SelectedItem = "EFECTIVO"
         mp.EfectivoPaga.Text = "250"
         Assert.Equal("-40", mp.Cambio.Text)
-        Lanzar(mp.BntReciboVentas)
+        Pulsar(mp.BntReciboVentas)
 
         Dim fila = BaseDeDatos.Consulta("SELECT NRecibo, TipoEstado, TipodePago, TotalCotiza, Responsable FROM Cotizacion WHERE NCotiza = '1'").Rows(0)
         Assert.Equal(New Object() {"1", "Terminada", "EFECTIVO", 210.0, "Ana"}, fila.ItemArray)
@@ -110,9 +96,9 @@ Public Class VentaTests
     Public Sub Venta_PorFactura()
         mp.NuevaOrden1.PerformClick()
         Agregar("111", "111", "222")
-        Lanzar(mp.DARSALIDA)
+        Pulsar(mp.DARSALIDA)
         mp.TPagoFinal.SelectedItem = "EFECTIVO"
-        Lanzar(mp.TerminarVenta)
+        Pulsar(mp.TerminarVenta)
 
         Dim fila = BaseDeDatos.Consulta("SELECT NFactura, TipoEstado, TotalCotiza FROM Cotizacion WHERE NCotiza = '1' AND CodigoBarra = '222'").Rows(0)
         Assert.Equal(New Object() {"00000001", "Terminada", 250.0}, fila.ItemArray)
@@ -125,16 +111,16 @@ Public Class VentaTests
     <Fact>
     Public Sub Venta_ErroresQueAvisa()
         mp.NuevaOrden1.PerformClick()
-        Lanzar(mp.DARSALIDA)
+        Pulsar(mp.DARSALIDA)
         Escanear("999")
         Assert.Equal({"FALTAN DATOS: La Orden no tiene Productos...", ": No Existe este codigo o Producto en la Base de Datos..."}, Mensajes.Vistos)
 
         ' no payment type chosen
         Mensajes.Activar()
         Agregar("222")
-        Lanzar(mp.DARSALIDA)
-        Lanzar(mp.BntReciboVentas)
-        Lanzar(mp.TerminarVenta)
+        Pulsar(mp.DARSALIDA)
+        Pulsar(mp.BntReciboVentas)
+        Pulsar(mp.TerminarVenta)
         Assert.Equal({"FALTAN DATOS: Debe Seleccionar un Tipo de Pago...", "FALTAN DATOS: Debe Seleccionar un Tipo de Pago..."}, Mensajes.Vistos)
         Assert.Equal(DBNull.Value, Valor("SELECT TipoEstado FROM Cotizacion"))
     End Sub
@@ -147,10 +133,10 @@ Public Class VentaTests
                           ("5", mp.ImprimirReci, GetType(Recibo)), ("5", mp.SimpleButton44, GetType(VerCotizacion)), ("5", mp.SimpleButton45, GetType(Recibo)),
                           ("6", mp.ImprimirFac, GetType(VerFacturas)), ("6", mp.SimpleButton46, GetType(VerFacturas))}
             mp.NCotizaCotiza.Text = paso.Item1
-            Lanzar(mp.BtnBuscarCotiza)
+            Pulsar(mp.BtnBuscarCotiza)
             mp.DocumentViewer1.DocumentSource = Nothing
             mp.MenuVentanas.SelectedTabPage = mp.SalidaProducto
-            If TypeOf paso.Item2 Is Control Then Lanzar(paso.Item2) Else CType(paso.Item2, DevExpress.XtraBars.BarItem).PerformClick()
+            If TypeOf paso.Item2 Is Control Then Pulsar(paso.Item2) Else CType(paso.Item2, DevExpress.XtraBars.BarItem).PerformClick()
             Assert.IsType(paso.Item3, mp.DocumentViewer1.DocumentSource)
             Assert.Contains(If(paso.Item1 = "5", "Cafe", "Azucar"), Textos(mp.DocumentViewer1.DocumentSource))
             ' the receipt, with no cash printer, goes to an image instead of the preview
