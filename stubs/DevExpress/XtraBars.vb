@@ -439,7 +439,18 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property ItemLinks As BarItemLinkCollection
         Public Property Text As String
         Public Property Name As String
-        Public Property Visible As Boolean = True
+        Private _visible As Boolean = True
+        ' Hiding or showing a group lays its page out again.
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                If _visible = value Then Return
+                _visible = value
+                If Page IsNot Nothing Then Page.Cambiar()
+            End Set
+        End Property
         Public Property State As Integer
         Public Property ImageOptions As New DevExpress.XtraBars.BarItemImageOptions
         Public Property Alignment As Integer
