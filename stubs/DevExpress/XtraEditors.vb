@@ -9,6 +9,19 @@ Namespace DevExpress.XtraEditors
     Public Class XtraForm
         Inherits Form
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
+
+        ' Mono leaves Form.Validate unimplemented; this writes the bindings of the active control
+        ' chain to their rows, as Validate does.
+        Public Shadows Function Validate() As Boolean
+            Dim c As Control = ActiveControl
+            While c IsNot Nothing
+                For Each b As Binding In c.DataBindings
+                    b.WriteValue()
+                Next
+                c = If(TypeOf c Is ContainerControl, DirectCast(c, ContainerControl).ActiveControl, Nothing)
+            End While
+            Return True
+        End Function
     End Class
 
     Public Enum ImageAlignToText

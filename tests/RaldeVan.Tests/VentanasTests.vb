@@ -146,12 +146,10 @@ Public Class VentanasTests
             ventana.Show()
             Assert.Equal(2, ventana.MedidaComboBox.Items.Count)
             ventana.BindingNavigatorAddNewItem.PerformClick()
-            ' The unit is picked first; leaving the list for the next field writes it to the product.
-            ventana.MedidaComboBox.Select()
-            ventana.MedidaComboBox.SelectedIndex = 1
-            ventana.CodigoBarraTextEdit.Select()
             ventana.CodigoBarraTextEdit.EditValue = "750100"
             ventana.NombreTextEdit.EditValue = "Arroz"
+            ventana.MedidaComboBox.Select()
+            ventana.MedidaComboBox.SelectedIndex = 1
             ventana.BDProductosBindingNavigatorSaveItem.PerformClick()
         End Using
         Dim producto = BaseDeDatos.Consulta("SELECT CodigoBarra, Nombre, Medida FROM BDProductos").Rows
