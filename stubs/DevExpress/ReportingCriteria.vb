@@ -11,10 +11,10 @@ Namespace DevExpress.XtraReports.UI
     End Interface
 
     ''' <summary>
-    ''' A parsed expression: [Field], [Table.Field], ?Param, 'text', numbers, #date#, True/False/Null,
-    ''' = &lt;&gt; &lt; &lt;= &gt; &gt;=, + - * /, And, Or (And binds tighter), Not, parentheses and functions
-    ''' (InDateRange, Contains, StartsWith, EndsWith, IsNullOrEmpty, Iif, Today, Now, sumSum, sumCount...).
-    ''' Text compares case-sensitively; a comparison with Null holds only for Null = Null.
+    ''' A parsed expression: [Field], [Table.Field], ?Param, 'text', numbers, = &lt;&gt; &lt; &lt;= &gt; &gt;=,
+    ''' + -, And, Or (And binds tighter), Not, parentheses, InDateRange(x, from, to) (whole days, to
+    ''' inclusive), Contains(x, s) and the summaries sumSum, sumCount, sumRecordNumber. Text compares
+    ''' case-sensitively; a comparison with an empty value holds only for two empty values.
     ''' </summary>
     Friend Class CriteriaNode
         Public Kind As String
@@ -37,9 +37,6 @@ Namespace DevExpress.XtraReports.UI
             End SyncLock
         End Function
 
-        Public Function HasAggregate() As Boolean
-            Return (Kind = "call" AndAlso CStr(Value).StartsWith("sum")) OrElse Args.Any(Function(a) a.HasAggregate())
-        End Function
 
         Public Function Evaluate(ctx As ICriteriaContext) As Object
             Select Case Kind
@@ -51,12 +48,9 @@ Namespace DevExpress.XtraReports.UI
                 Case "or"
                     Return IsTrue(Args(0).Evaluate(ctx)) OrElse IsTrue(Args(1).Evaluate(ctx))
                 Case "not" : Return Not IsTrue(Args(0).Evaluate(ctx))
-                Case "neg"
-                    Dim v = Args(0).Evaluate(ctx)
-                    Return If(v Is Nothing, Nothing, CObj(-CDbl(v)))
                 Case "=", "<>", "<", "<=", ">", ">="
                     Return CompareOp(Kind, Args(0).Evaluate(ctx), Args(1).Evaluate(ctx))
-                Case "+", "-", "*", "/"
+                Case "+", "-"
                     Return Arith(Kind, Args(0).Evaluate(ctx), Args(1).Evaluate(ctx))
                 Case "call" : Return CallFunc(CStr(Value), ctx)
             End Select
@@ -71,19 +65,8 @@ Namespace DevExpress.XtraReports.UI
                     If a(0) Is Nothing OrElse a(1) Is Nothing OrElse a(2) Is Nothing Then Return False
                     Dim d = CDate(a(0))
                     Return d >= CDate(a(1)).Date AndAlso d < CDate(a(2)).Date.AddDays(1)
-                Case "contains", "startswith", "endswith"
-                    If a(0) Is Nothing OrElse a(1) Is Nothing Then Return False
-                    Dim s = CStr(a(0)), t = CStr(a(1))
-                    Return If(name = "contains", s.Contains(t), If(name = "startswith", s.StartsWith(t, StringComparison.Ordinal), s.EndsWith(t, StringComparison.Ordinal)))
-                Case "isnullorempty" : Return a(0) Is Nothing OrElse CStr(a(0)) = ""
-                Case "isnull" : Return If(a.Count = 1, CObj(a(0) Is Nothing), If(a(0), a(1)))
-                Case "iif" : Return If(IsTrue(a(0)), a(1), a(2))
-                Case "today" : Return Date.Today
-                Case "now" : Return Date.Now
-                Case "tostr" : Return If(a(0) Is Nothing, Nothing, CStr(a(0)))
-                Case "upper" : Return If(a(0) Is Nothing, Nothing, CStr(a(0)).ToUpper())
-                Case "lower" : Return If(a(0) Is Nothing, Nothing, CStr(a(0)).ToLower())
-                Case "round" : Return If(a(0) Is Nothing, Nothing, CObj(Math.Round(CDbl(a(0)), If(a.Count > 1, CInt(a(1)), 0), MidpointRounding.AwayFromZero)))
+                Case "contains"
+                    Return a(0) IsNot Nothing AndAlso a(1) IsNot Nothing AndAlso CStr(a(0)).Contains(CStr(a(1)))
             End Select
             Throw New FormatException("Función desconocida: " & name)
         End Function
@@ -131,13 +114,7 @@ Namespace DevExpress.XtraReports.UI
         Private Shared Function Arith(op As String, a As Object, b As Object) As Object
             If a Is Nothing OrElse b Is Nothing Then Return Nothing
             If op = "+" AndAlso (TypeOf a Is String OrElse TypeOf b Is String) Then Return CStr(a) & CStr(b)
-            If op = "-" AndAlso TypeOf a Is Date AndAlso TypeOf b Is Date Then Return CDate(a) - CDate(b)
-            Select Case op
-                Case "+" : Return CDbl(a) + CDbl(b)
-                Case "-" : Return CDbl(a) - CDbl(b)
-                Case "*" : Return CDbl(a) * CDbl(b)
-                Case Else : Return If(CDbl(b) = 0, Nothing, CObj(CDbl(a) / CDbl(b)))
-            End Select
+            Return If(op = "+", CDbl(a) + CDbl(b), CDbl(a) - CDbl(b))
         End Function
 
         Private Shared Function Node(kind As String, value As Object, ParamArray args As CriteriaNode()) As CriteriaNode
@@ -174,9 +151,6 @@ Namespace DevExpress.XtraReports.UI
                             sb.Append(s(i)) : i += 1
                         End While
                         Tokens.Add("'" & sb.ToString()) : i += 1
-                    ElseIf c = "#"c Then
-                        Dim j = s.IndexOf("#"c, i + 1)
-                        Tokens.Add(s.Substring(i, j - i)) : i = j + 1
                     ElseIf Char.IsDigit(c) OrElse c = "."c Then
                         Dim j = i
                         While j < s.Length AndAlso (Char.IsDigit(s(j)) OrElse s(j) = "."c) : j += 1 : End While
@@ -187,7 +161,7 @@ Namespace DevExpress.XtraReports.UI
                         Tokens.Add(s.Substring(i, j - i)) : i = j
                     Else
                         Dim two = If(i + 1 < s.Length, s.Substring(i, 2), "")
-                        If {"<>", "<=", ">=", "==", "!=", "&&", "||"}.Contains(two) Then
+                        If {"<>", "<=", ">="}.Contains(two) Then
                             Tokens.Add(two) : i += 2
                         Else
                             Tokens.Add(c.ToString()) : i += 1
@@ -212,7 +186,7 @@ Namespace DevExpress.XtraReports.UI
 
             Public Function ParseOr() As CriteriaNode
                 Dim n = ParseAnd()
-                While Accept("Or", "||") IsNot Nothing
+                While Accept("Or") IsNot Nothing
                     n = Node("or", Nothing, n, ParseAnd())
                 End While
                 Return n
@@ -220,43 +194,30 @@ Namespace DevExpress.XtraReports.UI
 
             Private Function ParseAnd() As CriteriaNode
                 Dim n = ParseNot()
-                While Accept("And", "&&") IsNot Nothing
+                While Accept("And") IsNot Nothing
                     n = Node("and", Nothing, n, ParseNot())
                 End While
                 Return n
             End Function
 
             Private Function ParseNot() As CriteriaNode
-                If Accept("Not", "!") IsNot Nothing Then Return Node("not", Nothing, ParseNot())
+                If Accept("Not") IsNot Nothing Then Return Node("not", Nothing, ParseNot())
                 Dim n = ParseSum()
-                Dim op = Accept("=", "==", "<>", "!=", "<", "<=", ">", ">=")
-                If op Is Nothing Then Return n
-                op = If(op = "==", "=", If(op = "!=", "<>", op))
-                Return Node(op, Nothing, n, ParseSum())
+                Dim op = Accept("=", "<>", "<", "<=", ">", ">=")
+                Return If(op Is Nothing, n, Node(op, Nothing, n, ParseSum()))
             End Function
 
             Private Function ParseSum() As CriteriaNode
-                Dim n = ParseProduct()
+                Dim n = ParseTerm()
                 Dim op = Accept("+", "-")
                 While op IsNot Nothing
-                    n = Node(op, Nothing, n, ParseProduct())
+                    n = Node(op, Nothing, n, ParseTerm())
                     op = Accept("+", "-")
                 End While
                 Return n
             End Function
 
-            Private Function ParseProduct() As CriteriaNode
-                Dim n = ParseUnary()
-                Dim op = Accept("*", "/")
-                While op IsNot Nothing
-                    n = Node(op, Nothing, n, ParseUnary())
-                    op = Accept("*", "/")
-                End While
-                Return n
-            End Function
-
-            Private Function ParseUnary() As CriteriaNode
-                If Accept("-") IsNot Nothing Then Return Node("neg", Nothing, ParseUnary())
+            Private Function ParseTerm() As CriteriaNode
                 Dim t = Peek()
                 If t Is Nothing Then Throw New FormatException("Expresión incompleta")
                 Pos += 1
@@ -268,16 +229,10 @@ Namespace DevExpress.XtraReports.UI
                 Select Case t(0)
                     Case "["c : Return Node("field", t.Substring(1))
                     Case "'"c : Return Node("const", t.Substring(1))
-                    Case "#"c : Return Node("const", Date.Parse(t.Substring(1), CultureInfo.InvariantCulture))
                     Case "?"c : Return Node("param", t.Substring(1))
                     Case "0"c To "9"c
                         Dim num = t.Substring(1)
                         Return Node("const", If(num.Contains("."), CObj(Double.Parse(num, CultureInfo.InvariantCulture)), CObj(Integer.Parse(num))))
-                End Select
-                Select Case t.ToLowerInvariant()
-                    Case "true" : Return Node("const", True)
-                    Case "false" : Return Node("const", False)
-                    Case "null" : Return Node("const", Nothing)
                 End Select
                 Dim f = Node("call", t.ToLowerInvariant())
                 Expect("(")

@@ -55,11 +55,10 @@ Namespace DevExpress.Drawing
 End Namespace
 
 Namespace DevExpress.Drawing.Printing
+    ''' <summary>Letter is 850 by 1100 hundredths of an inch; Custom is the report's PageWidth by PageHeight.</summary>
     Public Enum DXPaperKind
         Custom = 0
         Letter = 1
-        Legal = 5
-        A4 = 9
     End Enum
 End Namespace
 
@@ -76,7 +75,6 @@ Namespace DevExpress.DataAccess.Sql
 
     Public Class Column
         Public Property Expression As ColumnExpression
-        Public Property [Alias] As String
     End Class
 
     Public MustInherit Class SqlQuery
@@ -91,7 +89,8 @@ Namespace DevExpress.DataAccess.Sql
         Public ReadOnly Property Tables As New List(Of Table)
         Public Property MetaSerializable As String
         Friend Overrides Function Sql() As String
-            Dim cols = Columns.Select(Function(c) c.Expression.Table.Name & "." & c.Expression.ColumnName & " AS " & If(c.Alias, c.Expression.ColumnName)).ToList()
+            Dim cols = Columns.Select(Function(c) c.Expression.Table.Name & "." & c.Expression.ColumnName & " AS " & c.Expression.ColumnName
+).ToList()
             Return "SELECT " & If(cols.Count = 0, "*", String.Join(", ", cols)) & " FROM " & Tables(0).Name
         End Function
     End Class

@@ -72,10 +72,7 @@ Namespace DevExpress.XtraReports.UI
 
     Public Enum SummaryFunc
         Sum
-        Avg
         Count
-        Min
-        Max
         RecordNumber
     End Enum
 
@@ -93,13 +90,9 @@ Namespace DevExpress.XtraReports.UI
 
     Public Enum FieldType
         None
-        [String]
-        DateTime
-        Int32
         [Double]
-        [Decimal]
-        [Boolean]
     End Enum
+
 
     ''' <summary>Appearance values that a control or a style sets; those left unset (Nothing) come from the style or the parent.</summary>
     Public Class XRAppearanceObject
@@ -158,11 +151,8 @@ Namespace DevExpress.XtraReports.UI
         Public Property Text As String = ""
         Public Property TextFormatString As String
         Public Property Visible As Boolean = True
-        Public Property Tag As Object
         Public Property StyleName As String
         Public Property Multiline As Boolean
-        Public Property WordWrap As Boolean = True
-        Public Property CanGrow As Boolean = True
         Public ReadOnly Property StylePriority As New StylePriority
         Public ReadOnly Property ExpressionBindings As New List(Of ExpressionBinding)
         Public ReadOnly Property Controls As New List(Of XRControl)
@@ -224,7 +214,6 @@ Namespace DevExpress.XtraReports.UI
         Implements ISupportInitialize
         Public ReadOnly Property Rows As New List(Of XRTableRow)
         Public Property OddStyleName As String
-        Public Property EvenStyleName As String
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -234,21 +223,17 @@ Namespace DevExpress.XtraReports.UI
     Public Class XRLine
         Inherits XRControl
         Public Property LineStyle As DXDashStyle
-        Public Property LineWidth As Single = 1
     End Class
 
     Public Class XRShape
         Inherits XRControl
         Public Property Shape As DevExpress.XtraPrinting.Shape.ShapeBase = New DevExpress.XtraPrinting.Shape.ShapeRectangle()
         Public Property FillColor As Color = Color.Transparent
-        Public Property LineWidth As Single = 1
     End Class
 
     Public Class XRPictureBox
         Inherits XRControl
         Public Property Sizing As ImageSizeMode
-        Public Property ImageUrl As String
-        Public Property Image As Image
     End Class
 
     Public Class XRBarCode
@@ -265,7 +250,6 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRWatermark
         Public Property Id As String
-        Public Property Text As String
     End Class
 
     Public Class GroupField
@@ -347,7 +331,6 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property ComponentStorage As New List(Of IComponent)
         Public ReadOnly Property Watermarks As New List(Of XRWatermark)
         Public ReadOnly Property PrintingSystem As New PrintingSystem(Me)
-        Public Property Name As String
         Public Property DataSource As Object
         Public Property DataMember As String
         Public Property DataAdapter As Object
@@ -356,24 +339,11 @@ Namespace DevExpress.XtraReports.UI
         Public Property Margins As New DXMargins(100, 100, 100, 100)
         Public Property PageWidth As Integer = 850
         Public Property PageHeight As Integer = 1100
-        Public Property Landscape As Boolean
         Public Property PrinterName As String
         Public Property Version As String
         Public Property ScriptLanguage As ScriptLanguage
-        Public Property PaperKind As DevExpress.Drawing.Printing.DXPaperKind
-            Get
-                Return _paperKind
-            End Get
-            Set(v As DevExpress.Drawing.Printing.DXPaperKind)
-                _paperKind = v
-                Select Case v
-                    Case DevExpress.Drawing.Printing.DXPaperKind.Letter : PageWidth = 850 : PageHeight = 1100
-                    Case DevExpress.Drawing.Printing.DXPaperKind.Legal : PageWidth = 850 : PageHeight = 1400
-                    Case DevExpress.Drawing.Printing.DXPaperKind.A4 : PageWidth = 827 : PageHeight = 1169
-                End Select
-            End Set
-        End Property
-        Private _paperKind As DevExpress.Drawing.Printing.DXPaperKind = DevExpress.Drawing.Printing.DXPaperKind.Letter
+        Public Property PaperKind As DevExpress.Drawing.Printing.DXPaperKind = DevExpress.Drawing.Printing.DXPaperKind.Letter
+
 
         Public ReadOnly Property Pages As List(Of Page)
             Get

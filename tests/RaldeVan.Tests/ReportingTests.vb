@@ -44,6 +44,8 @@ Public Class ReportingTests
                           r.Parameters("TipoPago").Value = tipo
                           r.Parameters("Estado").Value = estado
                           r.Parameters("Filtro").Value = cant
+                          r.Parameters("FechaSalida1").Value = New Date(2026, 1, 7, 23, 0, 0)
+                          r.Parameters("FechaSalida2").Value = New Date(2026, 1, 7)
                           r.FilterString = filtro
                           r.CreateDocument()
                           Return String.Join(",", Textos(r, "XrLabel3"))
@@ -57,8 +59,9 @@ Public Class ReportingTests
         Assert.Equal("8", cotizas("([TipoEstado] <> ?Estado Or [TipodePago] = 'TARJETA') And [NCotiza] = '8'", "", "Terminada", ""))
         ' a number against a typed number compares as a number, not as text
         Assert.Equal("8,9", cotizas("[Cantidad] >= ?Filtro And Not ([TipodePago] = 'COTIZACION')", "", "", "3"))
-        ' the date on either end counts whole
-        Assert.Equal("9", cotizas("InDateRange([Fecha], #2026-01-07 23:00:00#, #2026-01-07 00:00:00#)", "", "", ""))
+        ' the dates on both ends count whole days
+        Assert.Equal("9", cotizas("InDateRange([Fecha], ?FechaSalida1, ?FechaSalida2)", "", "", ""))
+
     End Sub
 
     <Fact>
