@@ -562,6 +562,11 @@ Namespace DevExpress.XtraEditors
                 EditValue = value
             End Set
         End Property
+        ' Labels placed on the picture (Intro's) show above it.
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            If e.Control IsNot Interior Then e.Control.BringToFront()
+        End Sub
         Protected Overrides Sub Mostrar(value As Object)
             If TypeOf value Is Image Then
                 Caja.Image = DirectCast(value, Image)
@@ -600,6 +605,9 @@ Namespace DevExpress.XtraEditors
 
     Public Class LabelControl
         Inherits Label
+        Public Sub New()
+            AutoSize = True
+        End Sub
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property AppearanceHovered As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property AppearancePressed As New DevExpress.Utils.AppearanceObject
