@@ -569,6 +569,11 @@ Namespace DevExpress.XtraEditors
                 Case Else : Caja.SizeMode = PictureBoxSizeMode.Normal
             End Select
         End Sub
+        ' Controls placed on the picture (labels over a background) show in front of it.
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            Caja.SendToBack()
+        End Sub
     End Class
 
     Public Class MarqueeProgressBarControl
