@@ -10,6 +10,7 @@ Public Class Pagar
             ' written to the row above. This runs before the Fill below reloads DatosEmpresa.
             My.Forms.MenuPrincipal.DatosEmpresaTableAdapter.UpdateNumeracion(My.Forms.MenuPrincipal.UltimaFacturaTextEdit.Caption + 1, My.Forms.MenuPrincipal.UltimaCotizaTextEdit.Caption, My.Forms.MenuPrincipal.UltimoReciboTextEdit.Caption, My.Forms.MenuPrincipal.IdSpinEdit.Caption)
             My.Forms.MenuPrincipal.DatosEmpresaTableAdapter.Fill(My.Forms.MenuPrincipal.BDDataSet.DatosEmpresa)
+            My.Forms.MenuPrincipal.UltimaFacturaTextEdit.Caption = My.Forms.MenuPrincipal.DatosEmpresaBindingSource.Current("UltimaFactura").ToString
             My.Forms.MenuPrincipal.CargarCotiza()
             My.Forms.MenuPrincipal.ClientesPuntosTableAdapter.Fill(My.Forms.MenuPrincipal.BDDataSet.ClientesPuntos)
             My.Forms.MenuPrincipal.BDProductosTableAdapter.Fill(My.Forms.MenuPrincipal.BDDataSet.BDProductos)

@@ -149,7 +149,7 @@ Public Class VentanasExistentesTests
         Mensajes.Activar()
         Pulsar(v.TerminarVenta)
         Assert.Equal(New Object() {"1", "EFECTIVO"}, Fila("SELECT NFactura, TipodePago FROM Cotizacion"))
-        Assert.Equal(1L, Fila("SELECT UltimaFactura FROM DatosEmpresa")(0))
+        Assert.Equal({1L, "1"}, {Fila("SELECT UltimaFactura FROM DatosEmpresa")(0), M.UltimaFacturaTextEdit.Caption})
         Assert.Contains("Cafe", Textos(CType(M.DocumentViewer1.DocumentSource, VerFacturas)))
         Assert.True(M.Vista.PageVisible)
         Assert.True(v.IsDisposed)
