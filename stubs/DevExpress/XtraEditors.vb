@@ -562,11 +562,6 @@ Namespace DevExpress.XtraEditors
                 EditValue = value
             End Set
         End Property
-        ' Labels placed on the picture (Intro's) show above it.
-        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
-            MyBase.OnControlAdded(e)
-            If e.Control IsNot Interior Then e.Control.BringToFront()
-        End Sub
         Protected Overrides Sub Mostrar(value As Object)
             If TypeOf value Is Image Then
                 Caja.Image = DirectCast(value, Image)
