@@ -2,7 +2,7 @@
 -- the queries over them (ClientesPuntos reads Clientes; DatosFacturas, DatosEmpresa;
 -- ProveedoresListaFacturas, IngresoFacturas; Recibos, RecibosFacturasCotizas, Salidas and
 -- SalidasVentas, Cotizacion), and the one DatosEmpresa row the program starts with: company data
--- and the counters.
+-- and the counters. Number columns start at 0, as Access makes them.
 
 CREATE TABLE BDProductos (
     Id INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -11,28 +11,28 @@ CREATE TABLE BDProductos (
     Descripcion TEXT,
     Marca TEXT,
     Proveedor TEXT,
-    CostoCompra DOUBLE,
-    CostoVenta DOUBLE,
-    Cantidad DOUBLE,
+    CostoCompra DOUBLE DEFAULT 0,
+    CostoVenta DOUBLE DEFAULT 0,
+    Cantidad DOUBLE DEFAULT 0,
     FechaIngreso DATETIME,
     FechaVence DATETIME,
     Foto TEXT,
-    Impuesto DOUBLE,
-    PorcentajeGana DOUBLE,
+    Impuesto DOUBLE DEFAULT 0,
+    PorcentajeGana DOUBLE DEFAULT 0,
     Categoria TEXT,
     LugarPro TEXT,
     Alerta BOOLEAN,
-    Minimo DOUBLE,
+    Minimo DOUBLE DEFAULT 0,
     Medida TEXT,
-    CantidadCaja DOUBLE,
+    CantidadCaja DOUBLE DEFAULT 0,
     ValorCalculado BOOLEAN,
     ImagenPro BLOB,
-    ValorGanancia DOUBLE,
+    ValorGanancia DOUBLE DEFAULT 0,
     TipoDescuento TEXT,
-    ValorD1 DOUBLE,
-    ValorD2 DOUBLE,
-    ValorD3 DOUBLE,
-    ValorD4 DOUBLE
+    ValorD1 DOUBLE DEFAULT 0,
+    ValorD2 DOUBLE DEFAULT 0,
+    ValorD3 DOUBLE DEFAULT 0,
+    ValorD4 DOUBLE DEFAULT 0
 );
 
 CREATE TABLE CategoriasPro (
@@ -49,10 +49,10 @@ CREATE TABLE Clientes (
     Direccion TEXT,
     Telefono TEXT,
     Sexo TEXT,
-    Edad INTEGER,
+    Edad INTEGER DEFAULT 0,
     Correo TEXT,
-    Puntos DOUBLE,
-    ValorPuntos DOUBLE,
+    Puntos DOUBLE DEFAULT 0,
+    ValorPuntos DOUBLE DEFAULT 0,
     FechaIngreso DATETIME,
     TipoCliente TEXT,
     DescuentoCliente TEXT,
@@ -65,7 +65,7 @@ CREATE TABLE ControlGastos (
     Id INTEGER PRIMARY KEY AUTOINCREMENT,
     Fecha DATETIME,
     Motivo TEXT,
-    Total DOUBLE
+    Total DOUBLE DEFAULT 0
 );
 
 CREATE TABLE Cotizacion (
@@ -75,14 +75,14 @@ CREATE TABLE Cotizacion (
     NCotiza TEXT,
     CodigoPro TEXT,
     Producto TEXT,
-    Cantidad DOUBLE,
-    Valor DOUBLE,
-    Impuesto DOUBLE,
-    Descuento DOUBLE,
-    Total DOUBLE,
+    Cantidad DOUBLE DEFAULT 0,
+    Valor DOUBLE DEFAULT 0,
+    Impuesto DOUBLE DEFAULT 0,
+    Descuento DOUBLE DEFAULT 0,
+    Total DOUBLE DEFAULT 0,
     Fecha DATETIME,
-    TotalCotiza DOUBLE,
-    TotalImpuesto DOUBLE,
+    TotalCotiza DOUBLE DEFAULT 0,
+    TotalImpuesto DOUBLE DEFAULT 0,
     VLetras TEXT,
     CodigoCliente TEXT,
     Cliente TEXT,
@@ -92,7 +92,7 @@ CREATE TABLE Cotizacion (
     RegistroSAG TEXT,
     ObservacionesCotiza TEXT,
     Responsable TEXT,
-    CostoProducto DOUBLE,
+    CostoProducto DOUBLE DEFAULT 0,
     CategoriaProCot TEXT,
     ProveedorProCot TEXT,
     MarcaProCot TEXT,
@@ -105,7 +105,7 @@ CREATE TABLE Cotizacion (
 CREATE TABLE Creditos (
     Id INTEGER PRIMARY KEY AUTOINCREMENT,
     Numero TEXT,
-    Valor DOUBLE,
+    Valor DOUBLE DEFAULT 0,
     Proveedor TEXT,
     Descripcion TEXT,
     Estado TEXT,
@@ -113,9 +113,9 @@ CREATE TABLE Creditos (
     DescripcionPago TEXT,
     Foto TEXT,
     NumeroPago TEXT,
-    DescuentoCredito DOUBLE,
-    ValorPagado DOUBLE,
-    TotalDeuda DOUBLE,
+    DescuentoCredito DOUBLE DEFAULT 0,
+    ValorPagado DOUBLE DEFAULT 0,
+    TotalDeuda DOUBLE DEFAULT 0,
     ImagenDocumento BLOB,
     Seleccionado BOOLEAN,
     FechaCredito DATETIME,
@@ -141,12 +141,12 @@ CREATE TABLE DatosEmpresa (
     Web TEXT,
     Logo TEXT,
     Serial TEXT,
-    ValorPuntos DOUBLE,
-    UltimaFactura INTEGER,
-    UltimaCotiza INTEGER,
-    UltimoRecibo INTEGER,
+    ValorPuntos DOUBLE DEFAULT 0,
+    UltimaFactura INTEGER DEFAULT 0,
+    UltimaCotiza INTEGER DEFAULT 0,
+    UltimoRecibo INTEGER DEFAULT 0,
     RutaServer TEXT,
-    DivicionPuntos DOUBLE,
+    DivicionPuntos DOUBLE DEFAULT 0,
     ImagenLogo BLOB
 );
 
@@ -160,7 +160,7 @@ CREATE TABLE FormasPago (
 
 CREATE TABLE Impuestos (
     Id INTEGER PRIMARY KEY AUTOINCREMENT,
-    ValorImpuesto DOUBLE,
+    ValorImpuesto DOUBLE DEFAULT 0,
     Descripcion TEXT
 );
 
@@ -173,23 +173,23 @@ CREATE TABLE IngresoFacturas (
     ProveedorPro TEXT,
     RequeridoPor TEXT,
     CodigoBarraPro TEXT,
-    CostoVenta DOUBLE,
+    CostoVenta DOUBLE DEFAULT 0,
     NombrePro TEXT,
     MarcaPro TEXT,
     CategoriaPro TEXT,
-    CantidadIngreso DOUBLE,
+    CantidadIngreso DOUBLE DEFAULT 0,
     Foto TEXT,
-    PrecioCompra DOUBLE,
-    PorcentajeGana DOUBLE,
-    TotalPrecio DOUBLE,
+    PrecioCompra DOUBLE DEFAULT 0,
+    PorcentajeGana DOUBLE DEFAULT 0,
+    TotalPrecio DOUBLE DEFAULT 0,
     Medida TEXT,
-    CantidadCaja DOUBLE,
+    CantidadCaja DOUBLE DEFAULT 0,
     LugarPro TEXT,
     ImagenPro BLOB,
-    Impuesto DOUBLE,
+    Impuesto DOUBLE DEFAULT 0,
     Alerta BOOLEAN,
     Usuario TEXT,
-    Minimo DOUBLE,
+    Minimo DOUBLE DEFAULT 0,
     Observaciones TEXT
 );
 
@@ -218,7 +218,7 @@ CREATE TABLE Proveedores (
 CREATE TABLE TiposDescuentos (
     Id INTEGER PRIMARY KEY AUTOINCREMENT,
     TipoDescuento TEXT,
-    ValorDescuento DOUBLE
+    ValorDescuento DOUBLE DEFAULT 0
 );
 
 CREATE TABLE UnidadesMedidas (

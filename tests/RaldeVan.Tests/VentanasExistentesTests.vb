@@ -117,7 +117,7 @@ Public Class VentanasExistentesTests
 
     <Fact>
     Public Sub Exoneradas_GuardaLosDatosDeLaVentaExenta()
-        BaseDeDatos.Consulta("INSERT INTO Cotizacion (NCotiza, Producto, Cantidad, Valor, Total, Impuesto, Descuento, TotalImpuesto, Fecha) VALUES ('3', 'Cafe', 1, 100, 100, 0, 0, 0, '2026-01-05 00:00:00')")
+        BaseDeDatos.Consulta("INSERT INTO Cotizacion (NCotiza, Producto, Cantidad, Valor, Total, Fecha) VALUES ('3', 'Cafe', 1, 100, 100, '2026-01-05 00:00:00')")
         M.NCotizaCotiza.Text = "3"
         M.CargarCotiza()
         M.ClienteCotiza.Text = "Ana"
