@@ -1,22 +1,6 @@
 Imports DevExpress.XtraReports.UI
 Imports RaldeVan
 
-''' <summary>Closes the windows a test opened and drops the main window (My.Forms.MenuPrincipal).</summary>
-Friend Module Ventanas
-    Sub Cerrar()
-        For Each f In Application.OpenForms.Cast(Of Form).ToList()
-            f.Close()
-        Next
-        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal.Dispose()
-        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal = Nothing
-        Global.RaldeVan.My.MySettings.Default.FormatoImprimir = "Papel Carta"
-    End Sub
-
-    Function Textos(r As XtraReport) As List(Of String)
-        Return r.Pages.SelectMany(Function(p) p.Bricks).Select(Function(b) b.Text).ToList()
-    End Function
-End Module
-
 ''' <summary>
 ''' The sale through MenuPrincipal's handlers: order, lines, payment, documents, cash windows.
 ''' Two products: Cafe (111, 100 + 15% tax, cost 60, stock 10) and Azucar (222, 20, no tax,

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports RaldeVan
 
 ' The windows that came whole (cash, expenses, refunds, exempt sales, payment, catalogues,
@@ -29,20 +28,6 @@ Public Class VentanasExistentesTests
     Private Shared Function Fila(sql As String, ParamArray valores() As Object) As Object()
         Return BaseDeDatos.Consulta(sql, valores).Rows(0).ItemArray
     End Function
-
-    ' Answers the next save dialog of this FileDialog with the path, as a user typing it would.
-    Private Shared Sub GuardarComo(dialogo As FileDialog, ruta As String)
-        Dim reloj As New Timer With {.Interval = 50}
-        Dim campo = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogo)
-        AddHandler reloj.Tick, Sub()
-                                   Dim nombre = CType(campo("fileNameComboBox"), ComboBox)
-                                   If nombre Is Nothing OrElse Not nombre.Visible Then Return
-                                   reloj.Dispose()
-                                   nombre.Text = ruta
-                                   CType(campo("openSaveButton"), Button).PerformClick()
-                               End Sub
-        reloj.Start()
-    End Sub
 
     <Fact>
     Public Sub AperturaCaja_AgregaElEfectivoInicialALaOrden()
