@@ -14,12 +14,9 @@ Public Class CatalogosTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal.Dispose()
-        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal = Nothing
+        Cerrar()
     End Sub
 
-    ' The window is never shown, so its buttons cannot be pressed with PerformClick (which needs a
-    ' visible button); their Click is raised as a press would.
     Private Shared Function Valor(sql As String, ParamArray valores() As Object) As Object
         Dim filas = BaseDeDatos.Consulta(sql, valores).Rows
         Return If(filas.Count = 0, Nothing, filas(0)(0))

@@ -14,8 +14,7 @@ Public Class MenuPrincipalTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal.Dispose()
-        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal = Nothing
+        Cerrar()
     End Sub
 
     Private Shared Sub Linea(nCotiza As String, codigoPro As String, cantidad As Double, valor As Double, impuesto As Double, descuento As Double, Optional nRecibo As Object = Nothing)

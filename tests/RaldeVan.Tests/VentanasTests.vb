@@ -11,8 +11,7 @@ Public Class VentanasTests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal.Dispose()
-        Global.RaldeVan.My.MyProject.Forms.MenuPrincipal = Nothing
+        Cerrar()
     End Sub
 
     Private Shared Function Usuario(nombre As String, clave As String) As Acceso
