@@ -103,7 +103,7 @@ Partial Class CostosyGanancias
         '
         'XrLabel4
         '
-        XrLabel4.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "[CostoProducto]")})
+        XrLabel4.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "[CostoProducto]*[Cantidad]")})
         XrLabel4.LocationFloat = New PointFloat(450.0!, 0.0!)
         XrLabel4.Name = "XrLabel4"
         XrLabel4.SizeF = New SizeF(150.0!, 20.0!)
@@ -135,7 +135,7 @@ Partial Class CostosyGanancias
         '
         'XrLabel7
         '
-        XrLabel7.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "sumSum([CostoProducto])")})
+        XrLabel7.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "sumSum([CostoProducto]*[Cantidad])")})
         XrLabel7.LocationFloat = New PointFloat(450.0!, 0.0!)
         XrLabel7.Name = "XrLabel7"
         XrLabel7.SizeF = New SizeF(150.0!, 20.0!)
@@ -157,7 +157,7 @@ Partial Class CostosyGanancias
         '
         'XrLabel9
         '
-        XrLabel9.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "sumSum([Total])-sumSum([CostoProducto])")})
+        XrLabel9.ExpressionBindings.AddRange(New ExpressionBinding() {New ExpressionBinding("BeforePrint", "Text", "sumSum([Total])-sumSum([CostoProducto]*[Cantidad])")})
         XrLabel9.LocationFloat = New PointFloat(0.0!, 25.0!)
         XrLabel9.Name = "XrLabel9"
         XrLabel9.SizeF = New SizeF(750.0!, 20.0!)

@@ -934,6 +934,7 @@ Partial Class VistasReportes
         'RadioButton1
         '
         Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.Checked = True
         Me.RadioButton1.Location = New System.Drawing.Point(8, 280)
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Text = "Diario filtrado"

@@ -12,7 +12,7 @@ Namespace DevExpress.XtraReports.UI
 
     ''' <summary>
     ''' A parsed expression: [Field], [Table.Field], ?Param, 'text', numbers, = &lt;&gt; &lt; &lt;= &gt; &gt;=,
-    ''' + -, And, Or (And binds tighter), Not, parentheses, InDateRange(x, from, to) (whole days, to
+    ''' + - *, And, Or (And binds tighter), Not, parentheses, InDateRange(x, from, to) (whole days, to
     ''' inclusive), Contains(x, s) and the summaries sumSum, sumCount, sumRecordNumber. Text compares
     ''' case-sensitively; a comparison with an empty value holds only for two empty values.
     ''' </summary>
@@ -50,7 +50,7 @@ Namespace DevExpress.XtraReports.UI
                 Case "not" : Return Not IsTrue(Args(0).Evaluate(ctx))
                 Case "=", "<>", "<", "<=", ">", ">="
                     Return CompareOp(Kind, Args(0).Evaluate(ctx), Args(1).Evaluate(ctx))
-                Case "+", "-"
+                Case "+", "-", "*"
                     Return Arith(Kind, Args(0).Evaluate(ctx), Args(1).Evaluate(ctx))
                 Case "call" : Return CallFunc(CStr(Value), ctx)
             End Select
@@ -114,7 +114,7 @@ Namespace DevExpress.XtraReports.UI
         Private Shared Function Arith(op As String, a As Object, b As Object) As Object
             If a Is Nothing OrElse b Is Nothing Then Return Nothing
             If op = "+" AndAlso (TypeOf a Is String OrElse TypeOf b Is String) Then Return CStr(a) & CStr(b)
-            Return If(op = "+", CDbl(a) + CDbl(b), CDbl(a) - CDbl(b))
+            Return If(op = "+", CDbl(a) + CDbl(b), If(op = "*", CDbl(a) * CDbl(b), CDbl(a) - CDbl(b)))
         End Function
 
         Private Shared Function Node(kind As String, value As Object, ParamArray args As CriteriaNode()) As CriteriaNode
@@ -208,13 +208,18 @@ Namespace DevExpress.XtraReports.UI
             End Function
 
             Private Function ParseSum() As CriteriaNode
-                Dim n = ParseTerm()
+                Dim n = ParseProduct()
                 Dim op = Accept("+", "-")
                 While op IsNot Nothing
-                    n = Node(op, Nothing, n, ParseTerm())
+                    n = Node(op, Nothing, n, ParseProduct())
                     op = Accept("+", "-")
                 End While
                 Return n
+            End Function
+
+            Private Function ParseProduct() As CriteriaNode
+                Dim n = ParseTerm()
+                Return If(Accept("*") Is Nothing, n, Node("*", Nothing, n, ParseProduct()))
             End Function
 
             Private Function ParseTerm() As CriteriaNode

@@ -66,10 +66,11 @@ Public Class ReportesTests
         Return valores.Select(Function(v) v.ToString("N2")).ToArray()
     End Function
 
-    Private Shared Function VistaDelRango() As VistasReportes
+    Private Shared Function VistaDelRango(Optional pago As String = "") As VistasReportes
         Dim v As New VistasReportes
         v.Fecha1.Value = #1/5/2026#
         v.Fecha2.Value = #1/6/2026#
+        v.TipodePagoCot.Text = pago
         Return v
     End Function
 
@@ -96,7 +97,7 @@ Public Class ReportesTests
         r = v.DocumentViewer1.DocumentSource
         Assert.IsType(Of CostosyGanancias)(r)
         Assert.Equal({"Cafe"}, Textos(r, "[Producto]"))
-        Assert.Equal({"Ganancia: " & N(8)(0)}, Textos(r, "sumSum([Total])-sumSum([CostoProducto])"))
+        Assert.Equal({"Ganancia: " & N(-4)(0)}, Textos(r, "sumSum([Total])-sumSum([CostoProducto]*[Cantidad])"))
 
         v.BarButtonItem55.PerformClick()
         r = v.DocumentViewer1.DocumentSource
@@ -120,6 +121,27 @@ Public Class ReportesTests
         Assert.IsType(Of ProductosVentasUsuario)(r)
         Assert.Equal({"Luis"}, Textos(r, "[Responsable]"))
         Assert.Equal(N(100, 100), Textos(r, "sumSum([Total])"))
+        v.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Costos_CuentanElCostoPorLaCantidad()
+        Dim v = VistaDelRango("EFECTIVO")
+        v.BarButtonItem23.PerformClick()
+        Dim r = v.DocumentViewer1.DocumentSource
+        Assert.Equal({"Costo " & N(24)(0), "Costo " & N(9)(0)}, Textos(r, "[CostoProducto]*[Cantidad]"))
+        Assert.Equal({"Costo " & N(33)(0)}, Textos(r, "sumSum([CostoProducto]*[Cantidad])"))
+        Assert.Equal({"Ganancia: " & N(2)(0)}, Textos(r, "sumSum([Total])-sumSum([CostoProducto]*[Cantidad])"))
+        v.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub DiarioConFiltros_AlAbrirFiltraElRangoYElTipoDePago()
+        Dim v = VistaDelRango("EFECTIVO")
+        Pulsar(v.SimpleButton1)
+        Dim r = v.DocumentViewer1.DocumentSource
+        Assert.Equal({"Cafe", "Azucar"}, Textos(r, "[Producto]"))
+        Assert.Equal(N(35), Textos(r, "sumSum([Total])"))
         v.Dispose()
     End Sub
 
