@@ -14,6 +14,8 @@ Public Class EstantePosicionProductos
 
     Private Sub EstantePosicionProductos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LugaresAlmacenTableAdapter.Fill(Me.BDDataSet.LugaresAlmacen)
+        ' Mono's AddNew leaves Position on the old row: after the navigator's own add, go to the row just added.
+        AddHandler BindingNavigatorAddNewItem.Click, Sub() Me.LugaresAlmacenBindingSource.MoveLast()
 
     End Sub
 

@@ -11,6 +11,8 @@ Public Class FormasDePago
     End Sub
     Private Sub FormasDePago_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.FormasPagoTableAdapter.Fill(Me.BDDataSet.FormasPago)
+        ' Mono's AddNew leaves Position on the old row: after the navigator's own add, go to the row just added.
+        AddHandler BindingNavigatorAddNewItem.Click, Sub() Me.FormasPagoBindingSource.MoveLast()
 
     End Sub
 End Class

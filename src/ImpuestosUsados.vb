@@ -14,6 +14,8 @@ Public Class ImpuestosUsados
 
     Private Sub ImpuestosUsados_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ImpuestosTableAdapter.Fill(Me.BDDataSet.Impuestos)
+        ' Mono's AddNew leaves Position on the old row: after the navigator's own add, go to the row just added.
+        AddHandler BindingNavigatorAddNewItem.Click, Sub() Me.ImpuestosBindingSource.MoveLast()
 
     End Sub
 

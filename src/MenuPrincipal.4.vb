@@ -28,7 +28,9 @@ Partial Public Class MenuPrincipal
         ' The products window opens on a new product, ready to be typed and saved there.
         VentanaProductos.Show()
         VentanaProductos.Select()
+        ' Mono's AddNew leaves Position on the old row (.NET moves to the new one): go to the row just added.
         VentanaProductos.BDProductosBindingSource.AddNew()
+        VentanaProductos.BDProductosBindingSource.MoveLast()
     End Sub
 
     Private Sub BtnModificar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnModificar.ItemClick
@@ -122,6 +124,7 @@ Partial Public Class MenuPrincipal
 
     Private Sub SimpleButton61_Click(sender As Object, e As EventArgs) Handles SimpleButton61.Click
         Me.CategoriasProBindingSource.AddNew()
+        Me.CategoriasProBindingSource.MoveLast()
         PanelControl2.Enabled = True
         CategoriaProductoTextEdit.Focus()
     End Sub
@@ -142,6 +145,7 @@ Partial Public Class MenuPrincipal
 
     Private Sub BarButtonItem66_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem66.ItemClick
         Me.ClientesBindingSource.AddNew()
+        Me.ClientesBindingSource.MoveLast()
         Me.ClientesBindingSource.Current("FechaIngreso") = Date.Now.Date
         NombreClientes.Focus()
     End Sub
@@ -173,6 +177,7 @@ Partial Public Class MenuPrincipal
 
     Private Sub SimpleButton18_Click(sender As Object, e As EventArgs) Handles SimpleButton18.Click
         Me.TiposDescuentosBindingSource.AddNew()
+        Me.TiposDescuentosBindingSource.MoveLast()
     End Sub
 
     Private Sub SimpleButton14_Click(sender As Object, e As EventArgs) Handles SimpleButton14.Click
@@ -197,6 +202,7 @@ Partial Public Class MenuPrincipal
 
     Private Sub BarButtonItem69_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem69.ItemClick
         Me.ProveedoresBindingSource.AddNew()
+        Me.ProveedoresBindingSource.MoveLast()
         NombreProveedor.Focus()
     End Sub
 
@@ -221,6 +227,7 @@ Partial Public Class MenuPrincipal
 
     Private Sub BarButtonItem72_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem72.ItemClick
         Me.CreditosBindingSource.AddNew()
+        Me.CreditosBindingSource.MoveLast()
         Me.CreditosBindingSource.Current("FechaCredito") = Date.Now.Date
         Me.CreditosBindingSource.Current("Estado") = "Pendiente"
         Me.CreditosBindingSource.Current("ValorPagado") = 0
@@ -379,6 +386,7 @@ Partial Public Class MenuPrincipal
             Exit Sub
         End If
         Me.CreditosBindingSource.AddNew()
+        Me.CreditosBindingSource.MoveLast()
         Me.CreditosBindingSource.Current("Numero") = NCotizaCotiza.Text
         Me.CreditosBindingSource.Current("Proveedor") = ClienteCotiza.Text
         Me.CreditosBindingSource.Current("Descripcion") = "Credito por Orden No. " & NCotizaCotiza.Text

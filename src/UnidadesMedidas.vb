@@ -12,6 +12,8 @@ Public Class UnidadesMedidas
 
     Private Sub UnidadesMedidas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.UnidadesMedidasTableAdapter.Fill(Me.BDDataSet.UnidadesMedidas)
+        ' Mono's AddNew leaves Position on the old row: after the navigator's own add, go to the row just added.
+        AddHandler BindingNavigatorAddNewItem.Click, Sub() Me.UnidadesMedidasBindingSource.MoveLast()
 
     End Sub
 End Class

@@ -123,6 +123,17 @@ Public Class CatalogosTests
     End Sub
 
     <Fact>
+    Public Sub NuevoCliente_SeAgregaSinTocarElClienteEnFoco()
+        BaseDeDatos.Consulta("INSERT INTO Clientes (Nombre) VALUES ('Maria Lopez')")
+        M.ClientesTableAdapter.Fill(M.BDDataSet.Clientes)
+        M.BarButtonItem66.PerformClick()
+        M.NombreClientes.EditValue = "Pedro Gomez"
+        M.BarButtonItem67.PerformClick()
+        Dim clientes = BaseDeDatos.Consulta("SELECT Nombre, FechaIngreso FROM Clientes ORDER BY Id").Rows.Cast(Of DataRow)
+        Assert.Equal({New Object() {"Maria Lopez", DBNull.Value}, New Object() {"Pedro Gomez", Date.Today}}, clientes.Select(Function(r) r.ItemArray))
+    End Sub
+
+    <Fact>
     Public Sub TipoDescuento_SeAgregaModificaYElimina()
         M.TiposDescuentosTableAdapter.Fill(M.BDDataSet.TiposDescuentos)
         Mensajes.Activar()

@@ -179,6 +179,17 @@ Public Class VentanasExistentesTests
     End Sub
 
     <Fact>
+    Public Sub FormasDePago_AgregarNuevoNoTocaLasDemas()
+        BaseDeDatos.Consulta("INSERT INTO FormasPago (TipoPago) VALUES ('EFECTIVO')")
+        M.BarButtonItem83.PerformClick()
+        Dim p = F.FormasDePago
+        p.BindingNavigatorAddNewItem.PerformClick()
+        p.TipoPagoTextEdit.EditValue = "TARJETA"
+        p.FormasPagoBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"EFECTIVO", "TARJETA"}, BaseDeDatos.Consulta("SELECT TipoPago FROM FormasPago ORDER BY Id").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+    End Sub
+
+    <Fact>
     Public Sub PermisosUsu_GuardaLosPermisosYVuelveAlAcceso()
         BaseDeDatos.Consulta("INSERT INTO Usuarios (Nombre, Clave, Op1, Op2) VALUES ('Ana', 'x', 0, 0), ('Luis', 'y', 0, 0)")
         M.BarButtonItem76.PerformClick()
