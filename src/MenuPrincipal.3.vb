@@ -291,17 +291,35 @@ Partial Public Class MenuPrincipal
 
     Private Sub BarButtonItem90_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem90.ItemClick
         AperturaCaja.Show()
+        NumerarCaja(AperturaCaja, AperturaCaja.UltimaCotizaTextEdit, AperturaCaja.UltimoReciboTextEdit)
         AperturaCaja.Select()
     End Sub
 
     Private Sub BarButtonItem91_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem91.ItemClick
         CierreCaja.Show()
+        NumerarCaja(CierreCaja, CierreCaja.UltimaCotizaTextEdit, CierreCaja.UltimoReciboTextEdit)
         CierreCaja.Select()
     End Sub
 
     Private Sub BarButtonItem92_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem92.ItemClick
         GastosDiarios.Show()
+        NumerarCaja(GastosDiarios, GastosDiarios.UltimaCotizaTextEdit, GastosDiarios.UltimoReciboTextEdit)
         GastosDiarios.Select()
+    End Sub
+
+    ''' <summary>
+    ''' A cash entry is an order with a receipt of its own: its window books it under the numbers
+    ''' after the last ones and saves them as the company's counters; once it closes, the counters
+    ''' that Nueva Orden and the receipt read take the saved numbers.
+    ''' </summary>
+    Private Sub NumerarCaja(Ventana As Form, Cotiza As DevExpress.XtraEditors.TextEdit, Recibo As DevExpress.XtraEditors.TextEdit)
+        Cotiza.EditValue = Val(UltimaCotizaTextEdit.Caption) + 1
+        Recibo.EditValue = Val(UltimoReciboTextEdit.Caption) + 1
+        AddHandler Ventana.FormClosed, Sub()
+                                           Me.DatosEmpresaTableAdapter.Fill(Me.BDDataSet.DatosEmpresa)
+                                           UltimaCotizaTextEdit.Caption = Me.DatosEmpresaBindingSource.Current("UltimaCotiza").ToString
+                                           UltimoReciboTextEdit.Caption = Me.DatosEmpresaBindingSource.Current("UltimoRecibo").ToString
+                                       End Sub
     End Sub
 
     Private Sub BarButtonItem94_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem94.ItemClick

@@ -146,9 +146,9 @@ Public Class VentaTests
         mp.BarButtonItem17.PerformClick()
         mp.BarButtonItem87.PerformClick()
         Dim abiertas = Application.OpenForms.Cast(Of Form).ToList()
-        Assert.Equal("1", abiertas.OfType(Of AperturaCaja).Single().UltimaCotizaTextEdit.Text)
-        Assert.Equal("1", abiertas.OfType(Of CierreCaja).Single().UltimaCotizaTextEdit.Text)
-        Assert.Equal("1", abiertas.OfType(Of GastosDiarios).Single().UltimaCotizaTextEdit.Text)
+        Assert.Equal("2", abiertas.OfType(Of AperturaCaja).Single().UltimaCotizaTextEdit.Text)
+        Assert.Equal("2", abiertas.OfType(Of CierreCaja).Single().UltimaCotizaTextEdit.Text)
+        Assert.Equal("2", abiertas.OfType(Of GastosDiarios).Single().UltimaCotizaTextEdit.Text)
         Assert.Equal("250", abiertas.OfType(Of Pagar).Single().GranTotal.Text)
         Assert.Equal(2, abiertas.OfType(Of Exoneradas).Single().BDDataSet.Cotizacion.Rows.Count)
 

@@ -40,13 +40,20 @@ Public Class VentanasExistentesTests
         v.ValorApertura.Text = "500"
         Pulsar(v.SimpleButton1)
         Assert.Equal({"FALTAN DATOS: Debe Ingresar un Valor...", "FALTAN DATOS: Debe Ingresar un Valor..."}, Mensajes.Vistos.Take(2))
-        Assert.Equal(New Object() {"01", "Efectivo en Caja al Aperturar", 500.0, 500.0, "0", "Terminada"}, Fila("SELECT CodigoPro, Producto, Total, TotalCotiza, NCotiza, TipoEstado FROM Cotizacion"))
+        Assert.Equal(New Object() {"01", "Efectivo en Caja al Aperturar", 500.0, 500.0, "1", "1", "Terminada"}, Fila("SELECT CodigoPro, Producto, Total, TotalCotiza, NCotiza, NRecibo, TipoEstado FROM Cotizacion"))
+        ' its own order and receipt, after the last ones, in the counters and the status bar
+        Assert.Equal(New Object() {1L, 1L}, Fila("SELECT UltimaCotiza, UltimoRecibo FROM DatosEmpresa"))
+        Assert.Equal({"1", "1"}, {M.UltimaCotizaTextEdit.Caption, M.UltimoReciboTextEdit.Caption})
         Assert.Equal(1, M.ListadeSalidas.RowCount)
         Assert.True(v.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub CierreCaja_RetiraElEfectivo()
+        ' after a finished sale: order 5, receipt 3
+        BaseDeDatos.Consulta("INSERT INTO Cotizacion (NCotiza, NRecibo, Producto, Total, TipoEstado) VALUES ('5', '3', 'Cafe', 100, 'Terminada')")
+        BaseDeDatos.Consulta("UPDATE DatosEmpresa SET UltimaCotiza = 5, UltimoRecibo = 3")
+        M.BarButtonItem86.PerformClick()
         M.BarButtonItem91.PerformClick()
         Dim v = F.CierreCaja
         Mensajes.Activar()
@@ -55,12 +62,14 @@ Public Class VentanasExistentesTests
         v.ValorCierre.Text = "200"
         Pulsar(v.SimpleButton1)
         Assert.Equal("FALTAN DATOS: Debe Ingresar un Valor...", Mensajes.Vistos(0))
-        Assert.Equal(New Object() {"02", -200.0, -200.0, 200.0, Date.Today}, Fila("SELECT CodigoPro, Valor, Total, TotalCotiza, Fecha FROM Cotizacion"))
+        Assert.Equal(New Object() {"02", -200.0, -200.0, 200.0, Date.Today, "6", "4"}, Fila("SELECT CodigoPro, Valor, Total, TotalCotiza, Fecha, NCotiza, NRecibo FROM Cotizacion WHERE CodigoPro = '02'"))
+        Assert.Equal(1L, Fila("SELECT COUNT(*) FROM Cotizacion WHERE NCotiza = '5' OR NRecibo = '3'")(0))
         Assert.True(v.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub GastosDiarios_RegistraElGasto()
+        M.BarButtonItem86.PerformClick()
         M.BarButtonItem92.PerformClick()
         Dim v = F.GastosDiarios
         Mensajes.Activar()
@@ -72,8 +81,12 @@ Public Class VentanasExistentesTests
         v.ValorGastos.Text = "30"
         Pulsar(v.SimpleButton1)
         Assert.Equal({"FALTAN DATOS: Debe Ingresar un Motivo de Gasto...", "FALTAN DATOS: Debe Ingresar un Motivo de Gasto..."}, Mensajes.Vistos.Take(2))
-        Assert.Equal(New Object() {"03", "Agua", -30.0, -30.0}, Fila("SELECT CodigoPro, Producto, Total, TotalCotiza FROM Cotizacion"))
+        Assert.Equal(New Object() {"03", "Agua", -30.0, -30.0, "1", "1"}, Fila("SELECT CodigoPro, Producto, Total, TotalCotiza, NCotiza, NRecibo FROM Cotizacion"))
         Assert.True(v.IsDisposed)
+        ' the next order follows the expense's and stays empty
+        M.NuevaOrden1.PerformClick()
+        Assert.Equal("2", M.NCotizaCotiza.Text)
+        Assert.Equal(0, M.ListadeSalidas.RowCount)
     End Sub
 
     <Fact>
