@@ -15,7 +15,7 @@ Partial Public Class MenuPrincipal
         Me.DatosEmpresaTableAdapter.Fill(Me.BDDataSet.DatosEmpresa)
 
         NCotizaCotiza.Text = UltimaCotizaTextEdit.Caption
-        FechaCotiza.Value = Date.Now
+        FechaCotiza.Value = Date.Now.Date
         ClienteCotiza.Text = "Consumidor Final"
         RTNTextEdit1Cliente.Text = ""
         ObservacionesCot.Text = ""
@@ -42,7 +42,9 @@ Partial Public Class MenuPrincipal
     End Sub
 
     Private Sub SimpleButton8_Click(sender As Object, e As EventArgs) Handles SimpleButton8.Click
-        ' Takes the product focused in the search popup with the quantity chosen there.
+        ' Takes the product focused in the search popup with the quantity chosen there, as AGREGAR
+        ' does, so not into an order that RevisarFacturaRecibo closed.
+        If BtnAgregarCotiza.Enabled = False Then Exit Sub
         CantidadCotiza.Value = CantidadSpinEdit.Value
         CantidadCotiza_EditValueChanged(sender, e)
         CodigoBarraP.ClosePopup()
@@ -118,9 +120,9 @@ Partial Public Class MenuPrincipal
     End Sub
 
     Private Sub QuitarImpuesto_Click(sender As Object, e As EventArgs) Handles QuitarImpuesto.Click
-        ' Takes the tax out of every line already in the order; new lines get no tax while it
-        ' stays checked.
-        If QuitarImpuesto.Checked = True Then
+        ' Takes the tax out of every line already in the order, while the order is open; new lines
+        ' get no tax while it stays checked.
+        If QuitarImpuesto.Checked = True And PanelAgregarQuitar.Enabled = True Then
             For i As Integer = 0 To ListadeSalidas.RowCount - 1
                 Me.CotizacionTableAdapter.UpdateSinImpuesto(Val(ListadeSalidas.GetRowCellValue(i, colTotal)) - Val(ListadeSalidas.GetRowCellValue(i, colImpuesto)), 0, NCotizaCotiza.Text, ListadeSalidas.GetRowCellValue(i, colCodigoPro))
             Next

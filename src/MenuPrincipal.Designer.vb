@@ -1650,6 +1650,7 @@ Partial Class MenuPrincipal
         Me.FechaCotiza.Location = New System.Drawing.Point(390, 37)
         Me.FechaCotiza.Name = "FechaCotiza"
         Me.FechaCotiza.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.FechaCotiza.Value = Date.Today
         Me.FechaCotiza.Size = New System.Drawing.Size(100, 20)
         Label106.AutoSize = True
         Label106.Location = New System.Drawing.Point(498, 40)
@@ -2054,6 +2055,7 @@ Partial Class MenuPrincipal
         'CantidadSpinEdit
         Me.CantidadSpinEdit.Location = New System.Drawing.Point(75, 279)
         Me.CantidadSpinEdit.Name = "CantidadSpinEdit"
+        Me.CantidadSpinEdit.EditValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.CantidadSpinEdit.Size = New System.Drawing.Size(70, 20)
         'SimpleButton8
         Me.SimpleButton8.Location = New System.Drawing.Point(153, 279)

@@ -109,6 +109,57 @@ Public Class VentaTests
         Assert.Equal(DBNull.Value, Valor("SELECT TipoEstado FROM Cotizacion"))
     End Sub
 
+    ''' <summary>The search popup opens at a quantity of 1 and adds that line of the product focused in it.</summary>
+    <Fact>
+    Public Sub Buscador_AgregaUnaLineaDeCantidadUno()
+        mp.NuevaOrden1.PerformClick()
+        Pulsar(mp.CodigoBarraP)
+        mp.BuscarProductos.FocusedRowHandle = 1
+        Pulsar(mp.SimpleButton8)
+        Assert.Equal(New Object() {"Azucar", 1.0, 20.0}, BaseDeDatos.Consulta("SELECT Producto, Cantidad, Total FROM Cotizacion WHERE NCotiza = '1'").Rows(0).ItemArray)
+    End Sub
+
+    ''' <summary>On an order with an invoice, neither the search popup nor Quitar Impuesto changes its lines.</summary>
+    <Fact>
+    Public Sub OrdenFacturada_NoCambiaPorElBuscadorNiQuitarImpuesto()
+        mp.NuevaOrden1.PerformClick()
+        Agregar("111")
+        Pulsar(mp.DARSALIDA)
+        mp.TPagoFinal.SelectedItem = "EFECTIVO"
+        Pulsar(mp.TerminarVenta)
+        Pulsar(mp.CodigoBarraP)
+        mp.BuscarProductos.FocusedRowHandle = 1
+        Pulsar(mp.SimpleButton8)
+        Pulsar(mp.QuitarImpuesto)
+        Dim lineas = BaseDeDatos.Consulta("SELECT Producto, Cantidad, Impuesto, Total FROM Cotizacion WHERE NCotiza = '1'").Rows
+        Assert.Equal(1, lineas.Count)
+        Assert.Equal(New Object() {"Cafe", 1.0, 15.0, 115.0}, lineas(0).ItemArray)
+    End Sub
+
+    ''' <summary>
+    ''' The sale's date is the day alone, on the order the window opens with (0 here) and on a new
+    ''' one, so a sale finished today is in the day's sales and costs reports.
+    ''' </summary>
+    <Fact>
+    Public Sub VentaDeHoy_EnLasVentasYLosCostosDelDia()
+        mp.NCotizaCotiza.Text = mp.UltimaCotizaTextEdit.Caption
+        Agregar("111")
+        mp.NuevaOrden1.PerformClick()
+        Agregar("222")
+        Pulsar(mp.DARSALIDA)
+        mp.TPagoFinal.SelectedItem = "EFECTIVO"
+        Pulsar(mp.BntReciboVentas)
+        Assert.Equal({Date.Today, Date.Today}, BaseDeDatos.Consulta("SELECT Fecha FROM Cotizacion").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+
+        mp.BarButtonItem34.PerformClick()
+        Dim v = Global.RaldeVan.My.MyProject.Forms.VistasReportes
+        v.TipodePagoCot.SelectedIndex = 0
+        For Each informe In {v.BarButtonItem2, v.BarButtonItem5}
+            informe.PerformClick()
+            Assert.Contains("Azucar", Textos(CType(v.DocumentViewer1.DocumentSource, XtraReport)))
+        Next
+    End Sub
+
     ''' <summary>Every print and preview button, on an order with a receipt (5) and one with an invoice (6).</summary>
     <Fact>
     Public Sub Imprimir_MuestraCadaDocumento()
