@@ -15,7 +15,7 @@ Partial Public Class MenuPrincipal
         Me.DatosEmpresaTableAdapter.Fill(Me.BDDataSet.DatosEmpresa)
 
         NCotizaCotiza.Text = UltimaCotizaTextEdit.Caption
-        FechaCotiza.Value = Date.Now
+        FechaCotiza.Value = Date.Now.Date
         ClienteCotiza.Text = "Consumidor Final"
         RTNTextEdit1Cliente.Text = ""
         ObservacionesCot.Text = ""
@@ -42,7 +42,9 @@ Partial Public Class MenuPrincipal
     End Sub
 
     Private Sub SimpleButton8_Click(sender As Object, e As EventArgs) Handles SimpleButton8.Click
-        ' Takes the product focused in the search popup with the quantity chosen there.
+        ' Takes the product focused in the search popup with the quantity chosen there, as AGREGAR
+        ' does, so not into an order that RevisarFacturaRecibo closed.
+        If BtnAgregarCotiza.Enabled = False Then Exit Sub
         CantidadCotiza.Value = CantidadSpinEdit.Value
         CantidadCotiza_EditValueChanged(sender, e)
         CodigoBarraP.ClosePopup()
@@ -118,9 +120,9 @@ Partial Public Class MenuPrincipal
     End Sub
 
     Private Sub QuitarImpuesto_Click(sender As Object, e As EventArgs) Handles QuitarImpuesto.Click
-        ' Takes the tax out of every line already in the order; new lines get no tax while it
-        ' stays checked.
-        If QuitarImpuesto.Checked = True Then
+        ' Takes the tax out of every line already in the order, while the order is open; new lines
+        ' get no tax while it stays checked.
+        If QuitarImpuesto.Checked = True And PanelAgregarQuitar.Enabled = True Then
             For i As Integer = 0 To ListadeSalidas.RowCount - 1
                 Me.CotizacionTableAdapter.UpdateSinImpuesto(Val(ListadeSalidas.GetRowCellValue(i, colTotal)) - Val(ListadeSalidas.GetRowCellValue(i, colImpuesto)), 0, NCotizaCotiza.Text, ListadeSalidas.GetRowCellValue(i, colCodigoPro))
             Next
@@ -291,17 +293,35 @@ Partial Public Class MenuPrincipal
 
     Private Sub BarButtonItem90_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem90.ItemClick
         AperturaCaja.Show()
+        NumerarCaja(AperturaCaja, AperturaCaja.UltimaCotizaTextEdit, AperturaCaja.UltimoReciboTextEdit)
         AperturaCaja.Select()
     End Sub
 
     Private Sub BarButtonItem91_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem91.ItemClick
         CierreCaja.Show()
+        NumerarCaja(CierreCaja, CierreCaja.UltimaCotizaTextEdit, CierreCaja.UltimoReciboTextEdit)
         CierreCaja.Select()
     End Sub
 
     Private Sub BarButtonItem92_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem92.ItemClick
         GastosDiarios.Show()
+        NumerarCaja(GastosDiarios, GastosDiarios.UltimaCotizaTextEdit, GastosDiarios.UltimoReciboTextEdit)
         GastosDiarios.Select()
+    End Sub
+
+    ''' <summary>
+    ''' A cash entry is an order with a receipt of its own: its window books it under the numbers
+    ''' after the last ones and saves them as the company's counters; once it closes, the counters
+    ''' that Nueva Orden and the receipt read take the saved numbers.
+    ''' </summary>
+    Private Sub NumerarCaja(Ventana As Form, Cotiza As DevExpress.XtraEditors.TextEdit, Recibo As DevExpress.XtraEditors.TextEdit)
+        Cotiza.EditValue = Val(UltimaCotizaTextEdit.Caption) + 1
+        Recibo.EditValue = Val(UltimoReciboTextEdit.Caption) + 1
+        AddHandler Ventana.FormClosed, Sub()
+                                           Me.DatosEmpresaTableAdapter.Fill(Me.BDDataSet.DatosEmpresa)
+                                           UltimaCotizaTextEdit.Caption = Me.DatosEmpresaBindingSource.Current("UltimaCotiza").ToString
+                                           UltimoReciboTextEdit.Caption = Me.DatosEmpresaBindingSource.Current("UltimoRecibo").ToString
+                                       End Sub
     End Sub
 
     Private Sub BarButtonItem94_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem94.ItemClick
