@@ -268,9 +268,9 @@ Partial Public Class MenuPrincipal
 
     ''' <summary>
     ''' Records a payment of the focused credit: it takes the next receipt number, enters the
-    ''' amount in the cash register as a Cotizacion row (code "05") under that receipt, keeps the
-    ''' payment and the balance left on the credit ("Cancelado" once nothing is owed) and shows
-    ''' the receipt as the payment's voucher.
+    ''' amount in the cash register as a Cotizacion row (code "05") under that receipt and in no
+    ''' order, adds the payment to what the credit has been paid, keeps the balance left on the
+    ''' credit ("Cancelado" once nothing is owed) and shows the receipt as the payment's voucher.
     ''' </summary>
     Private Sub SimpleButton36_Click(sender As Object, e As EventArgs) Handles SimpleButton36.Click
         If TextEdit2.Text = Nothing Then
@@ -293,10 +293,10 @@ Partial Public Class MenuPrincipal
             Me.DatosEmpresaTableAdapter.UpdateNumeracion(Val(UltimaFacturaTextEdit.Caption), UltimaCotizaTextEdit.Caption, UltimoReciboTextEdit.Caption, IdSpinEdit.Caption)
             NumeroPago.Text = UltimoReciboTextEdit.Caption
 
-            Me.CotizacionTableAdapter.InsertPagoCredito(NumeroPago.Text, TextEdit2.Text, "05", "Pago de Credito No. " & TextEdit2.Text, 1, Pagado, FechaPago.Value.Date, GridCreditos.GetFocusedRowCellValue(colProveedor1).ToString, TipoPagoCredito.Text, UsuarioSis.Caption, "Pago Credito", "Terminada", Pagado, Nothing)
+            Me.CotizacionTableAdapter.InsertPagoCredito(NumeroPago.Text, Nothing, "05", "Pago de Credito No. " & TextEdit2.Text, 1, Pagado, FechaPago.Value.Date, GridCreditos.GetFocusedRowCellValue(colProveedor1).ToString, TipoPagoCredito.Text, UsuarioSis.Caption, "Pago Credito", "Terminada", Pagado, Nothing)
 
             GridCreditos.SetFocusedRowCellValue(colNumeroPago, NumeroPago.Text)
-            GridCreditos.SetFocusedRowCellValue(colValorPagado, Pagado)
+            GridCreditos.SetFocusedRowCellValue(colValorPagado, Val(GridCreditos.GetFocusedRowCellValue(colValorPagado).ToString) + Pagado)
             GridCreditos.SetFocusedRowCellValue(colTotalDeuda, Saldo)
             GridCreditos.SetFocusedRowCellValue(colFechaPago, FechaPago.Value.Date)
             If Saldo <= 0 Then GridCreditos.SetFocusedRowCellValue(colEstado, "Cancelado")

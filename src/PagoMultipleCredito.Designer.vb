@@ -84,6 +84,7 @@ Partial Class PagoMultipleCredito
         '
         Me.FormasPagoBindingSource.DataMember = "FormasPago"
         Me.FormasPagoBindingSource.DataSource = Me.BDDataSet
+        Me.FormasPagoBindingSource.Filter = "DeCredito IS NULL OR DeCredito = False"
         '
         'FormasPagoTableAdapter
         '

@@ -34,12 +34,12 @@ Public Class PagoMultipleCredito
             Dim Recibo As String = Val(empresa("UltimoRecibo").ToString) + 1
             Me.DatosEmpresaTableAdapter.UpdateNumeracion(empresa("UltimaFactura"), empresa("UltimaCotiza"), Recibo, empresa("Id"))
 
-            ' Each credit is paid in full: its payment line in Cotizacion, then the credit row.
+            ' Each credit is paid in full: its payment line in Cotizacion (under the receipt, in no order), then the credit row.
             For Each credito As DataRow In Seleccionados
                 Dim Pagado As Double = Val(credito("TotalDeuda").ToString)
-                MenuPrincipal.CotizacionTableAdapter.InsertPagoCredito(Recibo, credito("Numero").ToString, "05", "Pago de Credito No. " & credito("Numero").ToString, 1, Pagado, FechaPago.Value.Date, credito("Proveedor").ToString, TipoPagoCredito.Text, MenuPrincipal.UsuarioSis.Caption, "Pago Credito", "Terminada", Pagado, Nothing)
+                MenuPrincipal.CotizacionTableAdapter.InsertPagoCredito(Recibo, Nothing, "05", "Pago de Credito No. " & credito("Numero").ToString, 1, Pagado, FechaPago.Value.Date, credito("Proveedor").ToString, TipoPagoCredito.Text, MenuPrincipal.UsuarioSis.Caption, "Pago Credito", "Terminada", Pagado, Nothing)
                 credito("NumeroPago") = Recibo
-                credito("ValorPagado") = Pagado
+                credito("ValorPagado") = Val(credito("ValorPagado").ToString) + Pagado
                 credito("TotalDeuda") = 0
                 credito("FechaPago") = FechaPago.Value.Date
                 credito("Estado") = "Cancelado"

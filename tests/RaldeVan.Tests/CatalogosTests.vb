@@ -178,6 +178,7 @@ Public Class CatalogosTests
     <Fact>
     Public Sub PagoCredito_GuardaSaldoEstadoYReciboYMuestraComprobante()
         BaseDeDatos.Consulta("INSERT INTO Creditos (Numero, Proveedor, Valor, TotalDeuda, ValorPagado, Estado) VALUES ('C-7', 'Ana', 500, 500, 0, 'Pendiente')")
+        BaseDeDatos.Consulta("INSERT INTO Cotizacion (NCotiza, Producto, Total) VALUES ('C-7', 'Cafe', 80)")
         BaseDeDatos.Consulta("UPDATE DatosEmpresa SET UltimoRecibo = 41")
         M.DatosEmpresaTableAdapter.Fill(M.BDDataSet.DatosEmpresa)
         M.IdSpinEdit.Caption = M.BDDataSet.DatosEmpresa.Rows(0)("Id").ToString
@@ -195,14 +196,15 @@ Public Class CatalogosTests
         Assert.Equal(300.0, CDbl(M.TotalDebe.Text))
         Pulsar(M.SimpleButton36)
         Assert.Equal(New Object() {300.0, 200.0, "42", "Pendiente"}, BaseDeDatos.Consulta("SELECT TotalDeuda, ValorPagado, NumeroPago, Estado FROM Creditos").Rows(0).ItemArray)
-        Assert.Equal(New Object() {"C-7", "05", 200.0, "Ana", "Terminada"}, BaseDeDatos.Consulta("SELECT NCotiza, CodigoPro, Total, Cliente, TipoEstado FROM Cotizacion WHERE NRecibo = '42'").Rows(0).ItemArray)
+        Assert.Equal(New Object() {DBNull.Value, "05", 200.0, "Ana", "Terminada"}, BaseDeDatos.Consulta("SELECT NCotiza, CodigoPro, Total, Cliente, TipoEstado FROM Cotizacion WHERE NRecibo = '42'").Rows(0).ItemArray)
         Assert.Equal(42L, Valor("SELECT UltimoRecibo FROM DatosEmpresa"))
         Dim comprobante = DirectCast(M.DocumentViewer2.DocumentSource, XtraReport)
         Assert.Equal({"Pago de Credito No. C-7"}, comprobante.Pages.SelectMany(Function(p) p.Bricks).Where(Function(b) b.Name = "XrLabel7").Select(Function(b) b.Text))
 
         M.ValorPagado.Text = "300"
         Pulsar(M.SimpleButton36)
-        Assert.Equal(New Object() {0.0, "43", "Cancelado"}, BaseDeDatos.Consulta("SELECT TotalDeuda, NumeroPago, Estado FROM Creditos").Rows(0).ItemArray)
+        Assert.Equal(New Object() {0.0, 500.0, "43", "Cancelado"}, BaseDeDatos.Consulta("SELECT TotalDeuda, ValorPagado, NumeroPago, Estado FROM Creditos").Rows(0).ItemArray)
+        Assert.Equal("Cafe", BaseDeDatos.Consulta("SELECT Producto FROM Cotizacion WHERE NCotiza = 'C-7'").Rows.Cast(Of DataRow).Single()(0))
         M.BarButtonItem74.PerformClick()
         Assert.Equal(1L, Valor("SELECT COUNT(*) FROM Creditos"))
         Assert.Equal({"Alerta: Esta haciendo un Pago Mayor a la Deuda del Credito esto no es permitido...",

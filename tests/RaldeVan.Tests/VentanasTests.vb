@@ -97,12 +97,15 @@ Public Class VentanasTests
         BaseDeDatos.Nueva()
         BaseDeDatos.Consulta("INSERT INTO Clientes (Nombre) VALUES (?)", "Juan")
         For Each credito In {"C1", "C2", "C3"}
-            BaseDeDatos.Consulta("INSERT INTO Creditos (Numero, Proveedor, Estado, TotalDeuda) VALUES (?, ?, ?, ?)", credito, If(credito = "C3", "Pedro", "Juan"), "Pendiente", 100.0)
+            BaseDeDatos.Consulta("INSERT INTO Creditos (Numero, Proveedor, Estado, TotalDeuda, ValorPagado) VALUES (?, ?, ?, ?, 50)", credito, If(credito = "C3", "Pedro", "Juan"), "Pendiente", 100.0)
         Next
+        BaseDeDatos.Consulta("INSERT INTO Cotizacion (NCotiza, Producto, Total) VALUES ('C1', 'Cafe', 80)")
+        BaseDeDatos.Consulta("INSERT INTO FormasPago (TipoPago, DeCredito) VALUES ('EFECTIVO', 0), ('CREDITO 30 DIAS', 1), ('TARJETA', NULL)")
         Mensajes.Activar()
         Principal().UsuarioSis.Caption = "Ana"
         Using ventana As New PagoMultipleCredito
             ventana.Show()
+            Assert.Equal({"EFECTIVO", "TARJETA"}, ventana.TipoPagoCredito.Items.Cast(Of Object).Select(Function(i) ventana.TipoPagoCredito.GetItemText(i)))
             ventana.ClienteCredito.Text = "Juan"
             ventana.SimpleButton1.PerformClick()
             Assert.Equal(2, ventana.GridView1.RowCount)
@@ -112,11 +115,12 @@ Public Class VentanasTests
         End Using
 
         Dim creditos = BaseDeDatos.Consulta("SELECT Numero, Estado, NumeroPago, ValorPagado, TotalDeuda FROM Creditos ORDER BY Numero")
-        Assert.Equal(New Object() {"C1", "Cancelado", "1", 100.0, 0.0}, creditos.Rows(0).ItemArray)
+        Assert.Equal(New Object() {"C1", "Cancelado", "1", 150.0, 0.0}, creditos.Rows(0).ItemArray)
         Assert.Equal("Pendiente", creditos.Rows(1)("Estado"))
-        Dim pago = BaseDeDatos.Consulta("SELECT NRecibo, NCotiza, CodigoPro, Total, Cliente, Responsable FROM Cotizacion").Rows
-        Assert.Equal(New Object() {"1", "C1", "05", 100.0, "Juan", "Ana"}, pago(0).ItemArray)
+        Dim pago = BaseDeDatos.Consulta("SELECT NRecibo, NCotiza, CodigoPro, Total, Cliente, Responsable, TipodePago FROM Cotizacion WHERE NRecibo = '1'").Rows
+        Assert.Equal(New Object() {"1", DBNull.Value, "05", 100.0, "Juan", "Ana", "EFECTIVO"}, pago(0).ItemArray)
         Assert.Equal(1, pago.Count)
+        Assert.Equal("Cafe", BaseDeDatos.Consulta("SELECT Producto FROM Cotizacion WHERE NCotiza = 'C1'").Rows.Cast(Of DataRow).Single()(0))
         Assert.Equal(1L, BaseDeDatos.Consulta("SELECT UltimoRecibo FROM DatosEmpresa").Rows(0)(0))
         Assert.Equal("Cancelado", Principal().BDDataSet.Creditos.Select("Numero = 'C1'")(0)("Estado"))
     End Sub
