@@ -225,10 +225,18 @@ Public Class VentanasExistentesTests
         Assert.Equal("Ninguna", v.ImpresoraSeleccionadaCaja.Items.Cast(Of Object).Last())
         Mensajes.Activar()
         v.CopiasReciboCaja.Value = 2
+        v.CopiasReciboBodega.Value = 1
+        v.ChkMostrarPantallaPedidos.Checked = True
         Pulsar(v.SimpleButton2)
-        Dim copias = Global.RaldeVan.My.MySettings.Default.CopiasRecibo
+        ' The print options are saved as the main window closes.
+        M.SinVistaPrevia.EditValue = True
+        M.PapelPOS.EditValue = True
+        GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(M, {New FormClosingEventArgs(CloseReason.UserClosing, False)})
+        ' A second start reads the user settings afresh.
+        Dim leidas As New Global.RaldeVan.My.MySettings
+        Dim guardadas = New Object() {leidas.CopiasRecibo, leidas.CopiasBodega, leidas.MostrarPantallaPedidos, leidas.VistaPreviaDefinida, leidas.PapelDefinido}
         Global.RaldeVan.My.MySettings.Default.Reset()
-        Assert.Equal(2, copias)
+        Assert.Equal(New Object() {2, 1, True, "True", "True"}, guardadas)
         Assert.Equal({"RaldeVan: EXITO CONFIGURACION GUARDADA..."}, Mensajes.Vistos)
     End Sub
 
