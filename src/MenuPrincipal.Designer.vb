@@ -3203,6 +3203,8 @@ Partial Class MenuPrincipal
         Me.BtnLogo.Text = "Buscar Logo"
         Me.BtnLogo.Size = New System.Drawing.Size(100, 23)
         'Logo
+        Me.Logo.DataBindings.Add(New System.Windows.Forms.Binding("ImageLocation", Me.DatosEmpresaBindingSource, "Logo", True))
+        Me.Logo.WaitOnLoad = True
         Me.Logo.Location = New System.Drawing.Point(8, 219)
         Me.Logo.Name = "Logo"
         Me.Logo.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
@@ -3363,6 +3365,8 @@ Partial Class MenuPrincipal
         Me.DocumentViewer1.Name = "DocumentViewer1"
         Me.DocumentViewer1.TabIndex = 0
         'LogoInformacion
+        Me.LogoInformacion.DataBindings.Add(New System.Windows.Forms.Binding("ImageLocation", Me.DatosEmpresaBindingSource, "Logo", True))
+        Me.LogoInformacion.WaitOnLoad = True
         Me.LogoInformacion.Location = New System.Drawing.Point(8, 8)
         Me.LogoInformacion.Name = "LogoInformacion"
         Me.LogoInformacion.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom

@@ -224,15 +224,28 @@ Public Class CatalogosTests
 
     <Fact>
     Public Sub Empresa_GuardaDatosYLogo()
+        Dim logo = Path.Combine(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), "logo.png")
+        Using imagen As New Bitmap(40, 30)
+            imagen.Save(logo, Imaging.ImageFormat.Png)
+        End Using
         M.DatosEmpresaTableAdapter.Fill(M.BDDataSet.DatosEmpresa)
         M.BarButtonItem96.PerformClick()
         Assert.Same(M.VentanaDatosFacturas, M.XtraTabControl1.SelectedTabPage)
         M.NombreEmpresa.EditValue = "Papeleria Sol"
-        M.LogoEmpresaTexto.EditValue = "logo.png"
+        M.LogoEmpresaTexto.EditValue = logo
         M.UltimoReciboEmpresa.EditValue = 5
         Pulsar(M.SimpleButton23)
-        Assert.Equal(New Object() {"Papeleria Sol", "logo.png", 5L}, BaseDeDatos.Consulta("SELECT Nombre, Logo, UltimoRecibo FROM DatosEmpresa").Rows(0).ItemArray)
+        Assert.Equal(New Object() {"Papeleria Sol", logo, 5L}, BaseDeDatos.Consulta("SELECT Nombre, Logo, UltimoRecibo FROM DatosEmpresa").Rows(0).ItemArray)
         Assert.Equal({"Papeleria Sol", "5"}, {M.NomEmpresa.Caption, M.UltimoReciboTextEdit.Caption})
+
+        ' A second window loads the company data as a start does and shows the saved logo on both
+        ' pages; the Informacion page binds once it has a handle, as on screen.
+        Using otra As New MenuPrincipal
+            otra.DatosEmpresaTableAdapter.Fill(otra.BDDataSet.DatosEmpresa)
+            otra.BtbActivarInfo.PerformClick()
+            Assert.NotEqual(IntPtr.Zero, otra.LogoInformacion.Handle)
+            Assert.Equal({New Size(40, 30), New Size(40, 30)}, {otra.Logo.Image?.Size, otra.LogoInformacion.Image?.Size})
+        End Using
     End Sub
 
     <Fact>
