@@ -189,6 +189,7 @@ Public Class CatalogosTests
     <Fact>
     Public Sub PagoCredito_GuardaSaldoEstadoYReciboYMuestraComprobante()
         BaseDeDatos.Consulta("INSERT INTO Creditos (Numero, Proveedor, Valor, TotalDeuda, ValorPagado, Estado) VALUES ('C-7', 'Ana', 500, 500, 0, 'Pendiente')")
+        BaseDeDatos.Consulta("INSERT INTO Cotizacion (NCotiza, Producto, Total) VALUES ('C-7', 'Cafe', 80)")
         BaseDeDatos.Consulta("UPDATE DatosEmpresa SET UltimoRecibo = 41")
         M.DatosEmpresaTableAdapter.Fill(M.BDDataSet.DatosEmpresa)
         M.IdSpinEdit.Caption = M.BDDataSet.DatosEmpresa.Rows(0)("Id").ToString
@@ -206,14 +207,15 @@ Public Class CatalogosTests
         Assert.Equal(300.0, CDbl(M.TotalDebe.Text))
         Pulsar(M.SimpleButton36)
         Assert.Equal(New Object() {300.0, 200.0, "42", "Pendiente"}, BaseDeDatos.Consulta("SELECT TotalDeuda, ValorPagado, NumeroPago, Estado FROM Creditos").Rows(0).ItemArray)
-        Assert.Equal(New Object() {"C-7", "05", 200.0, "Ana", "Terminada"}, BaseDeDatos.Consulta("SELECT NCotiza, CodigoPro, Total, Cliente, TipoEstado FROM Cotizacion WHERE NRecibo = '42'").Rows(0).ItemArray)
+        Assert.Equal(New Object() {DBNull.Value, "05", 200.0, "Ana", "Terminada"}, BaseDeDatos.Consulta("SELECT NCotiza, CodigoPro, Total, Cliente, TipoEstado FROM Cotizacion WHERE NRecibo = '42'").Rows(0).ItemArray)
         Assert.Equal(42L, Valor("SELECT UltimoRecibo FROM DatosEmpresa"))
         Dim comprobante = DirectCast(M.DocumentViewer2.DocumentSource, XtraReport)
         Assert.Equal({"Pago de Credito No. C-7"}, comprobante.Pages.SelectMany(Function(p) p.Bricks).Where(Function(b) b.Name = "XrLabel7").Select(Function(b) b.Text))
 
         M.ValorPagado.Text = "300"
         Pulsar(M.SimpleButton36)
-        Assert.Equal(New Object() {0.0, "43", "Cancelado"}, BaseDeDatos.Consulta("SELECT TotalDeuda, NumeroPago, Estado FROM Creditos").Rows(0).ItemArray)
+        Assert.Equal(New Object() {0.0, 500.0, "43", "Cancelado"}, BaseDeDatos.Consulta("SELECT TotalDeuda, ValorPagado, NumeroPago, Estado FROM Creditos").Rows(0).ItemArray)
+        Assert.Equal("Cafe", BaseDeDatos.Consulta("SELECT Producto FROM Cotizacion WHERE NCotiza = 'C-7'").Rows.Cast(Of DataRow).Single()(0))
         M.BarButtonItem74.PerformClick()
         Assert.Equal(1L, Valor("SELECT COUNT(*) FROM Creditos"))
         Assert.Equal({"Alerta: Esta haciendo un Pago Mayor a la Deuda del Credito esto no es permitido...",
@@ -233,15 +235,28 @@ Public Class CatalogosTests
 
     <Fact>
     Public Sub Empresa_GuardaDatosYLogo()
+        Dim logo = Path.Combine(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), "logo.png")
+        Using imagen As New Bitmap(40, 30)
+            imagen.Save(logo, Imaging.ImageFormat.Png)
+        End Using
         M.DatosEmpresaTableAdapter.Fill(M.BDDataSet.DatosEmpresa)
         M.BarButtonItem96.PerformClick()
         Assert.Same(M.VentanaDatosFacturas, M.XtraTabControl1.SelectedTabPage)
         M.NombreEmpresa.EditValue = "Papeleria Sol"
-        M.LogoEmpresaTexto.EditValue = "logo.png"
+        M.LogoEmpresaTexto.EditValue = logo
         M.UltimoReciboEmpresa.EditValue = 5
         Pulsar(M.SimpleButton23)
-        Assert.Equal(New Object() {"Papeleria Sol", "logo.png", 5L}, BaseDeDatos.Consulta("SELECT Nombre, Logo, UltimoRecibo FROM DatosEmpresa").Rows(0).ItemArray)
+        Assert.Equal(New Object() {"Papeleria Sol", logo, 5L}, BaseDeDatos.Consulta("SELECT Nombre, Logo, UltimoRecibo FROM DatosEmpresa").Rows(0).ItemArray)
         Assert.Equal({"Papeleria Sol", "5"}, {M.NomEmpresa.Caption, M.UltimoReciboTextEdit.Caption})
+
+        ' A second window loads the company data as a start does and shows the saved logo on both
+        ' pages; the Informacion page binds once it has a handle, as on screen.
+        Using otra As New MenuPrincipal
+            otra.DatosEmpresaTableAdapter.Fill(otra.BDDataSet.DatosEmpresa)
+            otra.BtbActivarInfo.PerformClick()
+            Assert.NotEqual(IntPtr.Zero, otra.LogoInformacion.Handle)
+            Assert.Equal({New Size(40, 30), New Size(40, 30)}, {otra.Logo.Image?.Size, otra.LogoInformacion.Image?.Size})
+        End Using
     End Sub
 
     <Fact>
