@@ -35,6 +35,22 @@ Public Module Interfaz
         Global.RaldeVan.My.MySettings.Default.FormatoImprimir = "Papel Carta"
     End Sub
 
+    ' The text (pdftotext) of a PDF that the PDF printer wrote in ~/PDF since desde and that holds
+    ' buscado, or "" after 30 s. cups-pdf writes it after the job, named after the job's title.
+    Public Function Impreso(desde As Date, buscado As String) As String
+        Dim carpeta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For intento = 1 To 300
+            For Each pdf In If(Directory.Exists(carpeta), Directory.GetFiles(carpeta, "*.pdf"), {}).Where(Function(f) File.GetLastWriteTime(f) >= desde)
+                Using p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                    Dim texto = p.StandardOutput.ReadToEnd()
+                    If texto.Contains(buscado) Then Return texto
+                End Using
+            Next
+            Threading.Thread.Sleep(100)
+        Next
+        Return ""
+    End Function
+
     ' The texts laid out on a report's pages.
     Public Function Textos(r As XtraReport) As List(Of String)
         Return r.Pages.SelectMany(Function(p) p.Bricks).Select(Function(b) b.Text).ToList()

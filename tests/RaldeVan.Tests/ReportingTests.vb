@@ -71,6 +71,8 @@ Public Class ReportingTests
         v.Fecha1.Value = New Date(2026, 1, 5)
         v.Fecha2.Value = New Date(2026, 1, 6)
         v.BarButtonItem3.PerformClick()
+        ' a printer that is not installed, as the PDF printer stands in for the default one
+        CType(v.DocumentViewer1.DocumentSource, XtraReport).PrinterName = "Ninguna"
         v.Imprimir()
         Assert.Equal({"Sin Imprimir: No hay Reporte Para Imprimir"}, Mensajes.Vistos)
         v.Dispose()

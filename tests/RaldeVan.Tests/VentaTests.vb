@@ -76,6 +76,29 @@ Public Class VentaTests
         Assert.Contains("Cafe", Textos(CType(mp.DocumentViewer1.DocumentSource, Recibo)))
     End Sub
 
+    ''' <summary>With the PDF printer "Caja" as cash printer, the receipt is printed on it without preview, on POS paper.</summary>
+    <Fact>
+    Public Sub Venta_ImprimeElReciboEnLaCaja()
+        Dim ajustes = Global.RaldeVan.My.MySettings.Default
+        ajustes.ImpresoraCaja = "Caja"
+        Try
+            ' the print document that Load makes
+            GetType(MenuPrincipal).GetField("printDocument", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(mp, New Drawing.Printing.PrintDocument())
+            mp.SinVistaPrevia.EditValue = True
+            mp.PapelPOS.EditValue = True
+            mp.NuevaOrden1.PerformClick()
+            Agregar("111")
+            Pulsar(mp.DARSALIDA)
+            mp.TPagoFinal.SelectedItem = "EFECTIVO"
+            Dim desde = Date.Now
+            Pulsar(mp.BntReciboVentas)
+            Dim texto = Impreso(desde, "Cafe")
+            Assert.Contains("115", texto)
+        Finally
+            ajustes.ImpresoraCaja = "Ninguna"
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Venta_PorFactura()
         mp.NuevaOrden1.PerformClick()

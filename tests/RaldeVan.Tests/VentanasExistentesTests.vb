@@ -233,6 +233,16 @@ Public Class VentanasExistentesTests
     End Sub
 
     <Fact>
+    Public Sub ImpresorasPantallas_ImprimeLaPruebaEnLaCaja()
+        M.BarButtonItem102.PerformClick()
+        Dim v = F.ImpresorasPantallas
+        v.ImpresoraSeleccionadaCaja.SelectedItem = "Caja"
+        Dim desde = Date.Now
+        Pulsar(v.SimpleButton3)
+        Assert.Contains("Prueba de Impresion Exitosa", Impreso(desde, "Prueba"))
+    End Sub
+
+    <Fact>
     Public Sub VentasUsuarios_MuestraLasVentasYLosProductos()
         BaseDeDatos.Consulta("INSERT INTO Cotizacion (NCotiza, Producto, Total) VALUES ('1', 'Cafe', 10), ('2', 'Azucar', 5)")
         BaseDeDatos.Consulta("INSERT INTO BDProductos (CodigoBarra, Nombre) VALUES ('111', 'Cafe')")
