@@ -79,7 +79,7 @@ Public Class VentaTests
     ''' <summary>With the PDF printer "Caja" as cash printer, the receipt is printed on it without preview, on POS paper.</summary>
     <Fact>
     Public Sub Venta_ImprimeElReciboEnLaCaja()
-        Dim ajustes = Global.RaldeVan.My.MySettings.Default
+        Dim ajustes = Global.RaldeVan.My.MySettings.Default, antes = ajustes.ImpresoraCaja
         ajustes.ImpresoraCaja = "Caja"
         Try
             ' the print document that Load makes
@@ -87,15 +87,14 @@ Public Class VentaTests
             mp.SinVistaPrevia.EditValue = True
             mp.PapelPOS.EditValue = True
             mp.NuevaOrden1.PerformClick()
-            Agregar("111")
+            Agregar("111", "222")
             Pulsar(mp.DARSALIDA)
             mp.TPagoFinal.SelectedItem = "EFECTIVO"
             Dim desde = Date.Now
             Pulsar(mp.BntReciboVentas)
-            Dim texto = Impreso(desde, "Cafe")
-            Assert.Contains("115", texto)
+            Assert.Contains("135.00", Impreso(desde, "Cafe"))
         Finally
-            ajustes.ImpresoraCaja = "Ninguna"
+            ajustes.ImpresoraCaja = antes
         End Try
     End Sub
 
