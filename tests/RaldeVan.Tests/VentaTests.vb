@@ -76,6 +76,28 @@ Public Class VentaTests
         Assert.Contains("Cafe", Textos(CType(mp.DocumentViewer1.DocumentSource, Recibo)))
     End Sub
 
+    ''' <summary>With the PDF printer "Caja" as cash printer, the receipt is printed on it without preview, on POS paper.</summary>
+    <Fact>
+    Public Sub Venta_ImprimeElReciboEnLaCaja()
+        Dim ajustes = Global.RaldeVan.My.MySettings.Default, antes = ajustes.ImpresoraCaja
+        ajustes.ImpresoraCaja = "Caja"
+        Try
+            ' the print document that Load makes
+            GetType(MenuPrincipal).GetField("printDocument", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(mp, New Drawing.Printing.PrintDocument())
+            mp.SinVistaPrevia.EditValue = True
+            mp.PapelPOS.EditValue = True
+            mp.NuevaOrden1.PerformClick()
+            Agregar("111", "222")
+            Pulsar(mp.DARSALIDA)
+            mp.TPagoFinal.SelectedItem = "EFECTIVO"
+            Dim desde = Date.Now
+            Pulsar(mp.BntReciboVentas)
+            Assert.Contains("135.00", Impreso(desde, "Cafe"))
+        Finally
+            ajustes.ImpresoraCaja = antes
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Venta_PorFactura()
         mp.NuevaOrden1.PerformClick()
