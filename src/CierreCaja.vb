@@ -12,9 +12,9 @@ Public Class CierreCaja
     ''' <param name="sender">Objeto que desencadena el evento</param>
     ''' <param name="e">Argumentos del evento</param>
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        ' OrElse stops at an empty field, so the text is only compared as a number when something
-        ' was typed; zero and negative amounts are refused.
-        If ValorCierre.Text = vbNullString OrElse ValorCierre.Text <= 0 Then
+        ' OrElse stops at an empty or non-numeric field, so the text is only compared as a number
+        ' when it holds one; zero and negative amounts are refused.
+        If ValorCierre.Text = vbNullString OrElse Not IsNumeric(ValorCierre.Text) OrElse CDec(ValorCierre.Text) <= 0 Then
             MsgBox("Debe Ingresar un Valor...", MsgBoxStyle.Information, "FALTAN DATOS")
         Else
             Dim Caja As String = "02" 'Numero de la Caja a la que pertece este Pago
