@@ -8,7 +8,10 @@ Public Class Devoluciones
         If NRecibo.Text = Nothing Then
             MsgBox("Escribe un numero de Recibo para la debolucion...")
             Exit Sub
-        ElseIf ValorGastos.Text <= 0 Then
+        ElseIf CotizacionBindingSource.Find("NRecibo", NRecibo.Text) <> CotizacionBindingSource.Position Then
+            MsgBox("Busca el RECIBO antes de guardar la devolucion...")
+            Exit Sub
+        ElseIf Val(ValorGastos.Text) <= 0 Then
             MsgBox("Escribe un valor de devolucion...")
             Exit Sub
         ElseIf Val(ValorGastos.Text) > Val(TotalCotizaTextEdit.Text) Then
@@ -19,7 +22,7 @@ Public Class Devoluciones
 
         ' Each amount is negated so the refund is saved as a negative entry; a refund of 5000 is
         ' written as -5000.
-        MenuPrincipal.CotizacionTableAdapter.InsertDebolucion("04", DescripcionGastos.Text, 1, Val(ValorGastos.Text) * -1, Val(ValorGastos.Text) * -1, FechaDateEdit.Text, Val(ValorGastos.Text) * -1, NCotizaTextEdit.Text, TipodePagoTextEdit.Text, NRecibo.Text, ClienteTextEdit.Text, CodigoClienteTextEdit.Text, "Devolucion", ResponsableTextEdit.Text, "Terminada")
+        MenuPrincipal.CotizacionTableAdapter.InsertDebolucion("04", DescripcionGastos.Text, 1, Val(ValorGastos.Text) * -1, Val(ValorGastos.Text) * -1, FechaGasto.Text, Val(ValorGastos.Text) * -1, NCotizaTextEdit.Text, TipodePagoTextEdit.Text, NRecibo.Text, ClienteTextEdit.Text, CodigoClienteTextEdit.Text, "Devolucion", ResponsableTextEdit.Text, "Terminada")
 
         Me.Close()
     End Sub
