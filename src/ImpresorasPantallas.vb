@@ -13,7 +13,7 @@ Public Class ImpresorasPantallas
         ImpresoraSeleccionadaBodega.Items.Clear()
         Dim contador As Integer = PrinterSettings.InstalledPrinters.Count
         ' Obtener la lista de impresoras instaladas
-        For i = 0 To contador
+        For i = 0 To contador - 1
             ' A printer that cannot be read is skipped, and the rest of the list still loads.
             Try
                 ImpresoraSeleccionadaCaja.Items.Add(PrinterSettings.InstalledPrinters(i))
@@ -43,11 +43,12 @@ Public Class ImpresorasPantallas
         Dim texto As String = "¡Prueba de Impresion Exitosa!"
 
         ' Definir fuente y formato
-        Dim font As New Font("Arial", 12)
-        Dim coordenadas As New PointF(100, 100)
+        Using font As New Font("Arial", 12)
+            Dim coordenadas As New PointF(100, 100)
 
-        ' Dibujar el texto en la página
-        e.Graphics.DrawString(texto, font, Brushes.Black, coordenadas)
+            ' Dibujar el texto en la página
+            e.Graphics.DrawString(texto, font, Brushes.Black, coordenadas)
+        End Using
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
@@ -70,15 +71,19 @@ Public Class ImpresorasPantallas
 
         ' Establecer el nombre de la impresora que deseas usar
         Dim impresora As String = ImpresoraSeleccionadaCaja.Text
-        ' If no installed printer has this name, including "Ninguna", Print raises
-        ' InvalidPrinterException.
-        printDocument.PrinterSettings.PrinterName = impresora
 
         ' Manejar el evento de impresión
         AddHandler printDocument.PrintPage, AddressOf PrintPageHandler
 
         ' Iniciar la impresión
-        printDocument.Print()
+        ' If no installed printer has this name, including "Ninguna", setting it (on Mono) or
+        ' Print raises, and the user is told.
+        Try
+            printDocument.PrinterSettings.PrinterName = impresora
+            printDocument.Print()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click
@@ -86,13 +91,17 @@ Public Class ImpresorasPantallas
 
         ' Establecer el nombre de la impresora que deseas usar
         Dim impresora As String = ImpresoraSeleccionadaBodega.Text
-        printDocument.PrinterSettings.PrinterName = impresora
 
         ' Manejar el evento de impresión
         AddHandler printDocument.PrintPage, AddressOf PrintPageHandler
 
         ' Iniciar la impresión
-        printDocument.Print()
+        Try
+            printDocument.PrinterSettings.PrinterName = impresora
+            printDocument.Print()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub ImpresorasPantallas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
