@@ -398,10 +398,15 @@ Partial Public Class MenuPrincipal
 
         CantidadCotiza.Value = 1
         ' Quantity is forced to 1 first, so the total is cost plus tax minus discount. For example
-        ' 1 * 10 + 1.5 - 0.5 gives 11. All four fields must hold numeric text, or CDbl raises, and
-        ' nothing here catches it.
-        TotalValorProducto.Text = CStr(CDbl(CantidadCotiza.Text) * CDbl(CostoVentaCotiza.Text) + CDbl(ValorImpuestoCotiza.Text) - CDbl(ValorDescuentoCotiza.Text))
-        BtnAgregarCotiza.Focus()
+        ' 1 * 10 + 1.5 - 0.5 gives 11. If any of the four fields does not hold numeric text, CDbl
+        ' raises, the total is cleared and the user is told.
+        Try
+            TotalValorProducto.Text = CStr(CDbl(CantidadCotiza.Text) * CDbl(CostoVentaCotiza.Text) + CDbl(ValorImpuestoCotiza.Text) - CDbl(ValorDescuentoCotiza.Text))
+            BtnAgregarCotiza.Focus()
+        Catch ex As Exception
+            TotalValorProducto.Text = Nothing
+            MsgBox("Los valores de precio, impuesto o descuento no son validos...", MsgBoxStyle.Critical, "Alerta")
+        End Try
 
     End Sub
 
@@ -424,12 +429,12 @@ Partial Public Class MenuPrincipal
                 BuscarPrecioDescuento()
 
                 Try
-                    ' A failure in the total or focus is ignored, and the field keeps its previous
-                    ' value.
+                    ' A failure in the total or focus clears the total and the user is told.
                     TotalValorProducto.Text = CStr(CDbl(CantidadCotiza.Text) * CDbl(CostoVentaCotiza.Text) + CDbl(ValorImpuestoCotiza.Text) - CDbl(ValorDescuentoCotiza.Text))
                     BtnAgregarCotiza.Focus()
                 Catch ex As Exception
-
+                    TotalValorProducto.Text = Nothing
+                    MsgBox("Los valores de precio, impuesto o descuento no son validos...", MsgBoxStyle.Critical, "Alerta")
                 End Try
 
             Else
@@ -492,15 +497,15 @@ Partial Public Class MenuPrincipal
             Dim masterRow As BDDataSet.CotizacionRow = BDDataSet.Cotizacion.FindById(CInt(ListadeSalidas.GetFocusedRowCellValue(colId13)))
 
             ' Validate and EndEdit commit pending grid edits to the row before Update sends it.
-            ' Totales runs only after the save succeeds, and any exception skips the rest
-            ' silently.
+            ' Totales runs only after the save succeeds, and any exception skips the rest and
+            ' is shown to the user.
             Validate()
 
             CotizacionBindingSource.EndEdit()
             CotizacionTableAdapter.Update(masterRow)
             Totales()
         Catch ex As Exception
-
+            MsgBox("No se pudo guardar el cambio: " & ex.Message, MsgBoxStyle.Critical, "Alerta")
         End Try
     End Sub
 
