@@ -317,8 +317,10 @@ Partial Public Class MenuPrincipal
             PanelAgregarQuitar.Enabled = False
             MsgBox("Orden CERRADA... Ya tiene un Factura/Recibo Asignada NO SE PUEDE MODIFICAR... crear una Nueva Orden...", vbExclamation, "Alerta")
         Else
-            ' This branch does not touch TipoPagoCot or ClienteCotiza, so they keep whatever state
-            ' they had.
+            ' This branch enables TipoPagoCot and ClienteCotiza again, so an open order can choose
+            ' them.
+            TipoPagoCot.Enabled = True
+            ClienteCotiza.Enabled = True
             PanelAgregarQuitar.Enabled = True
             CantidadCotiza.Enabled = True
             BtnAgregarCotiza.Enabled = True
@@ -371,6 +373,8 @@ Partial Public Class MenuPrincipal
                 report.Parameters("BPorCotizacion").Value = NoCotizaVP.Text
                 report.FilterString = "[NCotiza] = ?BPorCotizacion"
                 report.CreateDocument()
+                Dim Print As New DevExpress.XtraPrinting.PrintToolBase(DocumentViewer1.DocumentSource.PrintingSystem)
+                Print.Print()
             End If
             If My.Settings.FormatoImprimir = "Papel Carta" Then
                 Dim report As New VerCotizacion()
@@ -381,6 +385,7 @@ Partial Public Class MenuPrincipal
                 If MostrarInagenCotiza.EditValue = True Then
                     ' With the picture shown, the detail band is 95 high to fit the 69.6-high
                     ' picture. Without it, the picture shrinks to 2 and the band to 27.
+                    report.RutaFoto.Value = RutaSis
                     report.Detail.Height = 95
                     report.XrPictureBox2.Height = "69.6"
                     report.XrPictureBox2.Width = "98.06"
