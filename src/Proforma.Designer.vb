@@ -816,7 +816,7 @@ Public Class Proforma
         '
         'XrLabel31
         '
-        Me.XrLabel31.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "sumSum([Total])+sumSum([Impuesto1])+sumSum([Impuesto2])-sumSum([Descuento])")})
+        Me.XrLabel31.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "sumSum([Total])")})
         Me.XrLabel31.Font = New DevExpress.Drawing.DXFont("Times New Roman", 14.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.XrLabel31.LocationFloat = New DevExpress.Utils.PointFloat(540.0385!, 49.41661!)
         Me.XrLabel31.Name = "XrLabel31"
