@@ -61,7 +61,7 @@ Partial Public Class Reportes
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
 
-        Dim entrada As XtraTabPage
+        Dim entrada As XtraTabPage = XtraTabPage1
         ' Each click builds a new report instance, so parameter values and filters never carry
         ' over from an earlier preview.
         Dim XtraReport1 As New ProductosMinMax()
@@ -84,7 +84,7 @@ Partial Public Class Reportes
     End Sub
 
     Private Sub SimpleButton52_Click(sender As Object, e As EventArgs) Handles SimpleButton52.Click
-        Dim entrada As XtraTabPage
+        Dim entrada As XtraTabPage = XtraTabPage1
         Dim XtraReport1 As ProductosMinMax = New ProductosMinMax()
         Me.DocumentViewer1.DocumentSource = XtraReport1
         XtraReport1.Parameters("CantidadMinima").Value = Me.SpinEdit2.Value
@@ -98,7 +98,7 @@ Partial Public Class Reportes
     End Sub
 
     Private Sub SimpleButton53_Click(sender As Object, e As EventArgs) Handles SimpleButton53.Click
-        Dim entrada As XtraTabPage
+        Dim entrada As XtraTabPage = XtraTabPage1
         Dim XtraReport1 As ProductosMinMax = New ProductosMinMax()
         Me.DocumentViewer1.DocumentSource = XtraReport1
         ' Fecha2 is overwritten in the form itself, so every later report that reads Fecha2 uses
@@ -115,7 +115,7 @@ Partial Public Class Reportes
     End Sub
 
     Private Sub SimpleButton54_Click(sender As Object, e As EventArgs) Handles SimpleButton54.Click
-        Dim entrada As XtraTabPage
+        Dim entrada As XtraTabPage = XtraTabPage1
         Dim XtraReport1 As ProductosMinMax = New ProductosMinMax()
         Me.DocumentViewer1.DocumentSource = XtraReport1
         XtraReport1.Parameters("CantidadMaxima").Value = Me.SpinEdit3.Value
@@ -127,7 +127,7 @@ Partial Public Class Reportes
     End Sub
 
     Private Sub SimpleButton55_Click(sender As Object, e As EventArgs) Handles SimpleButton55.Click
-        Dim entrada As XtraTabPage
+        Dim entrada As XtraTabPage = XtraTabPage1
         Dim XtraReport1 As ProductosMinMax = New ProductosMinMax()
         Me.DocumentViewer1.DocumentSource = XtraReport1
         XtraReport1.Parameters("RangoFecha1").Value = Me.Fecha1.Value
@@ -141,7 +141,7 @@ Partial Public Class Reportes
 
 
     Private Sub SimpleButton56_Click(sender As Object, e As EventArgs) Handles SimpleButton56.Click
-        Dim entrada As XtraTabPage
+        Dim entrada As XtraTabPage = XtraTabPage1
         Dim XtraReport1 As SalidasProducto = New SalidasProducto()
         Me.DocumentViewer1.DocumentSource = XtraReport1
         XtraReport1.Parameters("FechaSalida1").Value = Me.Fecha1.Value
@@ -166,7 +166,7 @@ Partial Public Class Reportes
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        Dim entrada As XtraTabPage
+        Dim entrada As XtraTabPage = XtraTabPage1
         Dim XtraReport1 As IngresosSegunFactura = New IngresosSegunFactura()
         Me.DocumentViewer1.DocumentSource = XtraReport1
         XtraReport1.Parameters("Fecha1").Value = Me.Fecha1.Value
