@@ -765,7 +765,7 @@ Partial Class SalidasProducto
         '
         'XrLabel26
         '
-        Me.XrLabel26.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "sumSum([Total])"), New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Visible", "[Valor]>=0")})
+        Me.XrLabel26.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "sumSum([Total])"), New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Visible", "[Total]>=0")})
         Me.XrLabel26.Font = New DevExpress.Drawing.DXFont("Times New Roman", 16.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.XrLabel26.LocationFloat = New DevExpress.Utils.PointFloat(656.0!, 0.0!)
         Me.XrLabel26.Name = "XrLabel26"
@@ -929,7 +929,7 @@ Partial Class SalidasProducto
         Me.XrLabel32.SizeF = New System.Drawing.SizeF(125.7354!, 23.0!)
         Me.XrLabel32.StylePriority.UseFont = False
         XrSummary7.IgnoreNullValues = True
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel32.Summary = XrSummary7
         Me.XrLabel32.TextFormatString = "{0:n}"
         '
@@ -962,7 +962,7 @@ Partial Class SalidasProducto
         Me.XrLabel35.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.XrLabel35.SizeF = New System.Drawing.SizeF(100.0!, 23.0!)
         Me.XrLabel35.StylePriority.UseFont = False
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel35.Summary = XrSummary8
         '
         'NCliente
