@@ -246,6 +246,12 @@ Partial Public Class VistasReportes
             If TipodePagoCot.Text <> Nothing And UsuarioSeleccionado.Text = Nothing And CategoriaProductoComboBox.Text <> Nothing And NombreCliente.Text = Nothing Then
                 Reporte.FilterString = "InDateRange([Fecha], ?FechaSalida1, ?FechaSalida2) And [TipoEstado] = ?Estado And [CodigoPro] <> '01' And [TipodePago] = ?TPago And [Cantidad] >= ?Cant And [CategoriaProCot] = ?Categ"
             End If
+            If TipodePagoCot.Text <> Nothing And UsuarioSeleccionado.Text = Nothing And CategoriaProductoComboBox.Text <> Nothing And NombreCliente.Text <> Nothing Then
+                Reporte.FilterString = "InDateRange([Fecha], ?FechaSalida1, ?FechaSalida2) And [TipoEstado] = ?Estado And [CodigoPro] <> '01' And [TipodePago] = ?TPago And [Cantidad] >= ?Cant And [CategoriaProCot] = ?Categ And [Cliente] = ?Clien"
+            End If
+            If TipodePagoCot.Text <> Nothing And UsuarioSeleccionado.Text <> Nothing And CategoriaProductoComboBox.Text = Nothing And NombreCliente.Text <> Nothing Then
+                Reporte.FilterString = "InDateRange([Fecha], ?FechaSalida1, ?FechaSalida2) And [TipoEstado] = ?Estado And [CodigoPro] <> '01' And [TipodePago] = ?TPago And [Cantidad] >= ?Cant And [Responsable] = ?UsuSelec And [Cliente] = ?Clien"
+            End If
         End If
         Reporte.CreateDocument()
     End Sub
