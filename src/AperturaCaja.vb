@@ -3,9 +3,9 @@ Option Compare Text
 Public Class AperturaCaja
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        ' Empty text equals Nothing in VB, so it is rejected before the numeric comparison
-        ' converts the text.
-        If Me.ValorApertura.Text = Nothing OrElse Me.ValorApertura.Text <= 0 Then
+        ' Empty and non-numeric text are rejected before the numeric comparison converts the
+        ' text.
+        If Me.ValorApertura.Text = Nothing OrElse Not IsNumeric(Me.ValorApertura.Text) OrElse Me.ValorApertura.Text <= 0 Then
             MsgBox("Debe Ingresar un Valor...", MsgBoxStyle.Information, "FALTAN DATOS")
         Else
             MenuPrincipal.CotizacionTableAdapter.InsertAperturaCaja("01", "Efectivo en Caja al Aperturar", 1, Me.ValorApertura.Text, Me.ValorApertura.Text, Me.FechaAperturaCaja.Text, Me.ValorApertura.Text, Me.UltimaCotizaTextEdit.Text, Me.ComboBoxEdit1.Text, Me.UltimoReciboTextEdit.Text, MenuPrincipal.NombreEmpresa.Text, MenuPrincipal.UsuarioSis.Caption, "Terminada")

@@ -9,9 +9,9 @@ Public Class GastosDiarios
             MsgBox("Debe Ingresar un Motivo de Gasto...", MsgBoxStyle.Information, "FALTAN DATOS")
             Exit Sub
         End If
-        ' OrElse skips the numeric comparison for empty text; the text is converted to a number
-        ' for "<= 0", so zero and negative amounts stop here.
-        If ValorGastos.Text = Nothing OrElse ValorGastos.Text <= 0 Then
+        ' OrElse skips the numeric comparison for empty or non-numeric text; the text is converted
+        ' to a number for "<= 0", so zero and negative amounts stop here.
+        If ValorGastos.Text = Nothing OrElse Not IsNumeric(ValorGastos.Text) OrElse ValorGastos.Text <= 0 Then
             MsgBox("Debe Ingresar un Motivo de Gasto...", MsgBoxStyle.Information, "FALTAN DATOS")
             Exit Sub
         End If
