@@ -142,6 +142,15 @@ Public Class ReportesTests
         Dim r = v.DocumentViewer1.DocumentSource
         Assert.Equal({"Cafe", "Azucar"}, Textos(r, "[Producto]"))
         Assert.Equal(N(35), Textos(r, "sumSum([Total])"))
+        ' with the client, and the category or the user
+        v.NombreCliente.Text = "Juan"
+        v.CategoriaProductoComboBox.Text = "Bebidas"
+        Pulsar(v.SimpleButton1)
+        Assert.Equal({"Cafe"}, Textos(v.DocumentViewer1.DocumentSource, "[Producto]"))
+        v.CategoriaProductoComboBox.Text = ""
+        v.UsuarioSeleccionado.Text = "Ana"
+        Pulsar(v.SimpleButton1)
+        Assert.Equal(N(35), Textos(v.DocumentViewer1.DocumentSource, "sumSum([Total])"))
         v.Dispose()
     End Sub
 

@@ -33,6 +33,14 @@ Public Class ReportingTests
         Assert.Equal({"R1", "R2"}, Textos(r, "XrLabel2"))
         Assert.Equal({String.Format("{0:n}", 135.0)}, Textos(r, "XrLabel32"))
         Assert.Equal({String.Format("{0:n}", 1.0)}, Textos(r, "XrLabel31").Take(1))
+        ' over several pages, the report's footer sums every page
+        For i = 1 To 40
+            BaseDeDatos.Consulta("INSERT INTO Cotizacion (NRecibo, NCotiza, CodigoPro, Producto, Cantidad, Total, Descuento, Fecha, TipodePago, TipoEstado) VALUES (?, ?, '11', 'Cafe', 1, 10, 1, '2026-01-05 10:00:00', 'EFECTIVO', 'Terminada')", "S" & i, CStr(100 + i))
+        Next
+        v.BarButtonItem3.PerformClick()
+        r = CType(v.DocumentViewer1.DocumentSource, SalidasProducto)
+        Assert.True(r.Pages.Count > 1)
+        Assert.Equal({String.Format("{0:n}", 535.0), "41"}, Textos(r, "XrLabel32").Concat(Textos(r, "XrLabel35")))
         v.Dispose()
     End Sub
 

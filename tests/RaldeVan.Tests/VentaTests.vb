@@ -156,6 +156,9 @@ Public Class VentaTests
         Dim lineas = BaseDeDatos.Consulta("SELECT Producto, Cantidad, Impuesto, Total FROM Cotizacion WHERE NCotiza = '1'").Rows
         Assert.Equal(1, lineas.Count)
         Assert.Equal(New Object() {"Cafe", 1.0, 15.0, 115.0}, lineas(0).ItemArray)
+        ' the next order can choose its client and payment again
+        mp.NuevaOrden1.PerformClick()
+        Assert.True(mp.ClienteCotiza.Enabled And mp.TipoPagoCot.Enabled)
     End Sub
 
     ''' <summary>
@@ -207,6 +210,18 @@ Public Class VentaTests
         mp.BarButtonItem13.PerformClick()
         Assert.Same(mp.SalidaProducto, mp.MenuVentanas.SelectedTabPage)
         Assert.False(mp.Vista.PageVisible)
+        ' without preview, the POS quote goes to the printer
+        mp.SinVistaPrevia.EditValue = True
+        Dim desde = Date.Now
+        mp.ImprimirCot.PerformClick()
+        Assert.Contains("Azucar", Impreso(desde, "Azucar"))
+
+        ' the proforma's total is the lines' total, tax included, as in words
+        BaseDeDatos.Consulta("INSERT INTO Cotizacion (NCotiza, CodigoPro, Producto, Cantidad, Valor, Impuesto, Total) VALUES ('7', '1', 'Cafe', 1, 100, 15, 115)")
+        mp.NCotizaCotiza.Text = "7"
+        Pulsar(mp.BtnBuscarCotiza)
+        mp.BarButtonItem93.PerformClick()
+        Assert.Equal(115.0.ToString("N2"), CType(mp.DocumentViewer1.DocumentSource, Proforma).Pages.SelectMany(Function(p) p.Bricks).Single(Function(b) b.Name = "XrLabel31").Text)
     End Sub
 
     <Fact>

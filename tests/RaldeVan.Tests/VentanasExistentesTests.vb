@@ -59,9 +59,11 @@ Public Class VentanasExistentesTests
         Mensajes.Activar()
         v.ValorCierre.Text = "0"
         Pulsar(v.SimpleButton1)
+        v.ValorCierre.Text = "abc"
+        Pulsar(v.SimpleButton1)
         v.ValorCierre.Text = "200"
         Pulsar(v.SimpleButton1)
-        Assert.Equal("FALTAN DATOS: Debe Ingresar un Valor...", Mensajes.Vistos(0))
+        Assert.Equal({"FALTAN DATOS: Debe Ingresar un Valor...", "FALTAN DATOS: Debe Ingresar un Valor..."}, Mensajes.Vistos.Take(2))
         Assert.Equal(New Object() {"02", -200.0, -200.0, 200.0, Date.Today, "6", "4"}, Fila("SELECT CodigoPro, Valor, Total, TotalCotiza, Fecha, NCotiza, NRecibo FROM Cotizacion WHERE CodigoPro = '02'"))
         Assert.Equal(1L, Fila("SELECT COUNT(*) FROM Cotizacion WHERE NCotiza = '5' OR NRecibo = '3'")(0))
         Assert.True(v.IsDisposed)
@@ -106,10 +108,15 @@ Public Class VentanasExistentesTests
         v.ValorGastos.Text = "150"
         Pulsar(v.SimpleButton1)
         v.ValorGastos.Text = "40"
+        ' another receipt typed without searching it
+        v.NRecibo.Text = "9"
         Pulsar(v.SimpleButton1)
-        Assert.Equal({"RaldeVan: No Se encontro RECIBO con este Numero...", "RaldeVan: Escribe un valor de devolucion...", "RaldeVan: Esta haciendo una devolucion Mayor a la Venta del RECIBO esto no es permitido..."}, Mensajes.Vistos)
-        Dim d = Fila("SELECT CodigoPro, Producto, Total, NRecibo, Cliente, CodigoBarra, TipoEstado FROM Cotizacion WHERE CodigoPro = '04'")
-        Assert.Equal(New Object() {"04", "DEVOLUCION a Ana Por Usuario:  SEGUN RECIBO 5 En la Fecha: " & v.FechaGasto.Text, -40.0, "5", "Ana", "Devolucion", "Terminada"}, d)
+        v.NRecibo.Text = "5"
+        Pulsar(v.SimpleButton1)
+        Assert.Equal({"RaldeVan: No Se encontro RECIBO con este Numero...", "RaldeVan: Escribe un valor de devolucion...", "RaldeVan: Esta haciendo una devolucion Mayor a la Venta del RECIBO esto no es permitido...", "RaldeVan: Busca el RECIBO antes de guardar la devolucion..."}, Mensajes.Vistos)
+        ' on the day of the refund, not of the sale
+        Dim d = Fila("SELECT CodigoPro, Producto, Total, NRecibo, Cliente, CodigoBarra, TipoEstado, Fecha FROM Cotizacion WHERE CodigoPro = '04'")
+        Assert.Equal(New Object() {"04", "DEVOLUCION a Ana Por Usuario:  SEGUN RECIBO 5 En la Fecha: " & v.FechaGasto.Text, -40.0, "5", "Ana", "Devolucion", "Terminada", Date.Today}, d)
         Assert.True(v.IsDisposed)
     End Sub
 
@@ -272,6 +279,11 @@ Public Class VentanasExistentesTests
         Dim desde = Date.Now
         Pulsar(v.SimpleButton3)
         Assert.Contains("Prueba de Impresion Exitosa", Impreso(desde, "Prueba"))
+        ' no printer of that name: the user is told
+        Mensajes.Activar()
+        v.ImpresoraSeleccionadaCaja.SelectedItem = "Ninguna"
+        Pulsar(v.SimpleButton3)
+        Assert.Single(Mensajes.Vistos)
     End Sub
 
     <Fact>
