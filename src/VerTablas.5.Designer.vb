@@ -1,4 +1,0 @@
-Partial Class VerTablas
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class
