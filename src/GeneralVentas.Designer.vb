@@ -28,6 +28,10 @@ Partial Class GeneralVentas
         Dim Column1 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
         Dim ColumnExpression1 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
         Dim Table1 As DevExpress.DataAccess.Sql.Table = New DevExpress.DataAccess.Sql.Table()
+        Dim SelectQuery2 As DevExpress.DataAccess.Sql.SelectQuery = New DevExpress.DataAccess.Sql.SelectQuery()
+        Dim Table2 As DevExpress.DataAccess.Sql.Table = New DevExpress.DataAccess.Sql.Table()
+        Dim SelectQuery3 As DevExpress.DataAccess.Sql.SelectQuery = New DevExpress.DataAccess.Sql.SelectQuery()
+        Dim Table3 As DevExpress.DataAccess.Sql.Table = New DevExpress.DataAccess.Sql.Table()
         Dim Column2 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
         Dim ColumnExpression2 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
         Dim Column3 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
@@ -562,7 +566,13 @@ Partial Class GeneralVentas
         SelectQuery1.MetaSerializable = "<Meta X=""20"" Y=""20"" Width=""147"" Height=""661"" />"
         SelectQuery1.Name = "Cotizacion"
         SelectQuery1.Tables.Add(Table1)
-        SqlDataSource1.Queries.AddRange(New DevExpress.DataAccess.Sql.SqlQuery() {SelectQuery1})
+        Table2.Name = "IngresoFacturas"
+        SelectQuery2.Name = "IngresoFacturas"
+        SelectQuery2.Tables.Add(Table2)
+        Table3.Name = "ControlGastos"
+        SelectQuery3.Name = "ControlGastos"
+        SelectQuery3.Tables.Add(Table3)
+        SqlDataSource1.Queries.AddRange(New DevExpress.DataAccess.Sql.SqlQuery() {SelectQuery1, SelectQuery2, SelectQuery3})
         MasterDetailInfo1.DetailQueryName = "IngresoFacturas"
         RelationColumnInfo1.NestedKeyColumn = "FechaIngreso"
         RelationColumnInfo1.ParentKeyColumn = "Fecha"

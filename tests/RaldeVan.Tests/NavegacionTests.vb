@@ -72,6 +72,10 @@ Public Class NavegacionTests
         Assert.Contains("EFECTIVO", ventas)
         Assert.DoesNotContain("TARJETA", ventas)
         Assert.Contains("40", ventas)
+        ' its data source joins each day's sales to that day's purchase invoices
+        Dim datos = CType(mp.DocumentViewer1.DocumentSource, GeneralVentas).SqlDataSource1.Fill()
+        Dim hoy = datos.Tables("Cotizacion").Select("TipodePago = 'EFECTIVO'").Single()
+        Assert.Equal({"Molino"}, hoy.GetChildRows(datos.Tables("IngresoFacturas").ParentRelations(0)).Select(Function(r) r("ProveedorPro")))
         Assert.Same(mp.Vista, mp.MenuVentanas.SelectedTabPage)
 
         mp.BarButtonItem81.PerformClick()
